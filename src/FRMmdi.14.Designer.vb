@@ -1,0 +1,53 @@
+Partial Class FRMmdi
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents ribbonControl1 As DevExpress.XtraBars.Ribbon.RibbonControl
+    Friend WithEvents SkinRibbonGalleryBarItem1 As DevExpress.XtraBars.SkinRibbonGalleryBarItem
+    Friend WithEvents DefaultLookAndFeel1 As DevExpress.LookAndFeel.DefaultLookAndFeel
+    Friend WithEvents Timer3 As System.Windows.Forms.Timer
+    Friend WithEvents RibbonPage1 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents ImageCollection32 As DevExpress.Utils.ImageCollection
+    Friend WithEvents ImageCollection16 As DevExpress.Utils.ImageCollection
+    Friend WithEvents SkinRibbonGalleryBarItem2 As DevExpress.XtraBars.SkinRibbonGalleryBarItem
+    Friend WithEvents BarHeaderItem1 As DevExpress.XtraBars.BarHeaderItem
+    Friend WithEvents BarButtonItemP01 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup1 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItemP02 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ImageCollLarge As DevExpress.Utils.ImageCollection
+    Friend WithEvents TimerAutoConnectA As System.Windows.Forms.Timer
+    Friend WithEvents RibbonPageGroupA01 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItemA01 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPage3 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPage4 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPage5 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPage6 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPage7 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPage8 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPage9 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents TextInA As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents TextEditColourTest As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents RibbonPageGroupA02 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItemA02 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroupA03 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroupA04 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup4 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItemA03 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemA04 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup9 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItemA05 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroupA05 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItemA06 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemA07 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemA08 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemA09 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroupA06 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroupA07 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroupA08 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroupA09 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItemA10 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemA11 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup3 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup5 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents GalleryDropDown1 As DevExpress.XtraBars.Ribbon.GalleryDropDown
+    Friend WithEvents BarButtonItemA12 As DevExpress.XtraBars.BarButtonItem
+End Class

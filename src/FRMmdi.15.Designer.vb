@@ -1,0 +1,52 @@
+Partial Class FRMmdi
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents RibbonPageGroup7 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItemA13 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GalleryDropDown2 As DevExpress.XtraBars.Ribbon.GalleryDropDown
+    Friend WithEvents RibbonPageGroup2 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup10 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItemA14 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemA15 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup12 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItemA19 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup13 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItemA16 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemA20 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup14 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItemA22 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup19 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup20 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup11 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItemA23 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents RibbonPageGroup15 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarStaticItem1 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents BarButtonItemA24 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemA25 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemA17 As DevExpress.XtraBars.BarToggleSwitchItem
+    Friend WithEvents BarButtonItemA18 As DevExpress.XtraBars.BarToggleSwitchItem
+    Friend WithEvents RibbonPageGroup16 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItemA26 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents BarEditItem1 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents BarEditItem2 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents BarButtonItemA28 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarEditItem3 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents BarButtonItemA30 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents BarToggleSwitchItem1 As DevExpress.XtraBars.BarToggleSwitchItem
+    Friend WithEvents BarButtonItemA29 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents BarButtonItemA31 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents BarButtonItemA32 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents BarButtonItem1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemA33 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarEditItem4 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents BarEditItem5 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents RepositoryItemRadioGroup1 As DevExpress.XtraEditors.Repository.RepositoryItemRadioGroup
+    Friend WithEvents RepositoryItemComboBox1 As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents BarButtonItem2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PopupMenu1 As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents BarButtonItemA35 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents BarButtonItemA36 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents BarButtonItemA37 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents BarButtonItemA40 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents BarButtonItemA41 As DevExpress.XtraBars.BarEditItem
+End Class

@@ -1,0 +1,54 @@
+Partial Class FRMmdi
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents RepositoryItemCheckEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents BarButtonItemA40Edit As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents BarButtonItemA46 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents BarButtonItemA45 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents BarButtonItemA44 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents RibbonPageGroup18 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItemA054 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemA055 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup21 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarToggleSwitchItem2 As DevExpress.XtraBars.BarToggleSwitchItem
+    Friend WithEvents BarButtonItemA056 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents BarButtonItemA059 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents BarButtonItemA060 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemA061 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup23 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItemA057 As DevExpress.XtraBars.BarToggleSwitchItem
+    Friend WithEvents BarButtonItemA058 As DevExpress.XtraBars.BarToggleSwitchItem
+    Friend WithEvents BarButtonItem3 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemA062 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemA063 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup24 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItemA064 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemA065 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents BarStaticItem2 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents BarButtonItemA066 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents BarButtonItemA067 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemA068 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemA071 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents RibbonPageGroup25 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup26 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup28 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RepositoryItemGridLookUpEdit1View As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridView2 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridView3 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents BarButtonItemA43 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents BarButtonItemA069 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents BarButtonItemA070 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents BarButtonItemA42 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents BarEditItem8 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents BarButtonItemA27 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents RibbonPageGroup30 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItemA072 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents BarButtonItemA073 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents BarButtonItemA074 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents BarButtonItemA075 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents RibbonPageGroup31 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItemA076 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents BarButtonItemA077 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents RibbonPageGroup17 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+End Class

@@ -1,0 +1,54 @@
+Partial Class FRMmdi
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents RepositoryItemTextEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents BarEditItem15 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents RepositoryItemTextEdit3 As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents BarButtonItemA132 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemA133 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemA134 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup56 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup57 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarEditItem19 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents BarEditItem19Edit As DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
+    Friend WithEvents BarStaticItem9 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents ImageTwite16 As DevExpress.Utils.ImageCollection
+    Friend WithEvents BarButtonItemA500 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SkinRibbonGalleryBarItem3 As DevExpress.XtraBars.SkinRibbonGalleryBarItem
+    Friend WithEvents RibbonGalleryBarItem1 As DevExpress.XtraBars.RibbonGalleryBarItem
+    Friend WithEvents RibbonGalleryBarItem2 As DevExpress.XtraBars.RibbonGalleryBarItem
+    Friend WithEvents SkinRibbonGalleryBarItem4 As DevExpress.XtraBars.SkinRibbonGalleryBarItem
+    Friend WithEvents RibbonGalleryBarItem3 As DevExpress.XtraBars.RibbonGalleryBarItem
+    Friend WithEvents RibbonGalleryBarItem4 As DevExpress.XtraBars.RibbonGalleryBarItem
+    Friend WithEvents settings1 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonGroup1 As DevExpress.XtraBars.BarButtonGroup
+    Friend WithEvents BarButtonItem4 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GalleryDropDown4 As DevExpress.XtraBars.Ribbon.GalleryDropDown
+    Friend WithEvents BarButtonItem11 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PopupMenu2 As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents BarButtonItem12 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PopupMenu3 As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents SkinRibbonGalleryBarItem5 As DevExpress.XtraBars.SkinRibbonGalleryBarItem
+    Friend WithEvents BarLinkContainerItem1 As DevExpress.XtraBars.BarLinkContainerItem
+    Friend WithEvents BarStaticItem10 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents BarButtonItemA140 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemA141 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup58 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup59 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItemA142 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemA145 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup60 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarEditItem21 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents RepositoryItemImageComboBox1 As DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
+    Friend WithEvents BarEditItem22 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents BarEditItem22Edit As DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
+    Friend WithEvents BarCheckItem1 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents RibbonPageGroup61 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItemA146 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemA147 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemA143 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup62 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItemA150 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemA151 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemA152 As DevExpress.XtraBars.BarButtonItem
+End Class

@@ -1,0 +1,53 @@
+Partial Class FRMsetp
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents LabelControl62 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl61 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CheckEditDailyA0004 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEditDailyA0003 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEditDailyA0002 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEditDailyA0001 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents XtraTabPage7 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents CheckEditDailyA0008 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEditDailyA0007 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEditDailyA0006 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEditDailyA0005 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents LabelControl63 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl64 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents XtraTabPage9 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents CheckEditDailyA0016 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEditDailyA0015 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEditDailyA0014 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEditDailyA0013 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents LabelControl67 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl68 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents XtraTabPage10 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents CheckEditDailyA0020 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEditDailyA0019 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEditDailyA0018 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEditDailyA0017 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents LabelControl69 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl70 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents XtraTabPage11 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents CheckEditDailyA0024 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEditDailyA0023 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEditDailyA0022 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEditDailyA0021 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents LabelControl71 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl72 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents XtraTabPage12 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents CheckEditDailyA0028 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEditDailyA0027 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEditDailyA0026 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEditDailyA0025 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents LabelControl73 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl74 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GroupControl6 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents SpinEditA0021 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents LabelControl40 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl41 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl42 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl43 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl44 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SpinEditA0020 As DevExpress.XtraEditors.SpinEdit
+End Class

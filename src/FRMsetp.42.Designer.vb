@@ -1,0 +1,49 @@
+Partial Class FRMsetp
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents SpinEditA0084 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents SpinEditA0064 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents SpinEditA0074 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents SpinEditA0079 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents SpinEditA0054 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents ComboBoxEditA0015 As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents GroupControl28 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControl199 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SpinEditA0099 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents LabelControl200 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SpinEditA0094 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents GroupControl29 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControl201 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl202 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ComboBoxEditA0030 As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents ComboBoxEditA0029 As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents GroupControl30 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControlA10 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SpinEditA0089 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents PanelControl31 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelControl32 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelControl33 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelControl34 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents GroupControl31 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents TextEdit6 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SimpleButton6 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PanelControl35 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents Text1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents PanelA004 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents XtraTabControl6 As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents XtraTabPage25 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents GroupControl32 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents TextEdit7 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SimpleButton8 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl208 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl209 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelControl38 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl210 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl207 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl211 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GroupControl33 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControlA11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SpinEditA0120 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents LabelControl212 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GroupControl34 As DevExpress.XtraEditors.GroupControl
+End Class

@@ -1,0 +1,49 @@
+Partial Class FRMsetp
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents SimpleButton10 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl221 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl222 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelControl47 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl223 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl224 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl225 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GroupControl40 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControlA13 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SpinEditA0122 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents LabelControl227 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GroupControl41 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControl228 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ComboBoxEditA0033 As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LabelControl229 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SpinEditA0127 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents PanelControl48 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelControl49 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents SpinEditA0107 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents PanelControl50 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents SpinEditA0102 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents SpinEditA0117 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents SpinEditA0112 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents XtraTabPage29 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents GroupControl42 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents TextEdit10 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SimpleButton11 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl230 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl231 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelControl52 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl232 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl233 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl234 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GroupControl43 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControlA14 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SpinEditA0123 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents LabelControl236 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GroupControl44 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControl237 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ComboBoxEditA0034 As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LabelControl238 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SpinEditA0128 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents PanelControl53 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelControl54 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents SpinEditA0108 As DevExpress.XtraEditors.SpinEdit
+End Class
