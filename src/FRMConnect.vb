@@ -61,7 +61,7 @@ Partial Public Class FRMConnect
     '***************
     ' PCDAQIF 4.0 Structure
     '***************
-    Dim pcgis As AltPcgi.PCG_INTERFACE_STRUCT
+    Dim pcgis As PCG_INTERFACE_STRUCT
     ''' <summary>
     ''' Starts at 0. Code that reads it before any assignment sees 0.
     ''' </summary>

@@ -222,7 +222,7 @@ Partial Class FRMmdi
         CType(Me.RepositoryItemTextEdit2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.RepositoryItemTextEdit3, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BarEditItem19Edit, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ImageSelviren16, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ImageTwite16, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GalleryDropDown4, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PopupMenu2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PopupMenu3, System.ComponentModel.ISupportInitialize).EndInit()

@@ -37,12 +37,12 @@ Partial Public Class FRMmdi
         Dim FrmSet As Integer
         Dim FrmSetPage As Integer
         Try
-            ComputerDisplayWidth = Screen.PrimaryScreen.Bounds.Width
+            Gvar.ComputerDisplayWidth = Screen.PrimaryScreen.Bounds.Width
             HisFileName = "Current History.csv"
             PowFileName = "Current Power.csv"
             AlmFileName = "Current Alarm.csv"
-            ComputerDisplayWidth = Screen.PrimaryScreen.Bounds.Width
-            ComputerDisplayHeight = Screen.PrimaryScreen.Bounds.Height
+            Gvar.ComputerDisplayWidth = Screen.PrimaryScreen.Bounds.Width
+            Gvar.ComputerDisplayHeight = Screen.PrimaryScreen.Bounds.Height
 
             ' These match OrigWidth and OrigHeight.
             Me.Width = 1366

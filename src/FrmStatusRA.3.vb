@@ -14,8 +14,6 @@ Imports DevExpress.XtraCharts.Designer
 Partial Public Class FrmStatusRA
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public ReadOnly Property Items() As DiagramItemCollection
-
     ''' <summary>
     ''' Fills the per-panel control lists, picks the room view, counts visible channels, loads saved
     ''' diagrams, then starts the refresh timer. Everything runs inside one Try, so a failure at any

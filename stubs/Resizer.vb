@@ -1,0 +1,5 @@
+' Stand-in for Packman's Resizer, outside code that FRMsetp creates (FRMsetp.2.vb) and calls no member of.
+Namespace Global.Packman
+    Public Class Resizer
+    End Class
+End Namespace
