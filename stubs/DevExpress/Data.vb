@@ -1,7 +1,7 @@
-' DevExpress stand-in (generated skeleton): called members only.
+' Stand-in for DevExpress.Data: the one enum the program names.
 Namespace DevExpress.Data
     Public Enum ColumnSortOrder
-        [Ascending]
         [None]
+        [Ascending]
     End Enum
 End Namespace

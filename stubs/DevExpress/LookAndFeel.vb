@@ -1,29 +1,23 @@
-' DevExpress stand-in (generated skeleton): called members only.
+' Stand-in for DevExpress.LookAndFeel: skins are looks, kept as plain properties that nothing draws.
 Namespace DevExpress.LookAndFeel
     Public Class DefaultLookAndFeel
-        Public Sub New()
-        End Sub
-        Public Sub New(ParamArray args As Object())
+        Inherits ComponentModel.Component
+        Public Sub New(container As ComponentModel.IContainer)
+            If container IsNot Nothing Then container.Add(Me)
         End Sub
         Public Property [EnableBonusSkins] As Boolean
-        Public ReadOnly Property [LookAndFeel] As New LookAndFeelPart
-        Public Class LookAndFeelPart
-            Public Property [SkinName] As String
-        End Class
+        Public ReadOnly Property [LookAndFeel] As New UserLookAndFeel
     End Class
-End Namespace
 
-Namespace DevExpress.LookAndFeel
     Public Enum LookAndFeelStyle
         [Flat]
     End Enum
-End Namespace
 
-Namespace DevExpress.LookAndFeel
     Public Class UserLookAndFeel
-        Public Shared ReadOnly Property [Default] As New DefaultPart
-        Public Class DefaultPart
-            Public Property [SkinMaskColor] As Global.System.Drawing.Color
-        End Class
+        Public Shared ReadOnly Property [Default] As New UserLookAndFeel
+        Public Property [SkinName] As String
+        Public Property [SkinMaskColor] As Color
+        Public Property [Style] As LookAndFeelStyle
+        Public Property [UseDefaultLookAndFeel] As Boolean
     End Class
 End Namespace

@@ -1,4 +1,4 @@
-' DevExpress stand-in (generated skeleton): called members only.
+' Stand-in for DevExpress.Skins: form skins are looks; nothing to switch on here.
 Namespace DevExpress.Skins
     Public Class SkinManager
         Public Shared Sub [EnableFormSkins]()

@@ -1,4 +1,4 @@
-' DevExpress stand-in (generated skeleton): called members only.
+' Stand-in for DevExpress.UserSkins: the bonus skins are looks; registering them has nothing to do here.
 Namespace DevExpress.UserSkins
     Public Class BonusSkins
         Public Shared Sub [Register]()

@@ -1,220 +1,631 @@
-' DevExpress stand-in (generated skeleton): called members only.
-Namespace DevExpress.XtraEditors
-    Public Class CheckEdit
-        Inherits Global.System.Windows.Forms.Control
-        Public Property [Checked] As Boolean
-        Public Event [CheckedChanged](sender As Object, e As Global.System.EventArgs)
-        Public Property [CheckState] As Object
-        Public Property [EditValue] As Boolean
-        Public ReadOnly Property [Properties] As New PropertiesPart
-        Public Class PropertiesPart
-            Public ReadOnly Property [Appearance] As New Global.DevExpress.Utils.AppearanceObject
-            Public ReadOnly Property [AppearanceDisabled] As New Global.DevExpress.Utils.AppearanceObject
-            Public ReadOnly Property [AppearanceFocused] As New Global.DevExpress.Utils.AppearanceObject
-            Public ReadOnly Property [AppearanceReadOnly] As New Global.DevExpress.Utils.AppearanceObject
-            Public Property [Caption] As String
-            Public Sub [EndInit]()
-            End Sub
-            Public Property [GlyphAlignment] As Global.DevExpress.Utils.HorzAlignment
-        End Class
-        Public Property [ToolTip] As String
-        Public Property [ToolTipIconType] As Global.DevExpress.Utils.ToolTipIconType
-        Public Property [ToolTipTitle] As String
-    End Class
-End Namespace
+' Stand-in for DevExpress.XtraEditors: the forms, message box, labels, panels, buttons and editors the program calls,
+' each built on the nearest WinForms control. Editors keep their values and raise their events with the editor as
+' sender; appearance, tooltips and button styles are plain properties that nothing draws.
+Imports DevExpress.Utils
+Imports DevExpress.XtraEditors.Controls
+Imports DevExpress.XtraEditors.Repository
 
 Namespace DevExpress.XtraEditors
-    Public Class ColorPickEdit
-        Inherits Global.System.Windows.Forms.Control
-        Public Property [Color] As Global.System.Drawing.Color
-        Public Property [EditValue] As Global.System.Drawing.Color
-        Public Event [EditValueChanged](sender As Object, e As Global.System.EventArgs)
-        Public ReadOnly Property [Properties] As New PropertiesPart
-        Public Class PropertiesPart
-            Public Property [AutomaticColor] As Global.System.Drawing.Color
-            Public ReadOnly Property [Buttons] As New ButtonsPart
-            Public Class ButtonsPart
-                Public Sub [AddRange](Optional a0 As Object = Nothing)
-                End Sub
-            End Class
-        End Class
-        Public Property [ToolTip] As String
-        Public Property [ToolTipTitle] As String
+    Public Class XtraForm
+        Inherits Form
+        Public Shadows ReadOnly Property [Appearance] As New AppearanceObject
     End Class
-End Namespace
 
-Namespace DevExpress.XtraEditors.ColorWheel
-    Public Class ColorWheelForm
-        Public Sub [ShowDialog](Optional a0 As Object = Nothing)
-        End Sub
-        Public Property [StartPosition] As Global.System.Windows.Forms.FormStartPosition
+    Public Class XtraMessageBox
+        Public Shared Function [Show](text As String, Optional caption As String = "", Optional buttons As MessageBoxButtons = MessageBoxButtons.OK, Optional icon As MessageBoxIcon = MessageBoxIcon.None) As DialogResult
+            Return MessageBox.Show(text, caption, buttons, icon)
+        End Function
     End Class
-End Namespace
 
-Namespace DevExpress.XtraEditors
-    Public Class ComboBoxEdit
-        Inherits Global.System.Windows.Forms.Control
-        Public Property [EditValue] As Short
-        Public Event [EditValueChanged](sender As Object, e As Global.System.EventArgs)
-        Public ReadOnly Property [Properties] As New PropertiesPart
-        Public Class PropertiesPart
-            Public Property [AllowNullInput] As Global.DevExpress.Utils.DefaultBoolean
-            Public ReadOnly Property [Appearance] As New Global.DevExpress.Utils.AppearanceObject
-            Public ReadOnly Property [AppearanceDisabled] As New Global.DevExpress.Utils.AppearanceObject
-            Public ReadOnly Property [AppearanceDropDown] As New Global.DevExpress.Utils.AppearanceObject
-            Public ReadOnly Property [AppearanceFocused] As New Global.DevExpress.Utils.AppearanceObject
-            Public ReadOnly Property [AppearanceReadOnly] As New Global.DevExpress.Utils.AppearanceObject
-            Public ReadOnly Property [Buttons] As New ButtonsPart
-            Public Class ButtonsPart
-                Public Sub [AddRange](Optional a0 As Object = Nothing)
-                End Sub
-            End Class
-            Public Property [DropDownRows] As Integer
-            Public Sub [EndInit]()
-            End Sub
-            Public ReadOnly Property [Items] As New ItemsPart
-            Public Class ItemsPart
-                Public Sub [AddRange](Optional a0 As Object = Nothing)
-                End Sub
-                Public Sub [Clear]()
-                End Sub
-            End Class
-            Public Property [MaxLength] As Integer
-            Public Property [TextEditStyle] As Global.DevExpress.XtraEditors.Controls.TextEditStyles
-            Public Property [UseReadOnlyAppearance] As Boolean
-        End Class
-        Public Shadows Property [SelectedIndex] As Object
-        Public Event [SelectedIndexChanged](sender As Object, e As Global.System.EventArgs)
-        Public Property [ToolTip] As String
-        Public Property [ToolTipIconType] As Global.DevExpress.Utils.ToolTipIconType
-        Public Property [ToolTipTitle] As String
-    End Class
-End Namespace
-
-Namespace DevExpress.XtraEditors.Controls
-    Public Enum BorderStyles
-        [Default]
-        [NoBorder]
-        [Simple]
-        [UltraFlat]
-    End Enum
-End Namespace
-
-Namespace DevExpress.XtraEditors.Controls
-    Public Enum ButtonPredefines
-        [Combo]
-        [Default]
-        [DropDown]
-        [Glyph]
-        [OrientationHorizontal]
-        [Spin]
-        [SpinLeft]
-        [Up]
-    End Enum
-End Namespace
-
-Namespace DevExpress.XtraEditors.Controls
-    Public Class CloseUpEventArgs
-        Public Property [Value] As Object
-    End Class
-End Namespace
-
-Namespace DevExpress.XtraEditors.Controls
-    Public Enum ColorText
-        [None]
-    End Enum
-End Namespace
-
-Namespace DevExpress.XtraEditors.Controls
-    Public Class EditorButton
-        Public Sub New()
-        End Sub
-        Public Sub New(ParamArray args As Object())
-        End Sub
-    End Class
-End Namespace
-
-Namespace DevExpress.XtraEditors.Controls
-    Public Class EditorButtonImageOptions
-    End Class
-End Namespace
-
-Namespace DevExpress.XtraEditors.Controls
-    Public Enum EditValueChangedFiringMode
-        [Default]
-    End Enum
-End Namespace
-
-Namespace DevExpress.XtraEditors.Controls
-    Public Class ImageComboBoxItem
-        Public Sub New()
-        End Sub
-        Public Sub New(ParamArray args As Object())
-        End Sub
-    End Class
-End Namespace
-
-Namespace DevExpress.XtraEditors.Controls
-    Public Class LookUpColumnInfo
-        Public Sub New()
-        End Sub
-        Public Sub New(ParamArray args As Object())
-        End Sub
-    End Class
-End Namespace
-
-Namespace DevExpress.XtraEditors.Controls
-    Public Enum PictureSizeMode
-        [Squeeze]
-    End Enum
-End Namespace
-
-Namespace DevExpress.XtraEditors.Controls
-    Public Class RadioGroupItem
-        Public Sub New()
-        End Sub
-        Public Sub New(ParamArray args As Object())
-        End Sub
-    End Class
-End Namespace
-
-Namespace DevExpress.XtraEditors.Controls
-    Public Enum TextEditStyles
-        [DisableTextEditor]
-        [HideTextEditor]
-    End Enum
-End Namespace
-
-Namespace DevExpress.XtraEditors
-    Public Class GroupControl
-        Inherits Global.System.Windows.Forms.Control
-        Public Shadows ReadOnly Property [Appearance] As New Global.DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property [AppearanceCaption] As New Global.DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property [CaptionImageOptions] As New Global.DevExpress.Utils.AppearanceObject
-    End Class
-End Namespace
-
-Namespace DevExpress.XtraEditors
     Public Enum LabelAutoSizeMode
         [Horizontal]
         [None]
         [Vertical]
     End Enum
-End Namespace
 
-Namespace DevExpress.XtraEditors
+    Public Enum RadioGroupItemsLayout
+        [Column]
+    End Enum
+
     Public Class LabelControl
-        Inherits Global.System.Windows.Forms.Control
-        Public Shadows Property [Appearance] As Global.DevExpress.Utils.AppearanceObject
-        Public Property [AppearanceDisabled] As Global.DevExpress.Utils.AppearanceObject
-        Public Property [AppearanceHovered] As Global.DevExpress.Utils.AppearanceObject
-        Public Property [AppearancePressed] As Global.DevExpress.Utils.AppearanceObject
-        Public Shadows Property [AutoSizeMode] As Global.DevExpress.XtraEditors.LabelAutoSizeMode
+        Inherits Label
+        Public Shadows ReadOnly Property [Appearance] As New AppearanceObject
+        Public ReadOnly Property [AppearanceDisabled] As New AppearanceObject
+        Public ReadOnly Property [AppearanceHovered] As New AppearanceObject
+        Public ReadOnly Property [AppearancePressed] As New AppearanceObject
+        Public Property [AutoSizeMode] As LabelAutoSizeMode
         Public Property [LineVisible] As Boolean
         Public Property [ToolTip] As String
-        Public Property [ToolTipIconType] As Global.DevExpress.Utils.ToolTipIconType
+        Public Property [ToolTipIconType] As ToolTipIconType
         Public Property [ToolTipTitle] As String
-        Public Property [UseMnemonic] As Boolean
+    End Class
+
+    Public Class SimpleButton
+        Inherits Button
+        Public Shadows ReadOnly Property [Appearance] As New AppearanceObject
+        Public ReadOnly Property [AppearanceDisabled] As New AppearanceObject
+        Public ReadOnly Property [AppearanceHovered] As New AppearanceObject
+        Public ReadOnly Property [AppearancePressed] As New AppearanceObject
+        Public ReadOnly Property [ImageOptions] As New AppearanceObject
+        Public Property [SuperTip] As SuperToolTip
+        Public Property [ToolTip] As String
+        Public Property [ToolTipIconType] As ToolTipIconType
+        Public Property [ToolTipTitle] As String
+    End Class
+
+    Public Class PanelControl
+        Inherits Panel
+        Implements ComponentModel.ISupportInitialize
+        Public ReadOnly Property [Appearance] As New AppearanceObject
+        Public Shadows Property [BorderStyle] As BorderStyles
+        Public Property [ContentImage] As Bitmap
+        Public Sub BeginInit() Implements ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ComponentModel.ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+    Public Class PopupContainerControl
+        Inherits PanelControl
+        Public ReadOnly Property [LookAndFeel] As New Global.DevExpress.LookAndFeel.UserLookAndFeel
+        Public Property [UseDisabledStatePainter] As Boolean
+    End Class
+
+    Public Class GroupControl
+        Inherits GroupBox
+        Implements ComponentModel.ISupportInitialize
+        Public ReadOnly Property [Appearance] As New AppearanceObject
+        Public ReadOnly Property [AppearanceCaption] As New AppearanceObject
+        Public ReadOnly Property [CaptionImageOptions] As New AppearanceObject
+        Public Sub BeginInit() Implements ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ComponentModel.ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+    ''' <summary>A text box whose EditValue keeps the value set (shown through DisplayFormat) or the text typed.</summary>
+    Public Class TextEdit
+        Inherits TextBox
+        Private ReadOnly _properties As RepositoryItemTextEdit
+        Private _editValue As Object
+        Private Setting As Boolean
+        Public Event [EditValueChanged] As EventHandler
+        Public Property [ToolTip] As String
+        Public Property [ToolTipIconType] As ToolTipIconType
+        Public Property [ToolTipTitle] As String
+
+        Public Sub New()
+            Me.New(New RepositoryItemTextEdit)
+        End Sub
+
+        Friend Sub New(properties As RepositoryItemTextEdit)
+            _properties = properties
+            AddHandler properties.Changed, AddressOf ApplyProperties
+            ApplyProperties()
+        End Sub
+
+        Public ReadOnly Property [Properties] As RepositoryItemTextEdit
+            Get
+                Return _properties
+            End Get
+        End Property
+
+        Protected Overridable Sub ApplyProperties()
+            MyBase.ReadOnly = Properties.ReadOnly
+            If Properties.MaxLength > 0 Then MaxLength = Properties.MaxLength
+        End Sub
+
+        Public Property [EditValue] As Object
+            Get
+                Return _editValue
+            End Get
+            Set(value As Object)
+                If Object.Equals(value, _editValue) Then Return
+                _editValue = value
+                Setting = True
+                Text = Properties.DisplayFormat.Format(value)
+                Setting = False
+                RaiseEvent EditValueChanged(Me, EventArgs.Empty)
+            End Set
+        End Property
+
+        Protected Overrides Sub OnTextChanged(e As EventArgs)
+            If Not Setting Then
+                _editValue = Text
+                RaiseEvent EditValueChanged(Me, EventArgs.Empty)
+            End If
+            MyBase.OnTextChanged(e)
+        End Sub
+    End Class
+
+    Public Class MemoEdit
+        Inherits TextEdit
+
+        Public Sub New()
+            MyBase.New(New RepositoryItemMemoEdit)
+            Multiline = True
+        End Sub
+
+        Public Shadows ReadOnly Property [Properties] As RepositoryItemMemoEdit
+            Get
+                Return DirectCast(MyBase.Properties, RepositoryItemMemoEdit)
+            End Get
+        End Property
+
+        Protected Overrides Sub ApplyProperties()
+            MyBase.ApplyProperties()
+            ScrollBars = Properties.ScrollBars
+        End Sub
+    End Class
+
+    ''' <summary>A numeric up-down whose Value stays within Properties.MinValue..MaxValue and shows in the edit mask.</summary>
+    Public Class SpinEdit
+        Inherits NumericUpDown
+        Public ReadOnly Property [Properties] As New RepositoryItemSpinEdit
+        Public Event [EditValueChanged] As EventHandler
+        Public Property [SuperTip] As SuperToolTip
+        Public Property [ToolTip] As String
+        Public Property [ToolTipIconType] As ToolTipIconType
+        Public Property [ToolTipTitle] As String
+
+        Public Sub New()
+            Minimum = Decimal.MinValue
+            Maximum = Decimal.MaxValue
+            For Each part As Control In Controls
+                AddHandler part.MouseEnter, Sub(sender, e) OnMouseEnter(e)
+            Next
+        End Sub
+
+        Public Shadows Property [Value] As Decimal
+            Get
+                Return MyBase.Value
+            End Get
+            Set(value As Decimal)
+                MyBase.Value = Properties.Clamp(value)
+            End Set
+        End Property
+
+        Public Property [EditValue] As Object
+            Get
+                Return Value
+            End Get
+            Set(value As Object)
+                Me.Value = If(IsNumeric(value), CDec(value), 0D)
+            End Set
+        End Property
+
+        Protected Overrides Sub OnValueChanged(e As EventArgs)
+            If Properties Is Nothing Then Return
+            If Properties.Clamp(MyBase.Value) <> MyBase.Value Then
+                MyBase.Value = Properties.Clamp(MyBase.Value)
+                Return
+            End If
+            MyBase.OnValueChanged(e)
+            RaiseEvent EditValueChanged(Me, e)
+        End Sub
+
+        Public Overrides Sub UpButton()
+            Increment = Properties.Increment
+            MyBase.UpButton()
+        End Sub
+
+        Public Overrides Sub DownButton()
+            Increment = Properties.Increment
+            MyBase.DownButton()
+        End Sub
+
+        Protected Overrides Sub UpdateEditText()
+            If Properties Is Nothing Then Return
+            ChangingText = True
+            Text = Properties.FormatValue(MyBase.Value)
+        End Sub
+    End Class
+
+    ''' <summary>A time picker (HH:mm up-down); Time keeps the date given, even one before the picker's first date.</summary>
+    Public Class TimeEdit
+        Inherits DateTimePicker
+        Private _time As Date
+        Private Setting As Boolean
+        Public ReadOnly Property [Properties] As New RepositoryItemTimeEdit
+        Public Event [EditValueChanged] As EventHandler
+        Public Property [ToolTip] As String
+        Public Property [ToolTipIconType] As ToolTipIconType
+        Public Property [ToolTipTitle] As String
+
+        Public Sub New()
+            Format = DateTimePickerFormat.Custom
+            CustomFormat = "HH:mm"
+            ShowUpDown = True
+            AddHandler Properties.Changed, Sub() CustomFormat = If(String.IsNullOrEmpty(Properties.Mask.EditMask), "HH:mm", Properties.Mask.EditMask)
+        End Sub
+
+        Public Property [Time] As Date
+            Get
+                Return _time
+            End Get
+            Set(value As Date)
+                If value = _time Then Return
+                _time = value
+                Setting = True
+                MyBase.Value = If(value < MinDate, MinDate.Date.Add(value.TimeOfDay), If(value > MaxDate, MaxDate, value))
+                Setting = False
+                RaiseEvent EditValueChanged(Me, EventArgs.Empty)
+            End Set
+        End Property
+
+        Public Property [EditValue] As Object
+            Get
+                Return Time
+            End Get
+            Set(value As Object)
+                Time = If(value Is Nothing OrElse IsDBNull(value), Date.MinValue, CDate(value))
+            End Set
+        End Property
+
+        Protected Overrides Sub OnValueChanged(e As EventArgs)
+            MyBase.OnValueChanged(e)
+            If Setting Then Return
+            _time = MyBase.Value
+            RaiseEvent EditValueChanged(Me, e)
+        End Sub
+    End Class
+
+    ''' <summary>A combo box filled from Properties.Items; EditValue is the chosen item (an image item's Value) or the text typed.</summary>
+    Public Class ComboBoxEdit
+        Inherits ComboBox
+        Private ReadOnly _properties As RepositoryItemComboBox
+        Private _editValue As Object
+        Private Setting As Boolean
+        Public Event [EditValueChanged] As EventHandler
+        Public Property [ToolTip] As String
+        Public Property [ToolTipIconType] As ToolTipIconType
+        Public Property [ToolTipTitle] As String
+
+        Public Sub New()
+            Me.New(New RepositoryItemComboBox)
+        End Sub
+
+        Friend Sub New(properties As RepositoryItemComboBox)
+            _properties = properties
+            AddHandler properties.Changed, AddressOf ApplyProperties
+            ApplyProperties()
+        End Sub
+
+        Public ReadOnly Property [Properties] As RepositoryItemComboBox
+            Get
+                Return _properties
+            End Get
+        End Property
+
+        Private Sub ApplyProperties()
+            Setting = True
+            DropDownStyle = If(Properties.TextEditStyle = TextEditStyles.DisableTextEditor OrElse Properties.TextEditStyle = TextEditStyles.HideTextEditor, ComboBoxStyle.DropDownList, ComboBoxStyle.DropDown)
+            If Properties.DropDownRows > 0 Then MaxDropDownItems = Properties.DropDownRows
+            If Properties.MaxLength > 0 Then MaxLength = Properties.MaxLength
+            Sorted = Properties.Sorted
+            Items.Clear()
+            For Each item In Properties.Items
+                Items.Add(item)
+            Next
+            MyBase.SelectedIndex = IndexOfValue(_editValue)
+            Setting = False
+        End Sub
+
+        Private Shared Function ItemValue(item As Object) As Object
+            Return If(TypeOf item Is ImageComboBoxItem, DirectCast(item, ImageComboBoxItem).Value, item)
+        End Function
+
+        Private Function IndexOfValue(value As Object) As Integer
+            If value Is Nothing Then Return -1
+            For i = 0 To Items.Count - 1
+                If Object.Equals(ItemValue(Items(i)), value) OrElse Convert.ToString(ItemValue(Items(i))) = Convert.ToString(value) Then Return i
+            Next
+            Return -1
+        End Function
+
+        Public Shadows Property [SelectedIndex] As Integer
+            Get
+                Return MyBase.SelectedIndex
+            End Get
+            Set(value As Integer)
+                MyBase.SelectedIndex = If(value < Items.Count, Math.Max(value, -1), -1)
+            End Set
+        End Property
+
+        Public Property [EditValue] As Object
+            Get
+                Return _editValue
+            End Get
+            Set(value As Object)
+                If Object.Equals(value, _editValue) Then Return
+                _editValue = value
+                Setting = True
+                MyBase.SelectedIndex = IndexOfValue(value)
+                If MyBase.SelectedIndex < 0 AndAlso DropDownStyle = ComboBoxStyle.DropDown Then Text = Convert.ToString(value)
+                Setting = False
+                RaiseEvent EditValueChanged(Me, EventArgs.Empty)
+                OnSelectedIndexChanged(EventArgs.Empty)
+            End Set
+        End Property
+
+        Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
+            If Setting Then Return
+            If MyBase.SelectedIndex >= 0 AndAlso Not Object.Equals(ItemValue(SelectedItem), _editValue) Then
+                _editValue = ItemValue(SelectedItem)
+                RaiseEvent EditValueChanged(Me, e)
+            End If
+            MyBase.OnSelectedIndexChanged(e)
+        End Sub
+
+        Protected Overrides Sub OnTextChanged(e As EventArgs)
+            If Not Setting AndAlso MyBase.SelectedIndex < 0 AndAlso DropDownStyle = ComboBoxStyle.DropDown AndAlso Convert.ToString(_editValue) <> Text Then
+                _editValue = Text
+                RaiseEvent EditValueChanged(Me, e)
+            End If
+            MyBase.OnTextChanged(e)
+        End Sub
+    End Class
+
+    ''' <summary>The ribbon's look-up editor: a drop-down list of the DataSource rows; closing it raises the item's CloseUp with the chosen row's ValueMember.</summary>
+    Friend Class LookUpEdit
+        Inherits ComboBox
+        Private ReadOnly Properties As RepositoryItemLookUpEdit
+
+        Friend Sub New(properties As RepositoryItemLookUpEdit)
+            Me.Properties = properties
+            DropDownStyle = ComboBoxStyle.DropDownList
+            FormattingEnabled = True
+        End Sub
+
+        Protected Overrides Sub OnDropDown(e As EventArgs)
+            If DataSource IsNot Properties.DataSource Then
+                FormatString = Properties.DisplayFormat.FormatString
+                DisplayMember = Properties.DisplayMember
+                ValueMember = Properties.ValueMember
+                DataSource = Properties.DataSource
+            End If
+            MyBase.OnDropDown(e)
+        End Sub
+
+        Protected Overrides Sub OnDropDownClosed(e As EventArgs)
+            MyBase.OnDropDownClosed(e)
+            Properties.RaiseCloseUp(Me, New CloseUpEventArgs(SelectedValue))
+        End Sub
+    End Class
+
+    Public Class CheckEdit
+        Inherits CheckBox
+        Private ReadOnly _properties As RepositoryItemCheckEdit
+        Public Property [ToolTip] As String
+        Public Property [ToolTipIconType] As ToolTipIconType
+        Public Property [ToolTipTitle] As String
+
+        Public Sub New()
+            Me.New(New RepositoryItemCheckEdit)
+        End Sub
+
+        Friend Sub New(properties As RepositoryItemCheckEdit)
+            _properties = properties
+            AddHandler properties.Changed, AddressOf ApplyProperties
+            ApplyProperties()
+        End Sub
+
+        Public ReadOnly Property [Properties] As RepositoryItemCheckEdit
+            Get
+                Return _properties
+            End Get
+        End Property
+
+        Private Sub ApplyProperties()
+            If Properties.Caption IsNot Nothing Then Text = Properties.Caption
+            AutoCheck = Not Properties.ReadOnly
+        End Sub
+
+        Public Property [EditValue] As Object
+            Get
+                Return Checked
+            End Get
+            Set(value As Object)
+                Checked = value IsNot Nothing AndAlso Not IsDBNull(value) AndAlso CBool(value)
+            End Set
+        End Property
+    End Class
+
+    ''' <summary>Radio buttons, one per item, laid out in Properties.Columns; EditValue is the chosen item's Value.</summary>
+    Public Class RadioGroup
+        Inherits Panel
+        Private ReadOnly _properties As RepositoryItemRadioGroup
+        Private _editValue As Object
+        Public Event [SelectedIndexChanged] As EventHandler
+
+        Public Sub New()
+            Me.New(New RepositoryItemRadioGroup)
+        End Sub
+
+        Friend Sub New(properties As RepositoryItemRadioGroup)
+            _properties = properties
+            AddHandler properties.Changed, AddressOf MakeButtons
+            MakeButtons()
+        End Sub
+
+        Public ReadOnly Property [Properties] As RepositoryItemRadioGroup
+            Get
+                Return _properties
+            End Get
+        End Property
+
+        Private Sub MakeButtons()
+            Controls.Clear()
+            For i = 0 To Properties.Items.Count - 1
+                Dim button As New RadioButton With {.Text = Properties.Items(i).Description, .Tag = i, .Checked = (i = SelectedIndex)}
+                AddHandler button.CheckedChanged, Sub(sender, e) If sender.Checked Then SelectedIndex = sender.Tag
+                Controls.Add(button)
+            Next
+            PerformLayout()
+        End Sub
+
+        Protected Overrides Sub OnLayout(e As LayoutEventArgs)
+            MyBase.OnLayout(e)
+            If Controls.Count = 0 Then Return
+            Dim columns = If(Properties.Columns > 0, Properties.Columns, Controls.Count)
+            Dim rows = (Controls.Count + columns - 1) \ columns
+            For i = 0 To Controls.Count - 1
+                Controls(i).SetBounds((i Mod columns) * Width \ columns, (i \ columns) * Height \ rows, Width \ columns, Height \ rows)
+            Next
+        End Sub
+
+        Public Property [SelectedIndex] As Integer
+            Get
+                For i = 0 To Properties.Items.Count - 1
+                    If _editValue IsNot Nothing AndAlso Properties.Items(i).Value = _editValue Then Return i
+                Next
+                Return -1
+            End Get
+            Set(value As Integer)
+                EditValue = If(value >= 0 AndAlso value < Properties.Items.Count, Properties.Items(value).Value, Nothing)
+            End Set
+        End Property
+
+        Public Property [EditValue] As Object
+            Get
+                Return _editValue
+            End Get
+            Set(value As Object)
+                If Object.Equals(value, _editValue) Then Return
+                _editValue = value
+                Dim index = SelectedIndex
+                For Each button As RadioButton In Controls
+                    button.Checked = (button.Tag = index)
+                Next
+                RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
+                Properties.RaiseSelectedIndexChanged(Me, EventArgs.Empty)
+            End Set
+        End Property
+    End Class
+
+    Public Class ProgressBarControl
+        Inherits ProgressBar
+        Private ReadOnly _properties As RepositoryItemProgressBar
+
+        Public Sub New()
+            Me.New(New RepositoryItemProgressBar)
+        End Sub
+
+        Friend Sub New(properties As RepositoryItemProgressBar)
+            _properties = properties
+        End Sub
+
+        Public ReadOnly Property [Properties] As RepositoryItemProgressBar
+            Get
+                Return _properties
+            End Get
+        End Property
+
+        ''' <summary>The position, kept within Properties.Minimum..Maximum as they stand when it is set.</summary>
+        Public Property [EditValue] As Object
+            Get
+                Return Value
+            End Get
+            Set(value As Object)
+                Minimum = Properties.Minimum
+                Maximum = Properties.Maximum
+                If Properties.Step > 0 Then [Step] = Properties.Step
+                Me.Value = Math.Max(Minimum, Math.Min(Maximum, CInt(value)))
+            End Set
+        End Property
+    End Class
+
+    Public Class PictureEdit
+        Inherits PictureBox
+        Private ReadOnly _properties As RepositoryItemPictureEdit
+
+        Public Sub New()
+            Me.New(New RepositoryItemPictureEdit)
+        End Sub
+
+        Friend Sub New(properties As RepositoryItemPictureEdit)
+            _properties = properties
+            AddHandler properties.Changed, Sub() SizeMode = PictureBoxSizeMode.Zoom
+        End Sub
+
+        Public ReadOnly Property [Properties] As RepositoryItemPictureEdit
+            Get
+                Return _properties
+            End Get
+        End Property
+
+        Public Property [EditValue] As Object
+            Get
+                Return Image
+            End Get
+            Set(value As Object)
+                Image = TryCast(value, Image)
+            End Set
+        End Property
+    End Class
+
+    ''' <summary>A button showing the colour; a click picks another in the WinForms colour dialog.</summary>
+    Public Class ColorPickEdit
+        Inherits Button
+        Private ReadOnly _properties As RepositoryItemColorPickEdit
+        Public Event [EditValueChanged] As EventHandler
+        Public Property [ToolTip] As String
+        Public Property [ToolTipTitle] As String
+
+        Public Sub New()
+            Me.New(New RepositoryItemColorPickEdit)
+        End Sub
+
+        Friend Sub New(properties As RepositoryItemColorPickEdit)
+            _properties = properties
+        End Sub
+
+        Public ReadOnly Property [Properties] As RepositoryItemColorPickEdit
+            Get
+                Return _properties
+            End Get
+        End Property
+
+        Public Property [Color] As Color
+            Get
+                Return BackColor
+            End Get
+            Set(value As Color)
+                If value = BackColor Then Return
+                BackColor = value
+                RaiseEvent EditValueChanged(Me, EventArgs.Empty)
+            End Set
+        End Property
+
+        Public Property [EditValue] As Object
+            Get
+                Return Color
+            End Get
+            Set(value As Object)
+                Color = If(TypeOf value Is Color, value, Color.FromArgb(CInt(value)))
+            End Set
+        End Property
+
+        Protected Overrides Sub OnClick(e As EventArgs)
+            MyBase.OnClick(e)
+            Using dialog As New ColorDialog With {.Color = Color}
+                If dialog.ShowDialog(Me) = DialogResult.OK Then Color = dialog.Color
+            End Using
+        End Sub
+    End Class
+End Namespace
+
+Namespace DevExpress.XtraEditors.ColorWheel
+    ''' <summary>Picks the skin mask colour (UserLookAndFeel.Default.SkinMaskColor) in the WinForms colour dialog.</summary>
+    Public Class ColorWheelForm
+        Public Property [StartPosition] As FormStartPosition
+
+        Public Function [ShowDialog](owner As IWin32Window) As DialogResult
+            Using dialog As New ColorDialog With {.Color = Global.DevExpress.LookAndFeel.UserLookAndFeel.Default.SkinMaskColor}
+                ShowDialog = dialog.ShowDialog(owner)
+                If ShowDialog = DialogResult.OK Then Global.DevExpress.LookAndFeel.UserLookAndFeel.Default.SkinMaskColor = dialog.Color
+            End Using
+        End Function
     End Class
 End Namespace
 
@@ -222,479 +633,8 @@ Namespace DevExpress.XtraEditors.Mask
     Public Enum AutoCompleteType
         [None]
     End Enum
-End Namespace
 
-Namespace DevExpress.XtraEditors.Mask
     Public Enum MaskType
         [Numeric]
     End Enum
-End Namespace
-
-Namespace DevExpress.XtraEditors
-    Public Class MemoEdit
-        Inherits Global.System.Windows.Forms.Control
-        Public Property [EditValue] As String
-        Public ReadOnly Property [Properties] As New PropertiesPart
-        Public Class PropertiesPart
-            Public Property [AllowFocused] As Boolean
-            Public ReadOnly Property [Appearance] As New Global.DevExpress.Utils.AppearanceObject
-            Public ReadOnly Property [AppearanceDisabled] As New Global.DevExpress.Utils.AppearanceObject
-            Public ReadOnly Property [AppearanceFocused] As New Global.DevExpress.Utils.AppearanceObject
-            Public ReadOnly Property [AppearanceReadOnly] As New Global.DevExpress.Utils.AppearanceObject
-            Public Property [ReadOnly] As Boolean
-            Public Property [ScrollBars] As Global.System.Windows.Forms.ScrollBars
-            Public Property [UseReadOnlyAppearance] As Boolean
-        End Class
-    End Class
-End Namespace
-
-Namespace DevExpress.XtraEditors
-    Public Class PanelControl
-        Inherits Global.System.Windows.Forms.Control
-        Public Shadows ReadOnly Property [Appearance] As New Global.DevExpress.Utils.AppearanceObject
-        Public Shadows Property [BorderStyle] As Global.DevExpress.XtraEditors.Controls.BorderStyles
-        Public Property [ContentImage] As Global.System.Drawing.Bitmap
-    End Class
-End Namespace
-
-Namespace DevExpress.XtraEditors
-    Public Class PictureEdit
-        Inherits Global.System.Windows.Forms.Control
-        Public Property [EditValue] As Global.System.Drawing.Bitmap
-        Public ReadOnly Property [Properties] As New PropertiesPart
-        Public Class PropertiesPart
-            Public Property [AllowFocused] As Boolean
-            Public Property [AllowHtmlDraw] As Global.DevExpress.Utils.DefaultBoolean
-            Public Property [AllowScrollOnMouseWheel] As Global.DevExpress.Utils.DefaultBoolean
-            Public Property [AllowZoomOnMouseWheel] As Global.DevExpress.Utils.DefaultBoolean
-            Public ReadOnly Property [Appearance] As New Global.DevExpress.Utils.AppearanceObject
-            Public Property [BorderStyle] As Global.DevExpress.XtraEditors.Controls.BorderStyles
-            Public Property [ReadOnly] As Boolean
-            Public Property [ShowMenu] As Boolean
-            Public Property [SizeMode] As Global.DevExpress.XtraEditors.Controls.PictureSizeMode
-            Public Property [ZoomAccelerationFactor] As Double
-        End Class
-    End Class
-End Namespace
-
-Namespace DevExpress.XtraEditors
-    Public Class PopupContainerControl
-        Inherits Global.System.Windows.Forms.Control
-        Public Shadows ReadOnly Property [Appearance] As New Global.DevExpress.Utils.AppearanceObject
-        Public Shadows Property [BorderStyle] As Global.DevExpress.XtraEditors.Controls.BorderStyles
-        Public ReadOnly Property [LookAndFeel] As New LookAndFeelPart
-        Public Class LookAndFeelPart
-            Public Property [Style] As Global.DevExpress.LookAndFeel.LookAndFeelStyle
-            Public Property [UseDefaultLookAndFeel] As Boolean
-        End Class
-        Public Property [UseDisabledStatePainter] As Boolean
-    End Class
-End Namespace
-
-Namespace DevExpress.XtraEditors
-    Public Class ProgressBarControl
-        Inherits Global.System.Windows.Forms.Control
-        Public Property [EditValue] As Integer
-        Public ReadOnly Property [Properties] As New PropertiesPart
-        Public Class PropertiesPart
-            Public Property [Maximum] As Integer
-            Public Property [Minimum] As Integer
-            Public Property [Step] As Integer
-        End Class
-    End Class
-End Namespace
-
-Namespace DevExpress.XtraEditors
-    Public Class RadioGroup
-        Inherits Global.System.Windows.Forms.Control
-        Public Property [EditValue] As Object
-        Public ReadOnly Property [Properties] As New PropertiesPart
-        Public Class PropertiesPart
-            Public ReadOnly Property [Appearance] As New Global.DevExpress.Utils.AppearanceObject
-            Public ReadOnly Property [AppearanceDisabled] As New Global.DevExpress.Utils.AppearanceObject
-            Public ReadOnly Property [AppearanceFocused] As New Global.DevExpress.Utils.AppearanceObject
-            Public ReadOnly Property [AppearanceReadOnly] As New Global.DevExpress.Utils.AppearanceObject
-            Public Property [ColumnIndent] As Integer
-            Public Property [Columns] As Integer
-            Public ReadOnly Property [Items] As New ItemsPart
-            Public Class ItemsPart
-                Public Sub [AddRange](Optional a0 As Object = Nothing)
-                End Sub
-            End Class
-            Public Property [ItemsLayout] As Global.DevExpress.XtraEditors.RadioGroupItemsLayout
-        End Class
-        Public Shadows Property [SelectedIndex] As Integer
-        Public Event [SelectedIndexChanged](sender As Object, e As Global.System.EventArgs)
-    End Class
-End Namespace
-
-Namespace DevExpress.XtraEditors
-    Public Enum RadioGroupItemsLayout
-        [Column]
-    End Enum
-End Namespace
-
-Namespace DevExpress.XtraEditors.Repository
-    Public Enum ExportMode
-        [DisplayText]
-    End Enum
-End Namespace
-
-Namespace DevExpress.XtraEditors.Repository
-    Public Class RepositoryItem
-    End Class
-End Namespace
-
-Namespace DevExpress.XtraEditors.Repository
-    Public Class RepositoryItemCheckEdit
-        Public Property [AutoHeight] As Boolean
-        Public Property [Caption] As String
-        Public Property [GlyphAlignment] As Global.DevExpress.Utils.HorzAlignment
-        Public Property [Name] As String
-    End Class
-End Namespace
-
-Namespace DevExpress.XtraEditors.Repository
-    Public Class RepositoryItemCollection
-    End Class
-End Namespace
-
-Namespace DevExpress.XtraEditors.Repository
-    Public Class RepositoryItemColorPickEdit
-        Public Property [AutoHeight] As Boolean
-        Public Property [AutomaticColor] As Global.System.Drawing.Color
-        Public ReadOnly Property [Buttons] As New ButtonsPart
-        Public Class ButtonsPart
-            Public Sub [AddRange](Optional a0 As Object = Nothing)
-            End Sub
-        End Class
-        Public Property [ColorText] As Global.DevExpress.XtraEditors.Controls.ColorText
-        Public ReadOnly Property [DisplayFormat] As New DisplayFormatPart
-        Public Class DisplayFormatPart
-            Public Property [FormatType] As Global.DevExpress.Utils.FormatType
-        End Class
-        Public ReadOnly Property [EditFormat] As New EditFormatPart
-        Public Class EditFormatPart
-            Public Property [FormatType] As Global.DevExpress.Utils.FormatType
-        End Class
-        Public Property [Name] As String
-        Public Property [StoreColorAsInteger] As Boolean
-    End Class
-End Namespace
-
-Namespace DevExpress.XtraEditors.Repository
-    Public Class RepositoryItemComboBox
-        Public ReadOnly Property [Appearance] As New Global.DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property [AppearanceDisabled] As New Global.DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property [AppearanceDropDown] As New Global.DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property [AppearanceFocused] As New Global.DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property [AppearanceReadOnly] As New Global.DevExpress.Utils.AppearanceObject
-        Public Property [AutoHeight] As Boolean
-        Public ReadOnly Property [Buttons] As New ButtonsPart
-        Public Class ButtonsPart
-            Public Sub [AddRange](Optional a0 As Object = Nothing)
-            End Sub
-        End Class
-        Public Property [DropDownRows] As Integer
-        Public ReadOnly Property [Items] As New ItemsPart
-        Public Class ItemsPart
-            Public Sub [Add](Optional a0 As Object = Nothing)
-            End Sub
-            Public Sub [AddRange](Optional a0 As Object = Nothing)
-            End Sub
-            Public Sub [Clear]()
-            End Sub
-        End Class
-        Public Property [Name] As String
-        Public Property [Sorted] As Boolean
-        Public Property [TextEditStyle] As Global.DevExpress.XtraEditors.Controls.TextEditStyles
-        Public Property [UseReadOnlyAppearance] As Boolean
-    End Class
-End Namespace
-
-Namespace DevExpress.XtraEditors.Repository
-    Public Class RepositoryItemImageComboBox
-        Inherits Global.DevExpress.XtraEditors.Repository.RepositoryItem
-        Public Shadows ReadOnly Property [Appearance] As New Global.DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property [AppearanceDisabled] As New Global.DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property [AppearanceDropDown] As New Global.DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property [AppearanceFocused] As New Global.DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property [AppearanceReadOnly] As New Global.DevExpress.Utils.AppearanceObject
-        Public Property [AutoHeight] As Boolean
-        Public ReadOnly Property [Buttons] As New ButtonsPart
-        Public Class ButtonsPart
-            Public Sub [AddRange](Optional a0 As Object = Nothing)
-            End Sub
-        End Class
-        Public Property [DropDownRows] As Integer
-        Public Shadows ReadOnly Property [Items] As New ItemsPart
-        Public Class ItemsPart
-            Public Sub [AddRange](Optional a0 As Object = Nothing)
-            End Sub
-        End Class
-        Public Shadows Property [Name] As String
-        Public Property [SmallImages] As Global.DevExpress.Utils.ImageCollection
-    End Class
-End Namespace
-
-Namespace DevExpress.XtraEditors.Repository
-    Public Class RepositoryItemLookUpEdit
-        Public ReadOnly Property [Appearance] As New Global.DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property [AppearanceDisabled] As New Global.DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property [AppearanceDropDown] As New Global.DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property [AppearanceDropDownHeader] As New Global.DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property [AppearanceFocused] As New Global.DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property [AppearanceReadOnly] As New Global.DevExpress.Utils.AppearanceObject
-        Public Property [AutoHeight] As Boolean
-        Public ReadOnly Property [Buttons] As New ButtonsPart
-        Public Class ButtonsPart
-            Public Sub [AddRange](Optional a0 As Object = Nothing)
-            End Sub
-        End Class
-        Public Event [CloseUp](sender As Object, e As Global.DevExpress.XtraEditors.Controls.CloseUpEventArgs)
-        Public ReadOnly Property [Columns] As New ColumnsPart
-        Public Class ColumnsPart
-            Public Sub [AddRange](Optional a0 As Object = Nothing)
-            End Sub
-            Private ReadOnly _items As New Global.System.Collections.Generic.Dictionary(Of Object, ColumnsItem)
-            Default Public ReadOnly Property Item(i As Object) As ColumnsItem
-                Get
-                    If Not _items.ContainsKey(i) Then _items(i) = New ColumnsItem
-                    Return _items(i)
-                End Get
-            End Property
-            Public Class ColumnsItem
-                Public Property [FormatString] As String
-            End Class
-        End Class
-        Public Property [DataSource] As Global.System.Data.DataTable
-        Public ReadOnly Property [DisplayFormat] As New DisplayFormatPart
-        Public Class DisplayFormatPart
-            Public Property [FormatString] As String
-            Public Property [FormatType] As Global.DevExpress.Utils.FormatType
-        End Class
-        Public Property [DisplayMember] As String
-        Public Property [DropDownRows] As Integer
-        Public Property [Name] As String
-        Public Property [NullText] As String
-        Public Property [ValueMember] As String
-    End Class
-End Namespace
-
-Namespace DevExpress.XtraEditors.Repository
-    Public Class RepositoryItemPictureEdit
-        Public Property [Name] As String
-        Public Property [ZoomAccelerationFactor] As Double
-    End Class
-End Namespace
-
-Namespace DevExpress.XtraEditors.Repository
-    Public Class RepositoryItemPopupContainerEdit
-        Public Property [AutoHeight] As Boolean
-        Public ReadOnly Property [Buttons] As New ButtonsPart
-        Public Class ButtonsPart
-            Public Sub [AddRange](Optional a0 As Object = Nothing)
-            End Sub
-        End Class
-        Public Property [Name] As String
-    End Class
-End Namespace
-
-Namespace DevExpress.XtraEditors.Repository
-    Public Class RepositoryItemProgressBar
-        Public Property [Maximum] As Integer
-        Public Property [Minimum] As Integer
-        Public Property [Name] As String
-        Public Property [ShowTitle] As Boolean
-        Public Property [Step] As Integer
-    End Class
-End Namespace
-
-Namespace DevExpress.XtraEditors.Repository
-    Public Class RepositoryItemRadioGroup
-        Inherits Global.DevExpress.XtraEditors.Repository.RepositoryItem
-        Public Property [AllowMouseWheel] As Boolean
-        Public Shadows ReadOnly Property [Appearance] As New Global.DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property [AppearanceDisabled] As New Global.DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property [AppearanceFocused] As New Global.DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property [AppearanceReadOnly] As New Global.DevExpress.Utils.AppearanceObject
-        Public Property [Columns] As Integer
-        Public Property [EnableFocusRect] As Boolean
-        Public Shadows ReadOnly Property [Items] As New ItemsPart
-        Public Class ItemsPart
-            Public Sub [AddRange](Optional a0 As Object = Nothing)
-            End Sub
-            Public Function [Item](Optional a0 As Object = Nothing) As Object
-                Return Nothing
-            End Function
-        End Class
-        Public Shadows Property [Name] As String
-        Public Event [SelectedIndexChanged](sender As Object, e As Global.System.EventArgs)
-    End Class
-End Namespace
-
-Namespace DevExpress.XtraEditors.Repository
-    Public Class RepositoryItemTextEdit
-        Inherits Global.DevExpress.XtraEditors.Repository.RepositoryItem
-        Public Shadows ReadOnly Property [Appearance] As New Global.DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property [AppearanceDisabled] As New Global.DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property [AppearanceFocused] As New Global.DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property [AppearanceReadOnly] As New Global.DevExpress.Utils.AppearanceObject
-        Public Property [AutoHeight] As Boolean
-        Public Shadows Property [Name] As String
-        Public Property [NullText] As String
-        Public Property [ReadOnly] As Boolean
-        Public Property [UseReadOnlyAppearance] As Boolean
-    End Class
-End Namespace
-
-Namespace DevExpress.XtraEditors
-    Public Class SimpleButton
-        Inherits Global.System.Windows.Forms.Control
-        Public Shadows ReadOnly Property [Appearance] As New Global.DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property [AppearanceDisabled] As New Global.DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property [AppearanceHovered] As New Global.DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property [AppearancePressed] As New Global.DevExpress.Utils.AppearanceObject
-        Public Shadows Property [Image] As Global.System.Drawing.Image
-        Public ReadOnly Property [ImageOptions] As New Global.DevExpress.Utils.AppearanceObject
-        Public Sub [PerformClick]()
-        End Sub
-        Public Property [SuperTip] As Global.DevExpress.Utils.SuperToolTip
-        Public Property [ToolTip] As String
-        Public Property [ToolTipIconType] As Global.DevExpress.Utils.ToolTipIconType
-        Public Property [ToolTipTitle] As String
-    End Class
-End Namespace
-
-Namespace DevExpress.XtraEditors
-    Public Class SpinEdit
-        Inherits Global.System.Windows.Forms.Control
-        Public Property [EditValue] As Object
-        Public Event [EditValueChanged](sender As Object, e As Global.System.EventArgs)
-        Public ReadOnly Property [Properties] As New PropertiesPart
-        Public Class PropertiesPart
-            Public Property [AllowNullInput] As Global.DevExpress.Utils.DefaultBoolean
-            Public ReadOnly Property [Appearance] As New Global.DevExpress.Utils.AppearanceObject
-            Public ReadOnly Property [AppearanceDisabled] As New Global.DevExpress.Utils.AppearanceObject
-            Public ReadOnly Property [AppearanceFocused] As New Global.DevExpress.Utils.AppearanceObject
-            Public ReadOnly Property [AppearanceReadOnly] As New Global.DevExpress.Utils.AppearanceObject
-            Public ReadOnly Property [Buttons] As New ButtonsPart
-            Public Class ButtonsPart
-                Public Sub [AddRange](Optional a0 As Object = Nothing)
-                End Sub
-            End Class
-            Public Property [ButtonsStyle] As Global.DevExpress.XtraEditors.Controls.BorderStyles
-            Public ReadOnly Property [DisplayFormat] As New DisplayFormatPart
-            Public Class DisplayFormatPart
-                Public Property [FormatString] As String
-                Public Property [FormatType] As Global.DevExpress.Utils.FormatType
-            End Class
-            Public ReadOnly Property [EditFormat] As New EditFormatPart
-            Public Class EditFormatPart
-                Public Property [FormatString] As String
-                Public Property [FormatType] As Global.DevExpress.Utils.FormatType
-            End Class
-            Public Property [EditMask] As String
-            Public Property [EditValueChangedFiringMode] As Global.DevExpress.XtraEditors.Controls.EditValueChangedFiringMode
-            Public Sub [EndInit]()
-            End Sub
-            Public Property [ExportMode] As Global.DevExpress.XtraEditors.Repository.ExportMode
-            Public Property [Increment] As Object
-            Public Property [IsFloatValue] As Boolean
-            Public ReadOnly Property [Mask] As New MaskPart
-            Public Class MaskPart
-                Public Property [AutoComplete] As Global.DevExpress.XtraEditors.Mask.AutoCompleteType
-                Public Property [BeepOnError] As Boolean
-                Public Property [EditMask] As String
-            End Class
-            Public Property [MaxLength] As Integer
-            Public Property [MaxValue] As Object
-            Public Property [MinValue] As Decimal
-        End Class
-        Public Property [SuperTip] As Global.DevExpress.Utils.SuperToolTip
-        Public Property [ToolTip] As String
-        Public Property [ToolTipIconType] As Global.DevExpress.Utils.ToolTipIconType
-        Public Property [ToolTipTitle] As String
-        Public Property [Value] As Object
-    End Class
-End Namespace
-
-Namespace DevExpress.XtraEditors
-    Public Class TextEdit
-        Inherits Global.System.Windows.Forms.Control
-        Public Property [EditValue] As Object
-        Public Event [EditValueChanged](sender As Object, e As Global.System.EventArgs)
-        Public ReadOnly Property [Properties] As New PropertiesPart
-        Public Class PropertiesPart
-            Public Property [AllowFocused] As Boolean
-            Public ReadOnly Property [Appearance] As New Global.DevExpress.Utils.AppearanceObject
-            Public ReadOnly Property [AppearanceDisabled] As New Global.DevExpress.Utils.AppearanceObject
-            Public ReadOnly Property [AppearanceFocused] As New Global.DevExpress.Utils.AppearanceObject
-            Public ReadOnly Property [AppearanceReadOnly] As New Global.DevExpress.Utils.AppearanceObject
-            Public Property [AutoHeight] As Boolean
-            Public Property [BorderStyle] As Global.DevExpress.XtraEditors.Controls.BorderStyles
-            Public ReadOnly Property [DisplayFormat] As New DisplayFormatPart
-            Public Class DisplayFormatPart
-                Public Property [FormatString] As String
-            End Class
-            Public Sub [EndInit]()
-            End Sub
-            Public ReadOnly Property [Mask] As New MaskPart
-            Public Class MaskPart
-                Public Property [BeepOnError] As Boolean
-                Public Property [EditMask] As String
-                Public Property [MaskType] As Global.DevExpress.XtraEditors.Mask.MaskType
-            End Class
-            Public Property [MaxLength] As Integer
-            Public Property [ReadOnly] As Boolean
-            Public Property [UseReadOnlyAppearance] As Boolean
-        End Class
-        Public Property [ToolTip] As String
-        Public Property [ToolTipIconType] As Global.DevExpress.Utils.ToolTipIconType
-        Public Property [ToolTipTitle] As String
-    End Class
-End Namespace
-
-Namespace DevExpress.XtraEditors
-    Public Class TimeEdit
-        Inherits Global.System.Windows.Forms.Control
-        Public Property [EditValue] As Date
-        Public Event [EditValueChanged](sender As Object, e As Global.System.EventArgs)
-        Public ReadOnly Property [Properties] As New PropertiesPart
-        Public Class PropertiesPart
-            Public ReadOnly Property [Appearance] As New Global.DevExpress.Utils.AppearanceObject
-            Public ReadOnly Property [Buttons] As New ButtonsPart
-            Public Class ButtonsPart
-                Public Sub [AddRange](Optional a0 As Object = Nothing)
-                End Sub
-            End Class
-            Public Property [ButtonsStyle] As Global.DevExpress.XtraEditors.Controls.BorderStyles
-            Public Sub [EndInit]()
-            End Sub
-            Public ReadOnly Property [Mask] As New MaskPart
-            Public Class MaskPart
-                Public Property [EditMask] As String
-                Public Property [UseMaskAsDisplayFormat] As Boolean
-            End Class
-        End Class
-        Public Property [Time] As Date
-        Public Property [ToolTip] As String
-        Public Property [ToolTipIconType] As Global.DevExpress.Utils.ToolTipIconType
-        Public Property [ToolTipTitle] As String
-    End Class
-End Namespace
-
-Namespace DevExpress.XtraEditors
-    Public Class XtraForm
-        Inherits Global.System.Windows.Forms.Form
-        Public Shadows ReadOnly Property [Appearance] As New Global.DevExpress.Utils.AppearanceObject
-    End Class
-End Namespace
-
-Namespace DevExpress.XtraEditors
-    Public Class XtraMessageBox
-        Public Shared Function [Show](Optional a0 As Object = Nothing, Optional a1 As Object = Nothing, Optional a2 As Object = Nothing, Optional a3 As Object = Nothing) As Global.System.Windows.Forms.DialogResult
-            Return Nothing
-        End Function
-    End Class
 End Namespace
