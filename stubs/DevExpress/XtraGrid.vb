@@ -541,7 +541,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             dc.HeaderText = If(String.IsNullOrEmpty(column.Caption), column.FieldName, column.Caption)
             dc.Visible = column.Visible
             If column.Width > 0 Then dc.Width = column.Width
-            dc.ReadOnly = column.OptionsColumn.ReadOnly OrElse TypeOf dc Is DataGridViewCheckBoxColumn
+            dc.ReadOnly = Grid.ReadOnly OrElse column.OptionsColumn.ReadOnly OrElse TypeOf dc Is DataGridViewCheckBoxColumn
             dc.Frozen = column.Fixed = FixedStyle.Left
             dc.DefaultCellStyle.Format = If(column.DisplayFormat.FormatString, "").Replace("{0:", "").Replace("}", "")
         End Sub
@@ -623,11 +623,13 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         ''' <summary>Prints the visible rows to the default printer.</summary>
         Public Sub Print()
-            MakeDocument().Print()
+            Using doc = MakeDocument()
+                doc.Print()
+            End Using
         End Sub
 
         Public Sub ShowRibbonPrintPreview()
-            Using doc = MakeDocument(), preview As New PrintPreviewDialog With {.Document = doc}
+            Using doc = MakeDocument(), preview As New PrintPreviewDialog With {.Document = doc, .WindowState = FormWindowState.Maximized}
                 preview.ShowDialog()
             End Using
         End Sub
