@@ -26,7 +26,7 @@ Partial Public Class FRMHistory
     Friend WithEvents OpenFileDialogH As System.Windows.Forms.OpenFileDialog
     Public Overridable ReadOnly Property BarButtonItemA25 As DevExpress.XtraEditors.Repository.RepositoryItemCollection
 
-    Dim dt As DataTable
+    Dim dt As New DataTable
 
     Private Sub FRMHistory_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim Diagram2 As XYDiagram = CType(ChartHistoryA.Diagram, XYDiagram)

@@ -28,7 +28,7 @@ Partial Public Class FrmPower
     Public Overridable ReadOnly Property BarButtonItemA25 As DevExpress.XtraEditors.Repository.RepositoryItemCollection
 
     Private doing_uncounted As Boolean
-    Private dt As DataTable
+    Private dt As New DataTable
 
     Private Sub FRMPower_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim diagram As XYDiagram = DirectCast(ChartPowerA.Diagram, XYDiagram)

@@ -1,167 +1,302 @@
-' DevExpress stand-in (generated skeleton): called members only.
+' DevExpress stand-in for DevExpress.XtraCharts: the line chart of the History and Power pages.
+' ChartControl is a renderer: it keeps its series and draws each as a plain line of its points, taken
+' from the series' DataSource table through ArgumentDataMember and ValueDataMembers, within the Y range
+' set on its XYDiagram. Print and ShowRibbonPrintPreview draw the same chart onto a page through
+' WinForms printing. Crosshair options and the chart ribbon pages and groups are plain.
+Imports System.ComponentModel
+Imports System.Drawing.Printing
+Imports DevExpress.Utils
+
 Namespace DevExpress.XtraCharts
     Public Class ChartControl
-        Inherits Global.System.Windows.Forms.Control
-        Public ReadOnly Property [CrosshairOptions] As New CrosshairOptionsPart
-        Public Class CrosshairOptionsPart
-            Public Property [CrosshairLabelMode] As Global.DevExpress.XtraCharts.CrosshairLabelMode
-            Public Property [ShowArgumentLabels] As Boolean
-            Public Property [ShowCrosshairLabels] As Boolean
-        End Class
-        Public Property [Diagram] As Global.DevExpress.XtraCharts.XYDiagram
-        Public ReadOnly Property [Legend] As New LegendPart
-        Public Class LegendPart
-            Public Property [Visibility] As Global.DevExpress.Utils.DefaultBoolean
-        End Class
-        Public Shadows Sub [Print]()
-        End Sub
-        Public ReadOnly Property [Series] As New SeriesPart
-        Public Class SeriesPart
-            Public Sub [Add](Optional a0 As Object = Nothing)
-            End Sub
-            Public Sub [Clear]()
-            End Sub
-            Public Property [Count] As Integer
-            Private ReadOnly _items As New Global.System.Collections.Generic.Dictionary(Of Object, SeriesItem)
-            Default Public ReadOnly Property Item(i As Object) As SeriesItem
-                Get
-                    If Not _items.ContainsKey(i) Then _items(i) = New SeriesItem
-                    Return _items(i)
-                End Get
-            End Property
-            Public Class SeriesItem
-                Public Property [CrosshairEnabled] As Global.DevExpress.Utils.DefaultBoolean
-                Public Property [Name] As String
-                Public Property [View] As Global.DevExpress.XtraCharts.LineSeriesView
-            End Class
-        End Class
-        Public Sub [ShowRibbonPrintPreview]()
-        End Sub
-    End Class
-End Namespace
+        Inherits Control
+        Implements ISupportInitialize
 
-Namespace DevExpress.XtraCharts
-    Public Enum CrosshairLabelMode
-        [ShowCommonForAllSeries]
-        [ShowForEachSeries]
-        [ShowForNearestSeries]
-    End Enum
-End Namespace
+        Private Shared ReadOnly Palette As Color() = {Color.RoyalBlue, Color.Firebrick, Color.ForestGreen, Color.DarkOrange,
+            Color.Purple, Color.Teal, Color.Goldenrod, Color.DeepPink, Color.SaddleBrown, Color.SlateGray}
 
-Namespace DevExpress.XtraCharts
-    Public Class LineSeriesView
-        Public Property [LineMarkerOptions] As Object
-        Public Property [MarkerVisibility] As Global.DevExpress.Utils.DefaultBoolean
-    End Class
-End Namespace
-
-Namespace DevExpress.XtraCharts
-    Public Class MarkerBase
-        Public Property [Kind] As Global.DevExpress.XtraCharts.MarkerKind
-    End Class
-End Namespace
-
-Namespace DevExpress.XtraCharts
-    Public Enum MarkerKind
-        [Triangle]
-    End Enum
-End Namespace
-
-Namespace DevExpress.XtraCharts
-    Public Class Series
         Public Sub New()
+            SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw Or ControlStyles.UserPaint, True)
+            BackColor = Color.White
+            Series = New SeriesCollection(Me)
+            Legend = New Legend With {.Owner = Me}
         End Sub
-        Public Sub New(ParamArray args As Object())
-        End Sub
-        Public Property [ArgumentDataMember] As String
-        Public Property [CrosshairLabelPattern] As String
-        Public Property [DataSource] As Global.System.Data.DataTable
-        Public Property [Name] As String
-        Public ReadOnly Property [ValueDataMembers] As New ValueDataMembersPart
-        Public Class ValueDataMembersPart
-            Public Sub [AddRange](Optional a0 As Object = Nothing)
-            End Sub
-        End Class
-    End Class
-End Namespace
 
-Namespace DevExpress.XtraCharts
+        Public ReadOnly Property CrosshairOptions As New CrosshairOptions
+        Public Property Diagram As XYDiagram
+        Public ReadOnly Property Legend As Legend
+        Public ReadOnly Property Series As SeriesCollection
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+
+        Public Sub Print()
+            Using doc As PrintDocument = PageDocument()
+                doc.Print()
+            End Using
+        End Sub
+
+        Public Sub ShowRibbonPrintPreview()
+            Using doc As PrintDocument = PageDocument(), preview As New PrintPreviewDialog
+                preview.Document = doc
+                preview.ShowDialog()
+            End Using
+        End Sub
+
+        Private Function PageDocument() As PrintDocument
+            Dim doc As New PrintDocument
+            AddHandler doc.PrintPage, Sub(sender, e) DrawChart(e.Graphics, e.MarginBounds)
+            Return doc
+        End Function
+
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            DrawChart(e.Graphics, ClientRectangle)
+        End Sub
+
+        ' One series' points: the argument (a date as its OLE number) and the value, NaN where the
+        ' value is empty so that the line breaks there.
+        Private Shared Function PointsOf(s As Series) As List(Of PointD)
+            Dim points As New List(Of PointD)
+            Dim table As DataTable = TryCast(s.DataSource, DataTable)
+            If table Is Nothing OrElse s.ValueDataMembers.Count = 0 Then Return points
+            For Each row As DataRow In table.Rows
+                Dim argument As Object = row(s.ArgumentDataMember)
+                Dim value As Object = row(s.ValueDataMembers(0))
+                If IsDBNull(argument) Then Continue For
+                points.Add(New PointD With {
+                    .IsDate = TypeOf argument Is Date,
+                    .X = If(TypeOf argument Is Date, CDate(argument).ToOADate(), CDbl(argument)),
+                    .Y = If(IsDBNull(value), Double.NaN, CDbl(value))})
+            Next
+            Return points
+        End Function
+
+        Friend Structure PointD
+            Public X, Y As Double
+            Public IsDate As Boolean
+        End Structure
+
+        Friend Sub DrawChart(g As Graphics, area As Rectangle)
+            Dim lines As New List(Of List(Of PointD))
+            Dim xMin As Double = Double.MaxValue, xMax As Double = Double.MinValue
+            Dim yMin As Double = Double.MaxValue, yMax As Double = Double.MinValue
+            Dim dates As Boolean = False
+            For Each s As Series In Series
+                Dim points As List(Of PointD) = PointsOf(s)
+                lines.Add(points)
+                For Each p As PointD In points
+                    xMin = Math.Min(xMin, p.X) : xMax = Math.Max(xMax, p.X)
+                    dates = dates OrElse p.IsDate
+                    If Not Double.IsNaN(p.Y) Then yMin = Math.Min(yMin, p.Y) : yMax = Math.Max(yMax, p.Y)
+                Next
+            Next
+            ' The Y range set on the diagram wins; without one the points set it.
+            If Diagram IsNot Nothing AndAlso Diagram.AxisY.WholeRange.MaxValue > Diagram.AxisY.WholeRange.MinValue Then
+                yMin = Diagram.AxisY.WholeRange.MinValue : yMax = Diagram.AxisY.WholeRange.MaxValue
+            End If
+            If yMax < yMin Then yMin = 0 : yMax = 1
+            If yMax = yMin Then yMin -= 1 : yMax += 1
+            If xMax < xMin Then xMin = 0 : xMax = 1
+            If xMax = xMin Then xMin -= 1 : xMax += 1
+
+            Using back As New SolidBrush(BackColor)
+                g.FillRectangle(back, area)
+            End Using
+            Dim showLegend As Boolean = Legend.Visibility = DefaultBoolean.True
+            Dim plot As New Rectangle(area.Left + 70, area.Top + 25, area.Width - If(showLegend, 220, 90), area.Height - 55)
+            If plot.Width < 10 OrElse plot.Height < 10 Then Return
+            If Diagram IsNot Nothing Then g.DrawString(Diagram.AxisY.Title.Text, Font, Brushes.Black, plot.Left, area.Top + 5)
+            g.DrawRectangle(Pens.Gray, plot)
+            For i As Integer = 0 To 5
+                Dim y As Single = plot.Bottom - CSng(i * plot.Height / 5)
+                g.DrawLine(Pens.Gainsboro, plot.Left, y, plot.Right, y)
+                g.DrawString(Format(yMin + i * (yMax - yMin) / 5, "0.##"), Font, Brushes.Black, area.Left + 5, y - 7)
+            Next
+            For i As Integer = 0 To 2
+                Dim x As Double = xMin + i * (xMax - xMin) / 2
+                Dim text As String = If(dates, Date.FromOADate(x).ToString("dd/MM/yyyy HH:mm"), Format(x, "0.##"))
+                g.DrawString(text, Font, Brushes.Black, plot.Left + CSng(i * plot.Width / 2) - If(i = 0, 0, If(i = 1, 50, 100)), plot.Bottom + 5)
+            Next
+
+            Dim ToScreen As Func(Of PointD, PointF) = Function(p) New PointF(
+                plot.Left + CSng((p.X - xMin) / (xMax - xMin) * plot.Width),
+                plot.Bottom - CSng((p.Y - yMin) / (yMax - yMin) * plot.Height))
+            Dim clip As Region = g.Clip
+            g.SetClip(plot)
+            For i As Integer = 0 To lines.Count - 1
+                Dim view As LineSeriesView = Series(i).View
+                Using pen As New Pen(Palette(i Mod Palette.Length), 1.5F), brush As New SolidBrush(pen.Color)
+                    For j As Integer = 0 To lines(i).Count - 1
+                        If Double.IsNaN(lines(i)(j).Y) Then Continue For
+                        Dim a As PointF = ToScreen(lines(i)(j))
+                        If j > 0 AndAlso Not Double.IsNaN(lines(i)(j - 1).Y) Then g.DrawLine(pen, ToScreen(lines(i)(j - 1)), a)
+                        If view.MarkerVisibility = DefaultBoolean.True Then
+                            Dim m As Single = view.LineMarkerOptions.Size / 2.0F
+                            g.FillPolygon(brush, {New PointF(a.X, a.Y - m), New PointF(a.X - m, a.Y + m), New PointF(a.X + m, a.Y + m)})
+                        End If
+                    Next
+                End Using
+            Next
+            g.Clip = clip
+            If Not showLegend Then Return
+            For i As Integer = 0 To lines.Count - 1
+                Using brush As New SolidBrush(Palette(i Mod Palette.Length))
+                    g.FillRectangle(brush, plot.Right + 10, plot.Top + i * 18 + 4, 12, 8)
+                End Using
+                g.DrawString(Series(i).Name, Font, Brushes.Black, plot.Right + 26, plot.Top + i * 18)
+            Next
+        End Sub
+    End Class
+
+    Public Class SeriesCollection
+        Inherits Collections.ObjectModel.Collection(Of Series)
+        Private ReadOnly Chart As ChartControl
+
+        Friend Sub New(owner As ChartControl)
+            Chart = owner
+        End Sub
+
+        Protected Overrides Sub InsertItem(index As Integer, item As Series)
+            MyBase.InsertItem(index, item)
+            item.View.Owner = Chart
+            Chart.Invalidate()
+        End Sub
+
+        Protected Overrides Sub ClearItems()
+            MyBase.ClearItems()
+            Chart.Invalidate()
+        End Sub
+    End Class
+
+    Public Class Series
+        ' Line is the only view the program asks for.
+        Public Sub New(name As String, viewType As ViewType)
+            Me.Name = name
+        End Sub
+
+        Public Property Name As String
+        Public Property DataSource As Object
+        Public Property ArgumentDataMember As String
+        Public ReadOnly Property ValueDataMembers As New List(Of String)
+        Public Property CrosshairLabelPattern As String
+        Public Property CrosshairEnabled As DefaultBoolean
+        Public ReadOnly Property View As New LineSeriesView
+    End Class
+
+    Public Class LineSeriesView
+        Friend Owner As Control
+        Private _markerVisibility As DefaultBoolean
+        Public ReadOnly Property LineMarkerOptions As New SimpleMarker
+
+        Public Property MarkerVisibility As DefaultBoolean
+            Get
+                Return _markerVisibility
+            End Get
+            Set(value As DefaultBoolean)
+                _markerVisibility = value
+                If Owner IsNot Nothing Then Owner.Invalidate()
+            End Set
+        End Property
+    End Class
+
+    Public Class MarkerBase
+        Public Property Kind As MarkerKind
+    End Class
+
     Public Class SimpleMarker
-        Public Property [Size] As Integer
+        Inherits MarkerBase
+        Public Property Size As Integer = 7
     End Class
-End Namespace
 
-Namespace DevExpress.XtraCharts.UI
-    Public Class ChartAppearanceRibbonPageGroup
+    Public Enum MarkerKind
+        Triangle
+    End Enum
+
+    Public Enum ViewType
+        Line
+    End Enum
+
+    Public Class Legend
+        Friend Owner As Control
+        Private _visibility As DefaultBoolean
+
+        Public Property Visibility As DefaultBoolean
+            Get
+                Return _visibility
+            End Get
+            Set(value As DefaultBoolean)
+                _visibility = value
+                If Owner IsNot Nothing Then Owner.Invalidate()
+            End Set
+        End Property
     End Class
-End Namespace
 
-Namespace DevExpress.XtraCharts.UI
-    Public Class ChartPrintExportRibbonPageGroup
+    Public Class CrosshairOptions
+        Public Property CrosshairLabelMode As CrosshairLabelMode
+        Public Property ShowArgumentLabels As Boolean
+        Public Property ShowCrosshairLabels As Boolean
     End Class
-End Namespace
 
-Namespace DevExpress.XtraCharts.UI
-    Public Class ChartTemplatesRibbonPageGroup
+    Public Enum CrosshairLabelMode
+        ShowCommonForAllSeries
+        ShowForEachSeries
+        ShowForNearestSeries
+    End Enum
+
+    Public Class XYDiagram2D
+        Public ReadOnly Property DefaultPane As New XYDiagramPane
     End Class
-End Namespace
 
-Namespace DevExpress.XtraCharts.UI
-    Public Class ChartTypeRibbonPageGroup
+    Public Class XYDiagram
+        Inherits XYDiagram2D
+        Public ReadOnly Property AxisY As New AxisY
     End Class
-End Namespace
 
-Namespace DevExpress.XtraCharts.UI
-    Public Class ChartWizardRibbonPageGroup
+    Public Class XYDiagramPane
+        Public Property Visible As Boolean = True
+
+        ' The stand-in never zooms, so there is no zoom to reset.
+        Public Sub ResetZoom()
+        End Sub
     End Class
-End Namespace
 
-Namespace DevExpress.XtraCharts.UI
-    Public Class CreateChartOtherRibbonPage
+    Public Class AxisY
+        Public ReadOnly Property Title As New AxisTitle
+        Public ReadOnly Property WholeRange As New WholeAxisRange
+    End Class
+
+    Public Class AxisTitle
+        Public Property Text As String
+    End Class
+
+    Public Class WholeAxisRange
+        Public Property MinValue As Double
+        Public Property MaxValue As Double
     End Class
 End Namespace
 
 Namespace DevExpress.XtraCharts.UI
     Public Class CreateChartRibbonPage
     End Class
-End Namespace
 
-Namespace DevExpress.XtraCharts
-    Public Enum ViewType
-        [Line]
-    End Enum
-End Namespace
-
-Namespace DevExpress.XtraCharts
-    Public Class XYDiagram
-        Inherits Global.DevExpress.XtraCharts.XYDiagram2D
-        Public ReadOnly Property [AxisY] As New AxisYPart
-        Public Class AxisYPart
-            Public ReadOnly Property [Title] As New TitlePart
-            Public Class TitlePart
-                Public Property [Text] As String
-            End Class
-            Public ReadOnly Property [WholeRange] As New WholeRangePart
-            Public Class WholeRangePart
-                Public Property [MaxValue] As Double
-                Public Property [MinValue] As Double
-            End Class
-        End Class
-        Public ReadOnly Property [DefaultPane] As New DefaultPanePart
-        Public Class DefaultPanePart
-            Public Sub [ResetZoom]()
-            End Sub
-            Public Property [Visible] As Boolean
-        End Class
+    Public Class CreateChartOtherRibbonPage
     End Class
-End Namespace
 
-Namespace DevExpress.XtraCharts
-    Public Class XYDiagram2D
-        Public ReadOnly Property [DefaultPane] As New DefaultPanePart
-        Public Class DefaultPanePart
-            Public Sub [ResetZoom]()
-            End Sub
-        End Class
+    Public Class ChartTypeRibbonPageGroup
+    End Class
+
+    Public Class ChartAppearanceRibbonPageGroup
+    End Class
+
+    Public Class ChartWizardRibbonPageGroup
+    End Class
+
+    Public Class ChartTemplatesRibbonPageGroup
+    End Class
+
+    Public Class ChartPrintExportRibbonPageGroup
     End Class
 End Namespace
