@@ -1,4 +1,4 @@
-' DevExpress stand-in (generated skeleton): called members only.
+' DevExpress stand-in for DevExpress.Diagram.Core: the shape kinds, stencil list and option enums the diagram takes. Called members only.
 Namespace DevExpress.Diagram.Core
     Public Enum BasicShapes
         [Donut]
