@@ -3,7 +3,7 @@ Imports DevExpress.XtraEditors
 Partial Public Class FRMConnect
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub FRMConnect_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FRMConnect_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Handlers are added on every load and never removed here, so each load adds one more
             ' call per received event.

@@ -432,7 +432,7 @@ Partial Public Class FRMConnect
             DsGenInfoA.Tables("GenInfo").Rows(1).Item(Which) = Value
             DsGenInfoA.Tables("GenInfo").Rows(1).Item(Which + 10) = Msg
             DaGenInfoA.Update(DsGenInfoA, "GenInfo")
-            FRMmdi.SetSerialPortA()
+            FRMmdi.SetSerialPortP()
         Catch ex As Exception
             XtraMessageBox.Show("FRMConnect.SerialPortCombo1P_SelectedIndexChanged_1" + vbCrLf + ex.Message)
         End Try
