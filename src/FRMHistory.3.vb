@@ -342,7 +342,7 @@ Partial Public Class FRMHistory
 
             ' The hour is read from characters 12-13 of the built string. This holds only when the
             ' number from characters 7-12 converts to exactly four digits.
-            raw_date_time = raw_date_time & Mid(FRMmdi.TextInA.Text, 1, 6) & Convert.ToDouble(Mid(FRMmdi.TextInA.Text, 7, 6)) / 1 & " " & Mid(FRMmdi.TextInA.Text, 13, 5) & ": 00"
+            raw_date_time = raw_date_time & Mid(FRMmdi.TextInA.Text, 1, 6) & Convert.ToDouble(Mid(FRMmdi.TextInA.Text, 7, 6)) / 1 & " " & Mid(FRMmdi.TextInA.Text, 13, 5) & ":00"
             ' Hours 12 and above are reduced by 12 and tagged PM, so 14 becomes 2 PM.
             If Convert.ToDouble(Mid(raw_date_time, 12, 2)) >= 12 Then
                 raw_date_time = Mid(raw_date_time, 1, 11) & Convert.ToDouble(Mid(raw_date_time, 12, 2)) - 12 & Mid(raw_date_time, 14, 6) & " PM,"

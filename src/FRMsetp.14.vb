@@ -94,7 +94,7 @@ Partial Public Class FRMsetp
             '******Print 3   *********************
             itime = DsSetp2A.Tables("setp").Rows(chan).Item(13)
             cvm1 = hhmm(CLng(Mid(StrAA, 21, 6)))
-            f = 87
+            f = 88
             check_upload(cvm1, f, gg)
             cvm1 = CStr(DsSetp2A.Tables("setp").Rows(chan).Item(14))
             If cvm1 < itime Then
@@ -106,7 +106,7 @@ Partial Public Class FRMsetp
             '******Print 4   *********************
             itime = DsSetp2A.Tables("setp").Rows(chan).Item(14)
             cvm1 = hhmm(CLng(Mid(StrAA, 27, 6)))
-            f = 87
+            f = 89
             check_upload(cvm1, f, gg)
             cvm1 = CStr(DsSetp2A.Tables("setp").Rows(chan).Item(15))
             If cvm1 < itime Then
