@@ -365,7 +365,7 @@ Public Class FrmAlarm
 
             ' Every line is written with 1 in the Number field. GridSetup overwrites that field
             ' with the row position on each load, so the stored value is never shown.
-            File.AppendAllText(AlmFileFolder & "Current alarm.csv", tmpval)
+            File.AppendAllText(AlmFileFolder & "Current Alarm.csv", tmpval)
             Uploaded = Uploaded + 1
             If AllNew = True Then
                 FRMload.LabelLoadA.Text = "Uploading Only New Alarms Logged " & vbCrLf & "Loading   " & Uploaded & " of " & LogCount
