@@ -102,4 +102,9 @@ SELECT ID,
   CASE WHEN ID > 243 THEN ID - 243 WHEN ID > 216 THEN ID - 216 ELSE 0 END
 FROM n;
 
-CREATE TABLE loadshed (ID INTEGER PRIMARY KEY);
+-- loadshed
+-- One row per temperature channel (ID = channel number): the channel name that FRMloadshed copies
+-- from setp, and the load shed order, 0 for a channel that is not shed.
+CREATE TABLE loadshed (ID INTEGER PRIMARY KEY, chandis TEXT, shedorder INTEGER);
+WITH RECURSIVE c(n) AS (SELECT 1 UNION ALL SELECT n + 1 FROM c WHERE n < 200)
+INSERT INTO loadshed (ID, chandis, shedorder) SELECT n, '', 0 FROM c;
