@@ -348,7 +348,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 Dim g = value.Grid
                 AddHandler g.DataBindingComplete, Sub() ApplyLayout()
                 AddHandler g.CurrentCellChanged, AddressOf Grid_CurrentCellChanged
-                                AddHandler g.EditingControlShowing, AddressOf Grid_EditingControlShowing
+                AddHandler g.EditingControlShowing, AddressOf Grid_EditingControlShowing
                 AddHandler g.CellValueChanged, AddressOf Grid_CellValueChanged
                 AddHandler g.CellClick, AddressOf Grid_CellClick
                 AddHandler g.CellFormatting, AddressOf Grid_CellFormatting
