@@ -366,7 +366,7 @@ Namespace DevExpress.XtraBars
         Private Sub ComboCommitted(cb As ComboBox)
             If Kind() = "RepositoryItemLookUpEdit" Then
                 Dim v As Object = If(cb.ValueMember = "", cb.Text, cb.SelectedValue)
-                Dim e As New Global.DevExpress.XtraEditors.Controls.CloseUpEventArgs With {.Value = v}
+                Dim e As Object = Activator.CreateInstance(GetType(Global.DevExpress.XtraEditors.Controls.CloseUpEventArgs), v)
                 RaiseOf(_edit, "CloseUp", cb, e)
                 Commit(e.Value)
             ElseIf cb.SelectedItem IsNot Nothing Then

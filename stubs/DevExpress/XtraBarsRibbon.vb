@@ -216,12 +216,12 @@ Namespace DevExpress.XtraBars.Ribbon
         End Class
     End Class
 
-    ' A page group on screen: its links in columns of up to three, the caption underneath.
+    ' A page group on screen: its links in columns as high as three buttons, the caption underneath.
     Friend Class RibbonGroupPanel
         Inherits Panel
         Friend ReadOnly Caption As New Label With {.AutoSize = True}
         Friend ReadOnly CaptionButton As New Button With {.Text = "...", .Size = New Size(20, 16), .FlatStyle = FlatStyle.Flat, .Visible = False}
-        Private Const RowHeight As Integer = 26, Rows As Integer = 3
+        Private Const Edge As Integer = 3, ItemsHeight As Integer = 78
 
         Public Sub New()
             BorderStyle = BorderStyle.FixedSingle
@@ -230,24 +230,24 @@ Namespace DevExpress.XtraBars.Ribbon
         End Sub
 
         Friend Sub Arrange()
-            Dim x As Integer = 3, y As Integer = 3, colWidth As Integer = 0
+            Dim x As Integer = 3, y As Integer = Edge, colWidth As Integer = 0
             For Each c As Control In Controls
                 Dim item = TryCast(c.Tag, BarItem)
                 If item Is Nothing OrElse item.Visibility = BarItemVisibility.Never Then Continue For
                 If c.AutoSize Then c.Size = c.PreferredSize
-                If y + RowHeight > 3 + Rows * RowHeight Then
+                If y > Edge AndAlso y + c.Height > Edge + ItemsHeight Then
                     x += colWidth + 4
-                    y = 3
+                    y = Edge
                     colWidth = 0
                 End If
                 c.Location = New Point(x, y)
                 colWidth = Math.Max(colWidth, c.Width)
-                y += RowHeight
+                y += c.Height + 2
             Next
             Dim width As Integer = Math.Max(x + colWidth + 3, Caption.PreferredWidth + CaptionButton.Width + 8)
-            Caption.Location = New Point((width - Caption.PreferredWidth) \ 2, 4 + Rows * RowHeight)
-            CaptionButton.Location = New Point(width - CaptionButton.Width - 3, 4 + Rows * RowHeight)
-            Size = New Size(width, 24 + Rows * RowHeight)
+            Caption.Location = New Point((width - Caption.PreferredWidth) \ 2, Edge + ItemsHeight + 2)
+            CaptionButton.Location = New Point(width - CaptionButton.Width - 3, Edge + ItemsHeight + 2)
+            Size = New Size(width, ItemsHeight + 24)
         End Sub
     End Class
 
