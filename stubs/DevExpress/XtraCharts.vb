@@ -3,14 +3,11 @@
 ' from the series' DataSource table through ArgumentDataMember and ValueDataMembers, within the Y range
 ' set on its XYDiagram. Print and ShowRibbonPrintPreview draw the same chart onto a page through
 ' WinForms printing. Crosshair options and the chart ribbon pages and groups are plain.
-Imports System.ComponentModel
-Imports System.Drawing.Printing
-Imports DevExpress.Utils
 
 Namespace DevExpress.XtraCharts
     Public Class ChartControl
         Inherits Control
-        Implements ISupportInitialize
+        Implements Global.System.ComponentModel.ISupportInitialize
 
         Private Shared ReadOnly Palette As Color() = {Color.RoyalBlue, Color.Firebrick, Color.ForestGreen, Color.DarkOrange,
             Color.Purple, Color.Teal, Color.Goldenrod, Color.DeepPink, Color.SaddleBrown, Color.SlateGray}
@@ -27,27 +24,27 @@ Namespace DevExpress.XtraCharts
         Public ReadOnly Property Legend As Legend
         Public ReadOnly Property Series As SeriesCollection
 
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        Public Sub BeginInit() Implements Global.System.ComponentModel.ISupportInitialize.BeginInit
         End Sub
 
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        Public Sub EndInit() Implements Global.System.ComponentModel.ISupportInitialize.EndInit
         End Sub
 
         Public Sub Print()
-            Using doc As PrintDocument = PageDocument()
+            Using doc As Global.System.Drawing.Printing.PrintDocument = PageDocument()
                 doc.Print()
             End Using
         End Sub
 
         Public Sub ShowRibbonPrintPreview()
-            Using doc As PrintDocument = PageDocument(), preview As New PrintPreviewDialog
+            Using doc As Global.System.Drawing.Printing.PrintDocument = PageDocument(), preview As New PrintPreviewDialog
                 preview.Document = doc
                 preview.ShowDialog()
             End Using
         End Sub
 
-        Private Function PageDocument() As PrintDocument
-            Dim doc As New PrintDocument
+        Private Function PageDocument() As Global.System.Drawing.Printing.PrintDocument
+            Dim doc As New Global.System.Drawing.Printing.PrintDocument
             AddHandler doc.PrintPage, Sub(sender, e) DrawChart(e.Graphics, e.MarginBounds)
             Return doc
         End Function
@@ -105,7 +102,7 @@ Namespace DevExpress.XtraCharts
             Using back As New SolidBrush(BackColor)
                 g.FillRectangle(back, area)
             End Using
-            Dim showLegend As Boolean = Legend.Visibility = DefaultBoolean.True
+            Dim showLegend As Boolean = Legend.Visibility = Utils.DefaultBoolean.True
             Dim plot As New Rectangle(area.Left + 70, area.Top + 25, area.Width - If(showLegend, 220, 90), area.Height - 55)
             If plot.Width < 10 OrElse plot.Height < 10 Then Return
             If Diagram IsNot Nothing Then g.DrawString(Diagram.AxisY.Title.Text, Font, Brushes.Black, plot.Left, area.Top + 5)
@@ -133,7 +130,7 @@ Namespace DevExpress.XtraCharts
                         If Double.IsNaN(lines(i)(j).Y) Then Continue For
                         Dim a As PointF = ToScreen(lines(i)(j))
                         If j > 0 AndAlso Not Double.IsNaN(lines(i)(j - 1).Y) Then g.DrawLine(pen, ToScreen(lines(i)(j - 1)), a)
-                        If view.MarkerVisibility = DefaultBoolean.True Then
+                        If view.MarkerVisibility = Utils.DefaultBoolean.True Then
                             Dim m As Single = view.LineMarkerOptions.Size / 2.0F
                             g.FillPolygon(brush, {New PointF(a.X, a.Y - m), New PointF(a.X - m, a.Y + m), New PointF(a.X + m, a.Y + m)})
                         End If
@@ -182,20 +179,20 @@ Namespace DevExpress.XtraCharts
         Public Property ArgumentDataMember As String
         Public ReadOnly Property ValueDataMembers As New List(Of String)
         Public Property CrosshairLabelPattern As String
-        Public Property CrosshairEnabled As DefaultBoolean
+        Public Property CrosshairEnabled As Utils.DefaultBoolean
         Public ReadOnly Property View As New LineSeriesView
     End Class
 
     Public Class LineSeriesView
         Friend Owner As Control
-        Private _markerVisibility As DefaultBoolean
+        Private _markerVisibility As Utils.DefaultBoolean
         Public ReadOnly Property LineMarkerOptions As New SimpleMarker
 
-        Public Property MarkerVisibility As DefaultBoolean
+        Public Property MarkerVisibility As Utils.DefaultBoolean
             Get
                 Return _markerVisibility
             End Get
-            Set(value As DefaultBoolean)
+            Set(value As Utils.DefaultBoolean)
                 _markerVisibility = value
                 If Owner IsNot Nothing Then Owner.Invalidate()
             End Set
@@ -221,13 +218,13 @@ Namespace DevExpress.XtraCharts
 
     Public Class Legend
         Friend Owner As Control
-        Private _visibility As DefaultBoolean
+        Private _visibility As Utils.DefaultBoolean
 
-        Public Property Visibility As DefaultBoolean
+        Public Property Visibility As Utils.DefaultBoolean
             Get
                 Return _visibility
             End Get
-            Set(value As DefaultBoolean)
+            Set(value As Utils.DefaultBoolean)
                 _visibility = value
                 If Owner IsNot Nothing Then Owner.Invalidate()
             End Set
