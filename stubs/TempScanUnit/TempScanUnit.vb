@@ -137,6 +137,9 @@ Module TempScanUnit
                 Reply(PendingDownload & "downcheck")
             Case "F"c
                 Reply(StatusRecord())
+            Case "T"c
+                Reply(PlantRecord())
+                Reply(CompScanRecord())
             Case "S"c, "U"c
                 StartSending(History, body = "U")
             Case "s"c, "u"c
@@ -271,6 +274,34 @@ Module TempScanUnit
         Return record.ToString() & "status"
     End Function
 
+    ' The plant: one more compressor stage (and one condenser for every two) runs for each room
+    ' that is cooling.
+    Function Running() As Integer
+        Return Enumerable.Range(0, 200).Count(Function(ch) Cooling(ch))
+    End Function
+
+    Function PlantRecord() As String
+        Dim record As New Text.StringBuilder(Now.ToString("dd/MM/yyyy HH:mm:ss")), stages = Running()
+        For n = 0 To 26
+            record.Append(If(n < stages, "11000000", "00000000")).Append(Field(If(n < stages, 100, 0), 6)).Append("0")
+        Next
+        For n = 0 To 11
+            record.Append(If(n < (stages + 1) \ 2, "1100", "0000")).Append(Field(Math.Min(100, Pressure(0) \ 5), 6)).Append("0")
+        Next
+        For i = 0 To 15
+            record.Append(Field(Pressure(i), 6))
+        Next
+        Return record.ToString() & "presss"
+    End Function
+
+    Function CompScanRecord() As String
+        Dim record As New Text.StringBuilder(Now.ToString("dd/MM/yyyy HH:mm:ss")), stages = Running()
+        For n = 0 To 26
+            record.Append(Field(Pressure(0), 6)).Append(Field(Pressure(0) * 3, 6)).Append(Field(Pressure(0) + 150, 6)).Append(Field(If(n < stages, 850, 250), 6)).Append("0")
+        Next
+        Return record.ToString() & "compsc"
+    End Function
+
     Function DateHead(ByVal time As Date) As String
         Return time.ToString("dd/MM/") & time.Year.ToString("000000") & time.ToString("HH:mm")
     End Function
@@ -297,7 +328,7 @@ Module TempScanUnit
                 If reading <> -1000 Then readings.Append(Field(reading, 6))
             Next
             History.Records.Add({DateHead(time), flags.ToString() & readings.ToString()})
-            Power.Records.Add({DateHead(time), Field(LogSeconds, 6) & Field(1500 + 400 * Enumerable.Range(0, 200).Count(Function(ch) Cooling(ch)), 9)})
+            Power.Records.Add({DateHead(time), Field(LogSeconds, 6) & Field(1500 + 400 * Running(), 9)})
         End SyncLock
     End Sub
 

@@ -1,0 +1,192 @@
+' The jobs that talk to the TempScan unit, run from the program's main window against the unit's
+' stand-in (stubs/TempScanUnit) on a socat pseudo-terminal pair. The licence stand-in keeps the
+' Connect button disabled, so each test enables it itself before it clicks.
+Public Class SerialTests
+    Implements IClassFixture(Of SerialTests.MainWindow), IDisposable
+
+    ' The program's main window on its own STA thread, as the program starts it, in a folder of its
+    ' own. Message boxes are answered by closing them; their captions are kept.
+    Public Class MainWindow
+        Implements IDisposable
+        Public Mdi As TempScan.FRMmdi
+        Public ReadOnly Boxes As New Concurrent.ConcurrentQueue(Of String)
+        Public ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "ts-" & Guid.NewGuid().ToString("N"))
+
+        Public Sub New()
+            Directory.CreateDirectory(Folder)
+            For Each db In Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory, "*.accdb")
+                File.Copy(db, Path.Combine(Folder, Path.GetFileName(db)))
+            Next
+            For Each log In {"History", "Power", "Alarm"}
+                Directory.CreateDirectory(Path.Combine(Folder, "DataLogFiles", log))
+            Next
+            Dim ready As New Threading.ManualResetEventSlim(), failure As Exception = Nothing
+            Dim ui As New Threading.Thread(
+                Sub()
+                  Try
+                    Directory.SetCurrentDirectory(Folder)
+                    TempScan.Module1.DbSourceTempSansA = "Data Source = " & CurDir() & "\tempscan.accdb"
+                    TempScan.Module1.DbSourceTempSanCurrentA = "Data Source = " & CurDir()
+                    TempScan.Module1.HisFileFolder = CurDir() & "\DataLogFiles\History\"
+                    TempScan.Module1.PowFileFolder = CurDir() & "\DataLogFiles\Power\"
+                    TempScan.Module1.AlmFileFolder = CurDir() & "\DataLogFiles\Alarm\"
+                    Dim closer As New Timer With {.Interval = 100}
+                    AddHandler closer.Tick, Sub()
+                                                For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso TypeOf f IsNot TempScan.FRMload).ToList()
+                                                    Boxes.Enqueue(dialog.Text)
+                                                    dialog.Close()
+                                                Next
+                                            End Sub
+                    closer.Start()
+                    Mdi = TempScan.My.MyProject.Forms.FRMmdi
+                    AddHandler Mdi.Shown, Sub() ready.Set()
+                    Application.Run(Mdi)
+                  Catch ex As Exception
+                    failure = ex
+                    ready.Set()
+                  End Try
+                End Sub)
+            ui.SetApartmentState(Threading.ApartmentState.STA)
+            ui.IsBackground = True
+            ui.Start()
+            If Not ready.Wait(120000) Then Throw New TimeoutException("The main window did not open.")
+            If failure IsNot Nothing Then Throw New InvalidOperationException("The main window did not open.", failure)
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Mdi.Invoke(Sub() Application.ExitThread())
+        End Sub
+    End Class
+
+    Private ReadOnly window As MainWindow
+    Private ReadOnly started As New List(Of Process)
+
+    Public Sub New(window As MainWindow)
+        Me.window = window
+        Do While window.Boxes.TryDequeue(Nothing)
+        Loop
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ui(Sub()
+               If TempScan.Module1.SPA.IsOpen Then Connect().DisConnectTempScanA.PerformClick()
+           End Sub)
+        For Each p In started
+            If Not p.HasExited Then p.Kill()
+            p.WaitForExit()
+        Next
+    End Sub
+
+    Private Sub Ui(action As Action)
+        window.Mdi.Invoke(action)
+    End Sub
+
+    Private Function Ui(Of T)(value As Func(Of T)) As T
+        Return DirectCast(window.Mdi.Invoke(value), T)
+    End Function
+
+    ' Waits while the program runs, asking on its own thread.
+    Private Function WaitFor(condition As Func(Of Boolean), seconds As Integer) As Boolean
+        Dim until = Now.AddSeconds(seconds)
+        Do Until Ui(condition)
+            If Now > until Then Return False
+            Threading.Thread.Sleep(100)
+        Loop
+        Return True
+    End Function
+
+    Private Function BoxShown(caption As String, seconds As Integer) As Boolean
+        Return WaitFor(Function() window.Boxes.Contains(caption), seconds)
+    End Function
+
+    Private Function Connect() As TempScan.FRMConnect
+        Return Application.OpenForms.OfType(Of TempScan.FRMConnect)().First()
+    End Function
+
+    ' A socat line, with the unit on its far end when an ID is given, and the program's selected
+    ' unit set to use its near end.
+    Private Sub StartLine(unitId As Integer?, Optional logSeconds As Integer = 3600)
+        Dim link = Path.Combine(Path.GetTempPath(), "ts-" & Guid.NewGuid().ToString("N"))
+        started.Add(Process.Start(New ProcessStartInfo("socat", "pty,raw,echo=0,link=" & link & "-pc pty,raw,echo=0,link=" & link & "-unit") With {.UseShellExecute = False}))
+        Dim until = Now.AddSeconds(10)
+        Do Until File.Exists(link & "-unit") OrElse Now > until
+            Threading.Thread.Sleep(50)
+        Loop
+        If unitId.HasValue Then
+            Dim build = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory.TrimEnd(Path.DirectorySeparatorChar)).Parent
+            Dim unit = Path.Combine(build.Parent.Parent.Parent.Parent.Parent.FullName, "stubs", "TempScanUnit", "bin", build.Name, "net48", "TempScanUnit.exe")
+            Dim p = Process.Start(New ProcessStartInfo("mono", """" & unit & """ " & link & "-unit " & unitId & " " & logSeconds) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            started.Add(p)
+            p.StandardOutput.ReadLine()
+        End If
+        Ui(Sub()
+               TempScan.Module1.DsTempScanNamesA.Tables("TempScanNames").Rows(TempScan.Module1.TempscanDoing).Item(9) = link & "-pc"
+               window.Mdi.SetSerialPortA()
+           End Sub)
+    End Sub
+
+    Private Sub ClickConnect()
+        Ui(Sub()
+               Connect().ConnectTempScanA.Enabled = True
+               Connect().ConnectTempScanA.PerformClick()
+           End Sub)
+    End Sub
+
+    Private Sub Connected()
+        StartLine(1)
+        ClickConnect()
+        Assert.True(WaitFor(Function() TempScan.Module1.TempScanConA, 10))
+    End Sub
+
+    <Fact>
+    Public Sub ConnectsToItsUnitAndDisconnects()
+        Connected()
+        Assert.Equal("CONNECTED", Ui(Function() Connect().ConnectStatusA.Text))
+        Assert.Equal("ID No. 1", Ui(Function() Connect().TextTempScanIDSentA.Text))
+        Assert.Equal(15D, TempScan.Module1.TempScanVersion)
+        Ui(Sub() Connect().DisConnectTempScanA.PerformClick())
+        Assert.False(TempScan.Module1.TempScanConA)
+        Assert.False(TempScan.Module1.SPA.IsOpen)
+    End Sub
+
+    <Fact>
+    Public Sub RefusesAnotherUnitAndGivesUpWhenNoUnitAnswers()
+        StartLine(2)
+        ClickConnect()
+        Assert.True(BoxShown("TempScan ID Wrong", 10))
+        Assert.True(WaitFor(Function() Not TempScan.Module1.SPA.IsOpen, 5))
+        StartLine(Nothing)
+        ClickConnect()
+        Assert.True(BoxShown("No TempScan", 25))
+        Assert.False(TempScan.Module1.TempScanConA)
+        Assert.True(WaitFor(Function() Not TempScan.Module1.SPA.IsOpen, 5))
+    End Sub
+
+    <Fact>
+    Public Sub RoomStatusAndMultiTempRoomsFillFromStatusPolls()
+        Connected()
+        Ui(Sub() window.Mdi.Page_item_set(6))
+        Assert.True(WaitFor(Function() CStr(window.Mdi.BarButtonItemA116.EditValue) Like "##/##/#### ##:##:##", 15))
+        Ui(Sub() window.Mdi.Page_item_set(7))
+        Assert.True(WaitFor(Function() CStr(window.Mdi.BarButtonItemA117.EditValue) Like "##/##/#### ##:##:##", 15))
+        Ui(Sub() window.Mdi.Page_item_set(0))
+    End Sub
+
+    <Fact>
+    Public Sub SetPointEditIsConfirmedByTheUnitAndUploadsBack()
+        Connected()
+        Dim setp = Ui(Function() Application.OpenForms.OfType(Of TempScan.FRMsetp)().First())
+        Ui(Sub()
+               TempScan.Module1.SetpChanSelA = 3
+               TempScan.Module1.CtlNameSpinEnter = setp.SpinEditA0017
+               TempScan.Module1.OldValue = setp.SpinEditA0017.Text
+               setp.SpinEditA0017.EditValue = -2.5D
+               setp.SpinEditUpdate(17, setp.SpinEditA0017)
+           End Sub)
+        Assert.True(WaitFor(Function() TempScan.Module1.ChangingChanConName = 0 AndAlso TempScan.Module1.re_send_count = 0, 5))
+        Ui(Sub() TempScan.Module1.DsSetp1A.Tables("setp").Rows(3).Item(19) = 0)
+        window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(6))
+        Assert.True(WaitFor(Function() CDbl(TempScan.Module1.DsSetp1A.Tables("setp").Rows(3).Item(19)) = -2.5, 10))
+        Assert.Empty(window.Boxes)
+    End Sub
+End Class
