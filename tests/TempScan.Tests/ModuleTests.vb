@@ -1,3 +1,6 @@
+' The program keeps its state in modules and default form instances, so tests run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Public Class ModuleTests
     <Fact>
     Public Sub SaveTableACopiesAndRemoveTableADeletesALogFile()
