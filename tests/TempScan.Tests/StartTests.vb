@@ -1,25 +1,29 @@
-' The start: the main window, as the application framework makes it, loads behind the licence
-' check and its ribbon drives the program.
+' The start: the main window, opened as the program opens it (SerialTests.MainWindow), loads behind
+' the licence check, and its ribbon drives the program.
 Public Class StartTests
+    Implements IClassFixture(Of SerialTests.MainWindow)
+
+    Private ReadOnly window As SerialTests.MainWindow
+
+    Public Sub New(window As SerialTests.MainWindow)
+        Me.window = window
+    End Sub
+
     <Fact>
     Public Sub MainWindowLoadsItsNinePagesAndARibbonClickReachesBarItemSetA()
-        Dim mdi = TempScan.My.MyProject.Forms.FRMmdi
-        mdi.Show()
-        Try
-            Application.DoEvents()
-            Assert.Equal({"Connection", "Gen Settings", "Set Load Shed", "History", "Power Used", "Alarms", "Room Status", "Multi Temp Rooms", "Compressor/Condenser Status"},
-                         mdi.ribbonControl1.Pages.Select(Function(p) p.Text).ToArray())
-            Dim connect = mdi.MdiChildren.OfType(Of TempScan.FRMConnect)().Single()
-            Assert.Equal("Demo Finished. Registration Required.", connect.GroupControl6.Text)
+        window.Mdi.Invoke(
+            Sub()
+                Dim mdi = window.Mdi
+                Assert.Equal({"Connection", "Gen Settings", "Set Load Shed", "History", "Power Used", "Alarms", "Room Status", "Multi Temp Rooms", "Compressor/Condenser Status"},
+                             mdi.ribbonControl1.Pages.Select(Function(p) p.Text).ToArray())
+                Assert.Equal("Demo Finished. Registration Required.", mdi.MdiChildren.OfType(Of TempScan.FRMConnect)().Single().GroupControl6.Text)
 
-            ' "About" on the Connection page: Bar_item_setA(492) shows the splash form as the About box.
-            Dim about = CType(Descendants(mdi.ribbonControl1).First(Function(c) c.Tag Is mdi.BarButtonItemA492), Button)
-            about.PerformClick()
-            Assert.True(TempScan.My.MyProject.Forms.FrmSplash.Visible)
-            TempScan.My.MyProject.Forms.FrmSplash.Close()
-        Finally
-            mdi.Close()
-        End Try
+                ' "About" on the Connection page: Bar_item_setA(492) shows the splash form as the About box.
+                Dim about = CType(Descendants(mdi.ribbonControl1).First(Function(c) c.Tag Is mdi.BarButtonItemA492), Button)
+                about.PerformClick()
+                Assert.True(TempScan.My.MyProject.Forms.FrmSplash.Visible)
+                TempScan.My.MyProject.Forms.FrmSplash.Close()
+            End Sub)
     End Sub
 
     Private Shared Function Descendants(c As Control) As IEnumerable(Of Control)
