@@ -56,7 +56,11 @@ Namespace DevExpress.XtraBars
         End Sub
 
         Friend Overridable Sub OnClick()
-            If Enabled Then RaiseEvent ItemClick(Me, New ItemClickEventArgs(Me))
+            If Enabled Then RaiseItemClick()
+        End Sub
+
+        Protected Sub RaiseItemClick()
+            RaiseEvent ItemClick(Me, New ItemClickEventArgs(Me))
         End Sub
 
         ' Makes the control of a new link; UpdateLink then sets it from the item's values.
@@ -164,15 +168,24 @@ Namespace DevExpress.XtraBars
             CType(c, CheckBox).Checked = Checked
         End Sub
 
+        ' A check item is toggled before ItemClick, so the handler reads the new state.
         Friend Overrides Sub OnClick()
             If Not Enabled Then Return
             Checked = Not Checked
-            MyBase.OnClick()
+            RaiseItemClick()
         End Sub
     End Class
 
     Public Class BarToggleSwitchItem
         Inherits BarCheckItem
+
+        ' A toggle switch reports the click first and turns afterwards: the program's handlers
+        ' (the chart toggles A17, A18, A057, A058) read the state the switch had when clicked.
+        Friend Overrides Sub OnClick()
+            If Not Enabled Then Return
+            RaiseItemClick()
+            Checked = Not Checked
+        End Sub
     End Class
 
     Public Class BarStaticItem
@@ -354,6 +367,8 @@ Namespace DevExpress.XtraBars
                 If dt Is Nothing OrElse cb.DataSource Is dt Then Return
                 cb.DisplayMember = Convert.ToString(Setting(_edit, "DisplayMember", ""))
                 cb.ValueMember = Convert.ToString(Setting(_edit, "ValueMember", ""))
+                ' A binding context of its own, so look-ups on one table (From and To) move apart.
+                cb.BindingContext = New BindingContext()
                 cb.DataSource = dt
             Else
                 cb.Items.Clear()
@@ -379,10 +394,10 @@ Namespace DevExpress.XtraBars
             Select Case True
                 Case TypeOf ed Is ComboBox
                     Dim cb = CType(ed, ComboBox)
+                    If cb.Items.Count = 0 Then FillCombo(cb)
                     If cb.DataSource IsNot Nothing Then
                         cb.SelectedValue = _value
                     Else
-                        If cb.Items.Count = 0 Then FillCombo(cb)
                         cb.SelectedIndex = -1
                         For i As Integer = 0 To cb.Items.Count - 1
                             If Convert.ToString(CType(cb.Items(i), ComboEntry).Value) = Convert.ToString(_value) Then cb.SelectedIndex = i
