@@ -76,10 +76,15 @@ Namespace DevExpress.Utils
     ''' <summary>Images kept by index and key; images the designer only names (no image stream) are blank.</summary>
     Public Class ImageCollection
         Inherits ComponentModel.Component
+        Implements ComponentModel.ISupportInitialize
         Public Sub New()
         End Sub
         Public Sub New(container As ComponentModel.IContainer)
             If container IsNot Nothing Then container.Add(Me)
+        End Sub
+        Public Sub BeginInit() Implements ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ComponentModel.ISupportInitialize.EndInit
         End Sub
         Public ReadOnly Property [Images] As New ImagesPart(Me)
         Public Property [ImageSize] As Size = New Size(16, 16)

@@ -51,6 +51,11 @@ Namespace DevExpress.XtraEditors
         Public Property [ToolTip] As String
         Public Property [ToolTipIconType] As ToolTipIconType
         Public Property [ToolTipTitle] As String
+
+        ''' <summary>Clicks an enabled button, shown or not.</summary>
+        Public Shadows Sub [PerformClick]()
+            If Enabled Then OnClick(EventArgs.Empty)
+        End Sub
     End Class
 
     Public Class PanelControl
@@ -98,7 +103,7 @@ Namespace DevExpress.XtraEditors
             Me.New(New RepositoryItemTextEdit)
         End Sub
 
-        Friend Sub New(properties As RepositoryItemTextEdit)
+        Protected Sub New(properties As RepositoryItemTextEdit)
             _properties = properties
             AddHandler properties.Changed, AddressOf ApplyProperties
             ApplyProperties()
@@ -273,29 +278,18 @@ Namespace DevExpress.XtraEditors
     ''' <summary>A combo box filled from Properties.Items; EditValue is the chosen item (an image item's Value) or the text typed.</summary>
     Public Class ComboBoxEdit
         Inherits ComboBox
-        Private ReadOnly _properties As RepositoryItemComboBox
         Private _editValue As Object
         Private Setting As Boolean
         Public Event [EditValueChanged] As EventHandler
         Public Property [ToolTip] As String
         Public Property [ToolTipIconType] As ToolTipIconType
         Public Property [ToolTipTitle] As String
+        Public ReadOnly Property [Properties] As New RepositoryItemComboBox
 
         Public Sub New()
-            Me.New(New RepositoryItemComboBox)
-        End Sub
-
-        Friend Sub New(properties As RepositoryItemComboBox)
-            _properties = properties
-            AddHandler properties.Changed, AddressOf ApplyProperties
+            AddHandler Properties.Changed, AddressOf ApplyProperties
             ApplyProperties()
         End Sub
-
-        Public ReadOnly Property [Properties] As RepositoryItemComboBox
-            Get
-                Return _properties
-            End Get
-        End Property
 
         Private Sub ApplyProperties()
             Setting = True
@@ -366,55 +360,17 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
-    ''' <summary>The ribbon's look-up editor: a drop-down list of the DataSource rows; closing it raises the item's CloseUp with the chosen row's ValueMember.</summary>
-    Friend Class LookUpEdit
-        Inherits ComboBox
-        Private ReadOnly Properties As RepositoryItemLookUpEdit
-
-        Friend Sub New(properties As RepositoryItemLookUpEdit)
-            Me.Properties = properties
-            DropDownStyle = ComboBoxStyle.DropDownList
-            FormattingEnabled = True
-        End Sub
-
-        Protected Overrides Sub OnDropDown(e As EventArgs)
-            If DataSource IsNot Properties.DataSource Then
-                FormatString = Properties.DisplayFormat.FormatString
-                DisplayMember = Properties.DisplayMember
-                ValueMember = Properties.ValueMember
-                DataSource = Properties.DataSource
-            End If
-            MyBase.OnDropDown(e)
-        End Sub
-
-        Protected Overrides Sub OnDropDownClosed(e As EventArgs)
-            MyBase.OnDropDownClosed(e)
-            Properties.RaiseCloseUp(Me, New CloseUpEventArgs(SelectedValue))
-        End Sub
-    End Class
-
     Public Class CheckEdit
         Inherits CheckBox
-        Private ReadOnly _properties As RepositoryItemCheckEdit
         Public Property [ToolTip] As String
         Public Property [ToolTipIconType] As ToolTipIconType
         Public Property [ToolTipTitle] As String
+        Public ReadOnly Property [Properties] As New RepositoryItemCheckEdit
 
         Public Sub New()
-            Me.New(New RepositoryItemCheckEdit)
-        End Sub
-
-        Friend Sub New(properties As RepositoryItemCheckEdit)
-            _properties = properties
-            AddHandler properties.Changed, AddressOf ApplyProperties
+            AddHandler Properties.Changed, AddressOf ApplyProperties
             ApplyProperties()
         End Sub
-
-        Public ReadOnly Property [Properties] As RepositoryItemCheckEdit
-            Get
-                Return _properties
-            End Get
-        End Property
 
         Private Sub ApplyProperties()
             If Properties.Caption IsNot Nothing Then Text = Properties.Caption
@@ -434,25 +390,14 @@ Namespace DevExpress.XtraEditors
     ''' <summary>Radio buttons, one per item, laid out in Properties.Columns; EditValue is the chosen item's Value.</summary>
     Public Class RadioGroup
         Inherits Panel
-        Private ReadOnly _properties As RepositoryItemRadioGroup
         Private _editValue As Object
         Public Event [SelectedIndexChanged] As EventHandler
+        Public ReadOnly Property [Properties] As New RepositoryItemRadioGroup
 
         Public Sub New()
-            Me.New(New RepositoryItemRadioGroup)
-        End Sub
-
-        Friend Sub New(properties As RepositoryItemRadioGroup)
-            _properties = properties
-            AddHandler properties.Changed, AddressOf MakeButtons
+            AddHandler Properties.Changed, AddressOf MakeButtons
             MakeButtons()
         End Sub
-
-        Public ReadOnly Property [Properties] As RepositoryItemRadioGroup
-            Get
-                Return _properties
-            End Get
-        End Property
 
         Private Sub MakeButtons()
             Controls.Clear()
@@ -498,28 +443,13 @@ Namespace DevExpress.XtraEditors
                     button.Checked = (button.Tag = index)
                 Next
                 RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
-                Properties.RaiseSelectedIndexChanged(Me, EventArgs.Empty)
             End Set
         End Property
     End Class
 
     Public Class ProgressBarControl
         Inherits ProgressBar
-        Private ReadOnly _properties As RepositoryItemProgressBar
-
-        Public Sub New()
-            Me.New(New RepositoryItemProgressBar)
-        End Sub
-
-        Friend Sub New(properties As RepositoryItemProgressBar)
-            _properties = properties
-        End Sub
-
-        Public ReadOnly Property [Properties] As RepositoryItemProgressBar
-            Get
-                Return _properties
-            End Get
-        End Property
+        Public ReadOnly Property [Properties] As New RepositoryItemProgressBar
 
         ''' <summary>The position, kept within Properties.Minimum..Maximum as they stand when it is set.</summary>
         Public Property [EditValue] As Object
@@ -537,22 +467,11 @@ Namespace DevExpress.XtraEditors
 
     Public Class PictureEdit
         Inherits PictureBox
-        Private ReadOnly _properties As RepositoryItemPictureEdit
+        Public ReadOnly Property [Properties] As New RepositoryItemPictureEdit
 
         Public Sub New()
-            Me.New(New RepositoryItemPictureEdit)
+            AddHandler Properties.Changed, Sub() SizeMode = PictureBoxSizeMode.Zoom
         End Sub
-
-        Friend Sub New(properties As RepositoryItemPictureEdit)
-            _properties = properties
-            AddHandler properties.Changed, Sub() SizeMode = PictureBoxSizeMode.Zoom
-        End Sub
-
-        Public ReadOnly Property [Properties] As RepositoryItemPictureEdit
-            Get
-                Return _properties
-            End Get
-        End Property
 
         Public Property [EditValue] As Object
             Get
@@ -567,24 +486,10 @@ Namespace DevExpress.XtraEditors
     ''' <summary>A button showing the colour; a click picks another in the WinForms colour dialog.</summary>
     Public Class ColorPickEdit
         Inherits Button
-        Private ReadOnly _properties As RepositoryItemColorPickEdit
         Public Event [EditValueChanged] As EventHandler
         Public Property [ToolTip] As String
         Public Property [ToolTipTitle] As String
-
-        Public Sub New()
-            Me.New(New RepositoryItemColorPickEdit)
-        End Sub
-
-        Friend Sub New(properties As RepositoryItemColorPickEdit)
-            _properties = properties
-        End Sub
-
-        Public ReadOnly Property [Properties] As RepositoryItemColorPickEdit
-            Get
-                Return _properties
-            End Get
-        End Property
+        Public ReadOnly Property [Properties] As New RepositoryItemColorPickEdit
 
         Public Property [Color] As Color
             Get

@@ -1,7 +1,7 @@
 ' Stand-in for DevExpress.XtraEditors.Repository and .Controls: the editors' settings objects (each editor's
 ' Properties, and the ribbon's editors), the items and buttons they hold, and their event arguments.
 ' Settings the editors act on are applied when EndInit runs, or at once outside the designer's BeginInit/EndInit;
-' the rest are plain properties. CreateEditor gives the WinForms editor that works with an item's settings.
+' the rest are plain properties.
 Imports DevExpress.Utils
 Imports DevExpress.XtraEditors.Controls
 
@@ -45,11 +45,6 @@ Namespace DevExpress.XtraEditors.Repository
         Friend Sub OnChanged()
             If Not Initializing Then RaiseEvent Changed()
         End Sub
-
-        ''' <summary>A new editor control that shows and edits a value with these settings.</summary>
-        Friend Overridable Function CreateEditor() As Control
-            Return New TextEdit(New RepositoryItemTextEdit With {.ReadOnly = True})
-        End Function
     End Class
 
     Public Class RepositoryItemCollection
@@ -91,10 +86,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public ReadOnly Property [DisplayFormat] As New FormatInfo
         Public ReadOnly Property [EditFormat] As New FormatInfo
         Public ReadOnly Property [Mask] As New MaskProperties
-
-        Friend Overrides Function CreateEditor() As Control
-            Return New TextEdit(Me)
-        End Function
     End Class
 
     Public Class RepositoryItemMemoEdit
@@ -136,10 +127,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Sub New()
             AddHandler Items.Changed, AddressOf OnChanged
         End Sub
-
-        Friend Overrides Function CreateEditor() As Control
-            Return New ComboBoxEdit(Me)
-        End Function
     End Class
 
     Public Class RepositoryItemImageComboBox
@@ -155,14 +142,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public ReadOnly Property [AppearanceDropDownHeader] As New AppearanceObject
         Public ReadOnly Property [Columns] As New ItemCollection(Of LookUpColumnInfo)
         Public Event [CloseUp](sender As Object, e As CloseUpEventArgs)
-
-        Friend Sub RaiseCloseUp(sender As Object, e As CloseUpEventArgs)
-            RaiseEvent CloseUp(sender, e)
-        End Sub
-
-        Friend Overrides Function CreateEditor() As Control
-            Return New LookUpEdit(Me)
-        End Function
     End Class
 
     Public Class RepositoryItemColorPickEdit
@@ -170,20 +149,12 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property [AutomaticColor] As Color
         Public Property [ColorText] As ColorText
         Public Property [StoreColorAsInteger] As Boolean
-
-        Friend Overrides Function CreateEditor() As Control
-            Return New ColorPickEdit(Me)
-        End Function
     End Class
 
     Public Class RepositoryItemCheckEdit
         Inherits RepositoryItem
         Public Property [Caption] As String
         Public Property [GlyphAlignment] As HorzAlignment
-
-        Friend Overrides Function CreateEditor() As Control
-            Return New CheckEdit(Me)
-        End Function
     End Class
 
     Public Class RepositoryItemRadioGroup
@@ -199,14 +170,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Sub New()
             AddHandler Items.Changed, AddressOf OnChanged
         End Sub
-
-        Friend Sub RaiseSelectedIndexChanged(sender As Object, e As EventArgs)
-            RaiseEvent SelectedIndexChanged(sender, e)
-        End Sub
-
-        Friend Overrides Function CreateEditor() As Control
-            Return New RadioGroup(Me)
-        End Function
     End Class
 
     Public Class RepositoryItemProgressBar
@@ -215,10 +178,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property [Maximum] As Integer = 100
         Public Property [Step] As Integer
         Public Property [ShowTitle] As Boolean
-
-        Friend Overrides Function CreateEditor() As Control
-            Return New ProgressBarControl(Me)
-        End Function
     End Class
 
     Public Class RepositoryItemPictureEdit
@@ -229,10 +188,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property [AllowScrollOnMouseWheel] As DefaultBoolean
         Public Property [AllowZoomOnMouseWheel] As DefaultBoolean
         Public Property [ZoomAccelerationFactor] As Double
-
-        Friend Overrides Function CreateEditor() As Control
-            Return New PictureEdit(Me)
-        End Function
     End Class
 
     Public Class RepositoryItemPopupContainerEdit
