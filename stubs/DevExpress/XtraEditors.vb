@@ -33,11 +33,24 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property [AppearanceDisabled] As New AppearanceObject
         Public ReadOnly Property [AppearanceHovered] As New AppearanceObject
         Public ReadOnly Property [AppearancePressed] As New AppearanceObject
-        Public Property [AutoSizeMode] As LabelAutoSizeMode
         Public Property [LineVisible] As Boolean
         Public Property [ToolTip] As String
         Public Property [ToolTipIconType] As ToolTipIconType
         Public Property [ToolTipTitle] As String
+
+        Public Sub New()
+            AutoSize = True
+        End Sub
+
+        ''' <summary>Horizontal (the default) sizes the label to its text; None and Vertical keep the size given.</summary>
+        Public Property [AutoSizeMode] As LabelAutoSizeMode
+            Get
+                Return If(AutoSize, LabelAutoSizeMode.Horizontal, LabelAutoSizeMode.None)
+            End Get
+            Set(value As LabelAutoSizeMode)
+                AutoSize = (value = LabelAutoSizeMode.Horizontal)
+            End Set
+        End Property
     End Class
 
     Public Class SimpleButton
@@ -130,14 +143,14 @@ Namespace DevExpress.XtraEditors
                 Setting = True
                 Text = Properties.DisplayFormat.Format(value)
                 Setting = False
-                RaiseEvent EditValueChanged(Me, EventArgs.Empty)
+                If Not Properties.IsLoading Then RaiseEvent EditValueChanged(Me, EventArgs.Empty)
             End Set
         End Property
 
         Protected Overrides Sub OnTextChanged(e As EventArgs)
             If Not Setting Then
                 _editValue = Text
-                RaiseEvent EditValueChanged(Me, EventArgs.Empty)
+                If Properties IsNot Nothing AndAlso Not Properties.IsLoading Then RaiseEvent EditValueChanged(Me, EventArgs.Empty)
             End If
             MyBase.OnTextChanged(e)
         End Sub
@@ -205,6 +218,7 @@ Namespace DevExpress.XtraEditors
                 MyBase.Value = Properties.Clamp(MyBase.Value)
                 Return
             End If
+            If Properties.IsLoading Then Return
             MyBase.OnValueChanged(e)
             RaiseEvent EditValueChanged(Me, e)
         End Sub
@@ -254,7 +268,7 @@ Namespace DevExpress.XtraEditors
                 Setting = True
                 MyBase.Value = If(value < MinDate, MinDate.Date.Add(value.TimeOfDay), If(value > MaxDate, MaxDate, value))
                 Setting = False
-                RaiseEvent EditValueChanged(Me, EventArgs.Empty)
+                If Not Properties.IsLoading Then RaiseEvent EditValueChanged(Me, EventArgs.Empty)
             End Set
         End Property
 
@@ -337,13 +351,14 @@ Namespace DevExpress.XtraEditors
                 MyBase.SelectedIndex = IndexOfValue(value)
                 If MyBase.SelectedIndex < 0 AndAlso DropDownStyle = ComboBoxStyle.DropDown Then Text = Convert.ToString(value)
                 Setting = False
+                If Properties.IsLoading Then Return
                 RaiseEvent EditValueChanged(Me, EventArgs.Empty)
                 OnSelectedIndexChanged(EventArgs.Empty)
             End Set
         End Property
 
         Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
-            If Setting Then Return
+            If Setting OrElse Properties Is Nothing OrElse Properties.IsLoading Then Return
             If MyBase.SelectedIndex >= 0 AndAlso Not Object.Equals(ItemValue(SelectedItem), _editValue) Then
                 _editValue = ItemValue(SelectedItem)
                 RaiseEvent EditValueChanged(Me, e)
@@ -352,7 +367,7 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Protected Overrides Sub OnTextChanged(e As EventArgs)
-            If Not Setting AndAlso MyBase.SelectedIndex < 0 AndAlso DropDownStyle = ComboBoxStyle.DropDown AndAlso Convert.ToString(_editValue) <> Text Then
+            If Not Setting AndAlso Properties IsNot Nothing AndAlso Not Properties.IsLoading AndAlso MyBase.SelectedIndex < 0 AndAlso DropDownStyle = ComboBoxStyle.DropDown AndAlso Convert.ToString(_editValue) <> Text Then
                 _editValue = Text
                 RaiseEvent EditValueChanged(Me, e)
             End If
@@ -375,6 +390,10 @@ Namespace DevExpress.XtraEditors
         Private Sub ApplyProperties()
             If Properties.Caption IsNot Nothing Then Text = Properties.Caption
             AutoCheck = Not Properties.ReadOnly
+        End Sub
+
+        Protected Overrides Sub OnCheckedChanged(e As EventArgs)
+            If Properties IsNot Nothing AndAlso Not Properties.IsLoading Then MyBase.OnCheckedChanged(e)
         End Sub
 
         Public Property [EditValue] As Object
@@ -498,7 +517,7 @@ Namespace DevExpress.XtraEditors
             Set(value As Color)
                 If value = BackColor Then Return
                 BackColor = value
-                RaiseEvent EditValueChanged(Me, EventArgs.Empty)
+                If Not Properties.IsLoading Then RaiseEvent EditValueChanged(Me, EventArgs.Empty)
             End Set
         End Property
 
@@ -508,6 +527,17 @@ Namespace DevExpress.XtraEditors
             End Get
             Set(value As Object)
                 Color = If(TypeOf value Is Color, value, Color.FromArgb(CInt(value)))
+            End Set
+        End Property
+
+        ''' <summary>The colour as text ("191, 191, 191" or a colour name); text set is read back into Color.</summary>
+        Public Overrides Property Text As String
+            Get
+                Return New ColorConverter().ConvertToString(Color)
+            End Get
+            Set(value As String)
+                If Properties Is Nothing OrElse String.IsNullOrEmpty(value) Then Return
+                Color = CType(New ColorConverter().ConvertFromString(value), Color)
             End Set
         End Property
 

@@ -45,6 +45,13 @@ Namespace DevExpress.XtraEditors.Repository
         Friend Sub OnChanged()
             If Not Initializing Then RaiseEvent Changed()
         End Sub
+
+        ''' <summary>True between the designer's BeginInit and EndInit, when the editors raise no value events.</summary>
+        Friend ReadOnly Property IsLoading As Boolean
+            Get
+                Return Initializing
+            End Get
+        End Property
     End Class
 
     Public Class RepositoryItemCollection
