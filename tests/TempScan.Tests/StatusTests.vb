@@ -146,7 +146,7 @@ Public Class StatusTests
                    Assert.Equal(placed.Shape, again.Shape)
                    Assert.Equal(placed.Content, again.Content)
                    Assert.Equal("102-100", Convert.ToString(again.Tag))
-                   Assert.Equal(placed.Position.X, again.Position.X)
+                   Assert.Equal(CObj(placed.Position).X, CObj(again.Position).X)
                    Assert.Equal(placed.Width, again.Width)
                    Assert.Equal(placed.Appearance.BackColor.ToArgb(), again.Appearance.BackColor.ToArgb())
                    Assert.Equal(placed.Appearance.Font.Size, again.Appearance.Font.Size)
