@@ -192,7 +192,6 @@ Public Class FrmStatusCA
                         Shape.Content = RetString
                     End If
                 Next
-                Diagram.Invalidate()
             Next
 
         Catch ex As Exception

@@ -176,6 +176,7 @@ Namespace DevExpress.XtraDiagram
                 Dim baseFont = If(app.Font, defaultFont)
                 Using font As New Font(baseFont, baseFont.Style Or app.FontStyleDelta), fore As New SolidBrush(If(app.ForeColor.IsEmpty, Color.Black, app.ForeColor)), format As New StringFormat()
                     format.LineAlignment = StringAlignment.Center
+                    format.FormatFlags = StringFormatFlags.NoClip
                     Select Case app.TextOptions.HAlignment
                         Case DevExpress.Utils.HorzAlignment.Near : format.Alignment = StringAlignment.Near
                         Case DevExpress.Utils.HorzAlignment.Far : format.Alignment = StringAlignment.Far
@@ -263,6 +264,7 @@ Namespace DevExpress.XtraDiagram
                                                    DrawShapes(e.Graphics, Font)
                                                End Sub
                 preview.Document = document
+                preview.WindowState = FormWindowState.Maximized
                 preview.ShowDialog(FindForm())
             End Using
         End Sub
@@ -293,8 +295,20 @@ Namespace DevExpress.XtraDiagram
 
     Public Class DiagramShape
         Inherits DiagramItem
+        Private ContentValue As String = ""
+        Friend Owner As DiagramControl
         Public ReadOnly Property Appearance As New DevExpress.Utils.AppearanceObject
-        Public Property Content As String = ""
+
+        ' New text shows at once, as the live status rewrites it.
+        Public Property Content As String
+            Get
+                Return ContentValue
+            End Get
+            Set(value As String)
+                ContentValue = value
+                Owner?.Invalidate()
+            End Set
+        End Property
         Public Property Shape As BasicShapes = BasicShapes.Rectangle
         Public Property Tag As Object
         Public Property Width As Single = 100
@@ -354,6 +368,7 @@ Namespace DevExpress.XtraDiagram
 
         Protected Overrides Sub InsertItem(index As Integer, item As DiagramShape)
             MyBase.InsertItem(index, item)
+            item.Owner = Owner
             Owner?.ItemsChanged()
         End Sub
 
