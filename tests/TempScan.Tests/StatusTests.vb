@@ -6,14 +6,26 @@ Imports TempScan.Module1
 ' (FrmStatusCA), driven as FRMmdi drives them. Each test runs on its own STA thread, so it gets
 ' fresh default form instances; the unit's tables are built in memory.
 Public Class StatusTests
+    ' A message box fails the test: it is closed and its text reported.
     Private Shared Sub RunSta(test As Action)
         Dim failure As Exception = Nothing
         Dim t As New Thread(Sub()
+                                Dim boxes As New List(Of String)
+                                Dim closer As New System.Windows.Forms.Timer With {.Interval = 200}
+                                AddHandler closer.Tick, Sub()
+                                                            For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso TypeOf f IsNot TempScan.FrmPanel).ToList()
+                                                                boxes.Add(String.Join(" ", box.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
+                                                                box.Close()
+                                                            Next
+                                                        End Sub
+                                closer.Start()
                                 Try
                                     test()
+                                    Assert.Empty(boxes)
                                 Catch ex As Exception
                                     failure = ex
                                 End Try
+                                closer.Dispose()
                             End Sub)
         t.SetApartmentState(ApartmentState.STA)
         t.Start()
