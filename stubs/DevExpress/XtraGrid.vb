@@ -20,7 +20,7 @@ Namespace DevExpress.XtraGrid
         Implements ISupportInitialize
 
         Friend ReadOnly Grid As New DataGridView With {.Dock = DockStyle.Fill, .AllowUserToAddRows = False,
-            .AllowUserToDeleteRows = False, .MultiSelect = False}
+            .AllowUserToDeleteRows = False, .MultiSelect = False, .BackgroundColor = SystemColors.Window}
         Private _dataSource As Object
         Private _mainView As GridView
 
