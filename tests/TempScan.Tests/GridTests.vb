@@ -7,6 +7,7 @@ Public Class GridTests
     Private Shared Sub LoadUnit()
         Dim db = Path.Combine(Path.GetTempPath(), "grid-" & Guid.NewGuid().ToString("N") & ".accdb")
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "t-1.accdb"), db)
+        Module1.DsConnectionTempCurrentA.Close()
         Module1.DsConnectionTempCurrentA.ConnectionString = Module1.DbProvider & "Data Source = " & db
         Module1.DaInfoA = Fill(Module1.DsInfoA, "info")
         Module1.DaSetp1A = Fill(Module1.DsSetp1A, "setp")

@@ -1,11 +1,11 @@
 ' The History and Power pages (jobs 20 and 24): a log file shown as a grid and as a line chart,
-' opened from the ribbon of the program's main window (SerialTests.MainWindow).
+' opened from the ribbon of the program's main window (TheProgram).
 Public Class HistoryPowerTests
-    Implements IClassFixture(Of SerialTests.MainWindow)
+    Implements IClassFixture(Of TheProgram)
 
-    Private ReadOnly window As SerialTests.MainWindow
+    Private ReadOnly window As TheProgram
 
-    Public Sub New(window As SerialTests.MainWindow)
+    Public Sub New(window As TheProgram)
         Me.window = window
         Do While window.Boxes.TryDequeue(Nothing)
         Loop

@@ -1,11 +1,11 @@
-' The start: the main window, opened as the program opens it (SerialTests.MainWindow), loads behind
+' The start: the main window, opened as the program opens it (TheProgram), loads behind
 ' the licence check, and its ribbon drives the program.
 Public Class StartTests
-    Implements IClassFixture(Of SerialTests.MainWindow)
+    Implements IClassFixture(Of TheProgram)
 
-    Private ReadOnly window As SerialTests.MainWindow
+    Private ReadOnly window As TheProgram
 
-    Public Sub New(window As SerialTests.MainWindow)
+    Public Sub New(window As TheProgram)
         Me.window = window
     End Sub
 
