@@ -275,7 +275,7 @@ Partial Public Class FRMmdi
 
             If IsDBNull(DsGenInfoA.Tables("GenInfo").Rows(0).Item(2)) = True Then
                 FrmSet = 1
-                Bar_item_setA(1)
+                Bar_item_setP(1)
                 DsGenInfoA.Tables("GenInfo").Rows(0).Item(2) = FrmSet
                 DaGenInfoA.Update(DsGenInfoA, "GenInfo")
             Else
