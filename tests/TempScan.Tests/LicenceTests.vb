@@ -1,14 +1,14 @@
 Imports TempScan
 
 ' The registration part of the Connection page, behind the licence stand-in that always refuses,
-' run from the program's main window (SerialTests.MainWindow).
+' run from the program's main window (TheProgram).
 Public Class LicenceTests
-    Implements IClassFixture(Of SerialTests.MainWindow)
+    Implements IClassFixture(Of TheProgram)
 
-    Private ReadOnly window As SerialTests.MainWindow
+    Private ReadOnly window As TheProgram
     Private ReadOnly page As FRMConnect
 
-    Public Sub New(window As SerialTests.MainWindow)
+    Public Sub New(window As TheProgram)
         Me.window = window
         page = window.Mdi.MdiChildren.OfType(Of FRMConnect)().Single()
         Do While window.Boxes.TryDequeue(Nothing)
@@ -25,7 +25,7 @@ Public Class LicenceTests
 
     <Fact>
     Public Sub ActivateWithACodeIsRefused()
-        window.Mdi.Invoke(Sub()
+        window.Ui(Sub()
                               page.TextEdit5.Text = "12345-67890"
                               page.SimpleButton7.PerformClick()
                           End Sub)
@@ -39,7 +39,7 @@ Public Class LicenceTests
     Public Sub EmailCodesPutsTheSiteAndMidCodesIntoAMessageInOutbox()
         Dim outbox = Path.Combine(window.Folder, "Outbox")
         Dim before = If(Directory.Exists(outbox), Directory.GetFiles(outbox), {})
-        window.Mdi.Invoke(Sub() page.SimpleButton6.PerformClick())
+        window.Ui(Sub() page.SimpleButton6.PerformClick())
         Dim message = File.ReadAllText(Directory.GetFiles(outbox).Except(before).Single())
         Assert.Contains("Site Code  " & page.TextEdit1.Text & "   MID Code  " & page.TextEdit2.Text, message)
         Assert.Equal({"Sent"}, window.Boxes)

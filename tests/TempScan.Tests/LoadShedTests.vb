@@ -2,19 +2,15 @@ Imports System.Reflection
 Imports System.Threading.Tasks
 Imports TempScan
 
-' Load shed setup on its ribbon page, run from the program's main window (SerialTests.MainWindow).
+' Load shed setup on its ribbon page, run from the program's main window (TheProgram).
 Public Class LoadShedTests
-    Implements IClassFixture(Of SerialTests.MainWindow)
+    Implements IClassFixture(Of TheProgram)
 
-    Private ReadOnly window As SerialTests.MainWindow
+    Private ReadOnly window As TheProgram
 
-    Public Sub New(window As SerialTests.MainWindow)
+    Public Sub New(window As TheProgram)
         Me.window = window
     End Sub
-
-    Private Function Ui(Of T)(value As Func(Of T)) As T
-        Return DirectCast(window.Mdi.Invoke(value), T)
-    End Function
 
     ' A click on a row of the load shed grid, as the user gives it.
     Private Shared Sub ClickRow(row As Integer)
@@ -42,7 +38,7 @@ Public Class LoadShedTests
 
     <Fact>
     Public Sub SetupAndFinishSaveTheOrderTheChannelsWereClickedIn()
-        Dim saved = Ui(Function()
+        Dim saved = window.Ui(Function()
                            window.Mdi.Page_item_set(2)
                            window.Mdi.Bar_item_setA(11)
                            ClickRow(4)
@@ -60,17 +56,17 @@ Public Class LoadShedTests
 
     <Fact>
     Public Sub CancelPutsTheSavedOrderBackAndLetsThePageGo()
-        Dim before = Ui(Function()
-                            window.Mdi.Page_item_set(2)
-                            Dim saved = Orders()
-                            window.Mdi.Bar_item_setA(11)
-                            ClickRow(7)
-                            TempScan.My.MyProject.Forms.FRMloadshed.CancelLoadShed.PerformClick()
-                            Return saved
-                        End Function)
+        Dim before = window.Ui(Function()
+                                   window.Mdi.Page_item_set(2)
+                                   Dim saved = Orders()
+                                   window.Mdi.Bar_item_setA(11)
+                                   ClickRow(7)
+                                   TempScan.My.MyProject.Forms.FRMloadshed.CancelLoadShed.PerformClick()
+                                   Return saved
+                               End Function)
         Assert.Equal(before, Orders())
         Assert.Equal(0, Module1.DoingLoadShed)
-        Assert.False(TempScan.My.MyProject.Forms.FRMloadshed.CancelLoadShed.Visible)
+        Assert.False(window.Ui(Function() TempScan.My.MyProject.Forms.FRMloadshed.CancelLoadShed.Visible))
     End Sub
 
     <Fact>
@@ -81,40 +77,34 @@ Public Class LoadShedTests
             Do Until File.Exists(link & "-unit")
                 Threading.Thread.Sleep(50)
             Loop
-            Using unit As New FileStream(link & "-unit", FileMode.Open, FileAccess.Read)
-                Ui(Function()
-                       window.Mdi.Page_item_set(2)
-                       Module1.SPA.PortName = link & "-pc"
-                       Module1.SPA.Open()
-                       Module1.TempScanConA = True
-                       window.Mdi.Bar_item_setA(11)
-                       ClickRow(2)
-                       ClickRow(0)
-                       window.Mdi.Bar_item_setA(12)
-                       window.Mdi.Bar_item_setA(10)
-                       Return True
-                   End Function)
+            Using unit As New FileStream(link & "-unit", FileMode.Open, FileAccess.Read, FileShare.ReadWrite),
+                  reply As New FileStream(link & "-unit", FileMode.Open, FileAccess.Write, FileShare.ReadWrite)
+                window.Ui(Sub()
+                              window.Mdi.Page_item_set(2)
+                              Module1.SPA.PortName = link & "-pc"
+                              Module1.SPA.Open()
+                              Module1.TempScanConA = True
+                              window.Mdi.Bar_item_setA(11)
+                              ClickRow(2)
+                              ClickRow(0)
+                              window.Mdi.Bar_item_setA(12)
+                              window.Mdi.Bar_item_setA(10)
+                          End Sub)
                 Dim sent = "2,0,1," & String.Concat(Enumerable.Repeat("0,", Module1.MaxRowsLoadShedA - 3))
                 Assert.Equal(Module1.zz & "P100," & sent & ChrW(4), ReadFrom(unit, Module1.zz.Length + sent.Length + 6))
                 Assert.Equal(10, Module1.ChangingChanConName)
 
-                ' The unit's echo, byte by byte as the Connection page hands each received byte on.
-                Ui(Function()
-                       For Each c In "100," & sent & "sret"
-                           window.Mdi.TextInA.Text += c
-                           window.Mdi.SearchTextA()
-                       Next
-                       Return True
-                   End Function)
+                Dim echo = Text.Encoding.ASCII.GetBytes("100," & sent & "sret")
+                reply.Write(echo, 0, echo.Length)
+                reply.Flush()
                 Assert.Equal("X", ReadFrom(unit, 1))
-                Assert.Equal(0, Ui(Function() Module1.ChangingChanConName))
+                Assert.Equal(0, window.Ui(Function() Module1.ChangingChanConName))
             End Using
         Finally
-            Ui(Function()
-                   Module1.TempScanConA = False
-                   Module1.SPA.Close()
-                   Return True
-               End Function)
+            window.Ui(Sub()
+                          Module1.TempScanConA = False
+                          Module1.SPA.Close()
+                      End Sub)
             line.Kill()
         End Try
     End Sub
