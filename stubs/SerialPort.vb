@@ -53,7 +53,7 @@ Namespace Global.System.IO.Ports
         Public Shared Function GetPortNames() As String()
             Dim names As New List(Of String)
             For Each pattern In {"ttyS*", "ttyUSB*", "ttyACM*"}
-                names.AddRange(Directory.GetFiles("/dev", pattern))
+                names.AddRange(Directory.GetFiles("/dev", pattern).OrderBy(Function(name) name))
             Next
             Return names.ToArray()
         End Function

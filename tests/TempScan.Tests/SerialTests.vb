@@ -118,6 +118,7 @@ Public Class SerialTests
             Dim p = Process.Start(New ProcessStartInfo("mono", """" & unit & """ " & link & "-unit " & unitId & " " & logSeconds) With {.UseShellExecute = False, .RedirectStandardOutput = True})
             started.Add(p)
             p.StandardOutput.ReadLine()
+            Threading.Tasks.Task.Run(Function() p.StandardOutput.ReadToEnd())
         End If
         Ui(Sub()
                TempScan.Module1.DsTempScanNamesA.Tables("TempScanNames").Rows(TempScan.Module1.TempscanDoing).Item(9) = link & "-pc"
@@ -187,6 +188,98 @@ Public Class SerialTests
         Ui(Sub() TempScan.Module1.DsSetp1A.Tables("setp").Rows(3).Item(19) = 0)
         window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(6))
         Assert.True(WaitFor(Function() CDbl(TempScan.Module1.DsSetp1A.Tables("setp").Rows(3).Item(19)) = -2.5, 10))
+        Assert.Empty(window.Boxes)
+    End Sub
+
+    <Fact>
+    Public Sub CompressorAndCondenserStatusFillsFromPlantPolls()
+        Connected()
+        Ui(Sub() window.Mdi.Page_item_set(8))
+        Assert.True(WaitFor(Function() CStr(window.Mdi.BarButtonItemA118.EditValue) Like "##/##/#### ##:##:##", 15))
+        Assert.True(WaitFor(Function() window.Mdi.BarStaticItem13.Caption = "CompScans Updated", 15))
+        Ui(Sub() window.Mdi.Page_item_set(0))
+    End Sub
+
+    <Fact>
+    Public Sub UploadsAllChannelsIntoTheSetPointTables()
+        Connected()
+        Ui(Sub() TempScan.Module1.DsSetp1A.Tables("setp").Rows(215).Item(25) = "")
+        window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(7))
+        Assert.True(WaitFor(Function() CStr(TempScan.Module1.DsSetp1A.Tables("setp").Rows(215).Item(25)).Trim() = "Ch216", 300))
+        Assert.Equal("Ch101", Ui(Function() CStr(TempScan.Module1.DsSetp1A.Tables("setp").Rows(100).Item(25)).Trim()))
+        Assert.Empty(window.Boxes)
+    End Sub
+
+    ' Downloads change the unit's set points: a channel uploaded afterwards brings them back.
+    <Fact>
+    Public Sub DownloadsOneChannelAndAllChannelsIntoTheUnit()
+        Connected()
+        Dim setp1 = TempScan.Module1.DsSetp1A.Tables("setp")
+        Ui(Sub()
+               setp1.Rows(5).Item(19) = -7
+               TempScan.Module1.SetpChanSelA = 5
+           End Sub)
+        window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(8))
+        Assert.True(WaitFor(Function() Not TempScan.Module1.downloading, 20))
+        Ui(Sub()
+               setp1.Rows(5).Item(19) = 0
+               setp1.Rows(150).Item(19) = 12.5
+           End Sub)
+        window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(6))
+        Assert.True(WaitFor(Function() CDbl(setp1.Rows(5).Item(19)) = -7, 10))
+        window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(9))
+        Assert.True(WaitFor(Function() Not TempScan.Module1.downloading, 300))
+        Ui(Sub()
+               setp1.Rows(150).Item(19) = 0
+               TempScan.Module1.SetpChanSelA = 150
+           End Sub)
+        window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(6))
+        Assert.True(WaitFor(Function() CDbl(setp1.Rows(150).Item(19)) = 12.5, 10))
+        Assert.Empty(window.Boxes)
+    End Sub
+
+    Private Function DataLines(file As String) As Integer
+        Return Ui(Function() If(IO.File.Exists(file), IO.File.ReadAllLines(file).Length - 1, 0))
+    End Function
+
+    ' The unit logs one history and one power record as it starts, and an alarm for each room
+    ' that starts out of its limits.
+    <Fact>
+    Public Sub HistoryPowerAndAlarmLogsUploadIntoTheirFilesAndClearInTheUnit()
+        Connected()
+        Dim history = TempScan.Module1.HisFileFolder & "Current History.csv", power = TempScan.Module1.PowFileFolder & "Current Power.csv", alarms = TempScan.Module1.AlmFileFolder & "Current Alarm.csv"
+        Dim before = {DataLines(history), DataLines(power), DataLines(alarms)}
+        Ui(Sub() window.Mdi.Page_item_set(3))
+        Ui(Sub() window.Mdi.BarButtonItemA23.EditValue = "Current History")
+        window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(14))
+        Assert.True(WaitFor(Function() DataLines(history) = before(0) + 1 AndAlso window.Mdi.BarButtonItemA14.Enabled, 10))
+        Ui(Sub() window.Mdi.Page_item_set(4))
+        window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(54))
+        Assert.True(WaitFor(Function() DataLines(power) = before(1) + 1 AndAlso window.Mdi.BarButtonItemA054.Enabled, 10))
+        Ui(Sub() window.Mdi.Page_item_set(5))
+        window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(90))
+        Assert.True(WaitFor(Function() DataLines(alarms) > before(2) AndAlso window.Mdi.BarButtonItemA090.Enabled, 10))
+        Assert.Empty(window.Boxes)
+
+        window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(20))
+        Assert.True(BoxShown("TempScan Data Logged Reset", 10))
+        window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(63))
+        Assert.True(BoxShown("TempScan Power Data Logged Reset", 10))
+        window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(94))
+        Assert.True(BoxShown("Alarms Reset", 10))
+        Ui(Sub() window.Mdi.Page_item_set(3))
+        window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(14))
+        Assert.True(BoxShown("No Data Logged", 10))
+        Ui(Sub() window.Mdi.Page_item_set(0))
+    End Sub
+
+    <Fact>
+    Public Sub LoadShedOrderIsConfirmedByTheUnit()
+        Connected()
+        Ui(Sub() window.Mdi.Page_item_set(2))
+        window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(10))
+        Assert.True(WaitFor(Function() TempScan.Module1.ChangingChanConName = 0 AndAlso TempScan.Module1.re_send_count = 0, 10))
+        Ui(Sub() window.Mdi.Page_item_set(0))
         Assert.Empty(window.Boxes)
     End Sub
 End Class
