@@ -4,7 +4,7 @@ Imports System.Reflection
 ' STA thread of its own, in a folder of its own holding copies of the shipped databases. Default
 ' form instances belong to their thread and Module1 is set up afresh, so each test class that takes
 ' this fixture gets a program of its own. Message boxes are answered Yes and their captions and texts
-' kept; the progress dialog FRMload is left to the program.
+' kept; the progress dialog FRMload and other threads' windows are left alone.
 Public Class TheProgram
     Implements IDisposable
     Public Mdi As TempScan.FRMmdi
@@ -28,7 +28,7 @@ Public Class TheProgram
                     GetType(TempScan.Module1).TypeInitializer.Invoke(Nothing, Nothing)
                     Dim answer As New Timer With {.Interval = 100}
                     AddHandler answer.Tick, Sub()
-                                                For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso TypeOf f IsNot TempScan.FRMload).ToList()
+                                                For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso Not f.InvokeRequired AndAlso TypeOf f IsNot TempScan.FRMload).ToList()
                                                     Boxes.Enqueue(dialog.Text)
                                                     Dim text = dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                                                     If text IsNot Nothing Then Texts.Enqueue(CStr(text.GetValue(dialog)))
