@@ -118,7 +118,7 @@ Module TempScanUnit
         If body <> "c" Then UploadCursor = 0
         Select Case body(0)
             Case "C"c
-                If body = "CONNECTK" Then Reply("015.000" & UnitId.ToString("00000") & "00001" & Now.ToString("dd/MM/yyyy HH:mm:ss").PadRight(22) & "TempScan")
+                If body = "CONNECTK" Then Reply("015.000" & UnitId.ToString("00000") & "00001" & Now.ToString("MM/dd/yyyy HH:mm:ss").PadRight(22) & "TempScan")
             Case "P"c
                 Reply(body.Substring(1) & "sret")
                 Try
@@ -251,7 +251,7 @@ Module TempScanUnit
     End Function
 
     Function StatusRecord() As String
-        Dim record As New Text.StringBuilder(Now.ToString("dd/MM/yyyy HH:mm:ss"))
+        Dim record As New Text.StringBuilder(Now.ToString("MM/dd/yyyy HH:mm:ss"))
         For ch = 0 To 199
             record.Append(Field(Temperature(ch), 6)).Append(If(Alarmed(ch), 1, 0))
         Next
@@ -281,7 +281,7 @@ Module TempScanUnit
     End Function
 
     Function PlantRecord() As String
-        Dim record As New Text.StringBuilder(Now.ToString("dd/MM/yyyy HH:mm:ss")), stages = Running()
+        Dim record As New Text.StringBuilder(Now.ToString("MM/dd/yyyy HH:mm:ss")), stages = Running()
         For n = 0 To 26
             record.Append(If(n < stages, "11000000", "00000000")).Append(Field(If(n < stages, 100, 0), 6)).Append("0")
         Next
@@ -295,15 +295,16 @@ Module TempScanUnit
     End Function
 
     Function CompScanRecord() As String
-        Dim record As New Text.StringBuilder(Now.ToString("dd/MM/yyyy HH:mm:ss")), stages = Running()
+        Dim record As New Text.StringBuilder(Now.ToString("MM/dd/yyyy HH:mm:ss")), stages = Running()
         For n = 0 To 26
             record.Append(Field(Pressure(0), 6)).Append(Field(Pressure(0) * 3, 6)).Append(Field(Pressure(0) + 150, 6)).Append(Field(If(n < stages, 850, 250), 6)).Append("0")
         Next
         Return record.ToString() & "compsc"
     End Function
 
+    ' Month first, as the program writes the dates of its own log files.
     Function DateHead(ByVal time As Date) As String
-        Return time.ToString("dd/MM/") & time.Year.ToString("000000") & time.ToString("HH:mm")
+        Return time.ToString("MM/dd/") & time.Year.ToString("000000") & time.ToString("HH:mm")
     End Function
 
     ' Every second: an alarm record for each room that has just gone into alarm, and every

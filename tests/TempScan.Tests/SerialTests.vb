@@ -1,11 +1,19 @@
 ' The jobs that talk to the TempScan unit, run from the program's main window against the unit's
 ' stand-in (stubs/TempScanUnit) on a socat pseudo-terminal pair. The licence stand-in keeps the
 ' Connect button disabled, so each test enables it itself before it clicks.
+<CollectionDefinition("Program")>
+Public Class ProgramCollection
+    Implements ICollectionFixture(Of SerialTests.MainWindow)
+End Class
+
+' The program runs once for every test class in the "Program" collection: a second main window
+' would attach a second receive handler to the one serial port.
+<Collection("Program")>
 Public Class SerialTests
-    Implements IClassFixture(Of SerialTests.MainWindow), IDisposable
+    Implements IDisposable
 
     ' The program's main window on its own STA thread, as the program starts it, in a folder of its
-    ' own. Message boxes are answered by closing them; their captions are kept.
+    ' own. Message boxes are answered with their first button (OK, Yes); their messages are kept.
     Public Class MainWindow
         Implements IDisposable
         Public Mdi As TempScan.FRMmdi
@@ -31,12 +39,7 @@ Public Class SerialTests
                     TempScan.Module1.PowFileFolder = CurDir() & "\DataLogFiles\Power\"
                     TempScan.Module1.AlmFileFolder = CurDir() & "\DataLogFiles\Alarm\"
                     Dim closer As New Timer With {.Interval = 100}
-                    AddHandler closer.Tick, Sub()
-                                                For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso TypeOf f IsNot TempScan.FRMload).ToList()
-                                                    Boxes.Enqueue(dialog.Text)
-                                                    dialog.Close()
-                                                Next
-                                            End Sub
+                    AddHandler closer.Tick, Sub() Answer()
                     closer.Start()
                     Mdi = TempScan.My.MyProject.Forms.FRMmdi
                     AddHandler Mdi.Shown, Sub() ready.Set()
@@ -51,6 +54,15 @@ Public Class SerialTests
             ui.Start()
             If Not ready.Wait(120000) Then Throw New TimeoutException("The main window did not open.")
             If failure IsNot Nothing Then Throw New InvalidOperationException("The main window did not open.", failure)
+        End Sub
+
+        Private Sub Answer()
+            Dim field = Function(box As Form, name As String) box.GetType().GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(box)
+            For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso TypeOf f IsNot TempScan.FRMload).ToList()
+                Boxes.Enqueue(If(field(box, "msgbox_text"), box.Text))
+                Dim buttons = TryCast(field(box, "buttons"), Button())
+                If buttons IsNot Nothing AndAlso buttons.Length > 0 AndAlso buttons(0) IsNot Nothing Then buttons(0).PerformClick() Else box.Close()
+            Next
         End Sub
 
         Public Sub Dispose() Implements IDisposable.Dispose
@@ -68,6 +80,8 @@ Public Class SerialTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        ' A click reaches the button once no dialog holds the window.
+        WaitFor(Function() Connect().DisConnectTempScanA.CanSelect, 10)
         Ui(Sub()
                If TempScan.Module1.SPA.IsOpen Then Connect().DisConnectTempScanA.PerformClick()
            End Sub)
@@ -95,9 +109,14 @@ Public Class SerialTests
         Return True
     End Function
 
-    Private Function BoxShown(caption As String, seconds As Integer) As Boolean
-        Return WaitFor(Function() window.Boxes.Contains(caption), seconds)
-    End Function
+    ' A transfer is over once its progress dialog has let go of the main window.
+    Private Sub Settled()
+        Soon(Function() window.Mdi.Enabled, 10)
+    End Sub
+
+    Private Sub Soon(condition As Func(Of Boolean), seconds As Integer)
+        Assert.True(WaitFor(condition, seconds), "Message boxes: " & String.Join(" | ", window.Boxes))
+    End Sub
 
     Private Function Connect() As TempScan.FRMConnect
         Return Application.OpenForms.OfType(Of TempScan.FRMConnect)().First()
@@ -114,10 +133,10 @@ Public Class SerialTests
         Loop
         If unitId.HasValue Then
             Dim build = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory.TrimEnd(Path.DirectorySeparatorChar)).Parent
-            Dim unit = Path.Combine(build.Parent.Parent.Parent.Parent.Parent.FullName, "stubs", "TempScanUnit", "bin", build.Name, "net48", "TempScanUnit.exe")
+            Dim unit = Path.Combine(build.Parent.Parent.Parent.Parent.FullName, "stubs", "TempScanUnit", "bin", build.Name, "net48", "TempScanUnit.exe")
             Dim p = Process.Start(New ProcessStartInfo("mono", """" & unit & """ " & link & "-unit " & unitId & " " & logSeconds) With {.UseShellExecute = False, .RedirectStandardOutput = True})
             started.Add(p)
-            p.StandardOutput.ReadLine()
+            Assert.StartsWith("TempScan unit", p.StandardOutput.ReadLine())
             Threading.Tasks.Task.Run(Function() p.StandardOutput.ReadToEnd())
         End If
         Ui(Sub()
@@ -136,7 +155,7 @@ Public Class SerialTests
     Private Sub Connected()
         StartLine(1)
         ClickConnect()
-        Assert.True(WaitFor(Function() TempScan.Module1.TempScanConA, 10))
+        Soon(Function() TempScan.Module1.TempScanConA AndAlso Connect().ConnectStatusA.Text = "CONNECTED", 10)
     End Sub
 
     <Fact>
@@ -154,22 +173,22 @@ Public Class SerialTests
     Public Sub RefusesAnotherUnitAndGivesUpWhenNoUnitAnswers()
         StartLine(2)
         ClickConnect()
-        Assert.True(BoxShown("TempScan ID Wrong", 10))
-        Assert.True(WaitFor(Function() Not TempScan.Module1.SPA.IsOpen, 5))
+        Soon(Function() window.Boxes.Any(Function(b) b.Contains("does Not match")), 10)
+        Soon(Function() Not TempScan.Module1.SPA.IsOpen, 5)
         StartLine(Nothing)
         ClickConnect()
-        Assert.True(BoxShown("No TempScan", 25))
+        Soon(Function() window.Boxes.Any(Function(b) b.Contains("failed to connect")), 25)
         Assert.False(TempScan.Module1.TempScanConA)
-        Assert.True(WaitFor(Function() Not TempScan.Module1.SPA.IsOpen, 5))
+        Soon(Function() Not TempScan.Module1.SPA.IsOpen, 5)
     End Sub
 
     <Fact>
     Public Sub RoomStatusAndMultiTempRoomsFillFromStatusPolls()
         Connected()
         Ui(Sub() window.Mdi.Page_item_set(6))
-        Assert.True(WaitFor(Function() CStr(window.Mdi.BarButtonItemA116.EditValue) Like "##/##/#### ##:##:##", 15))
+        Soon(Function() CStr(window.Mdi.BarButtonItemA116.EditValue) Like "##/##/#### ##:##:##", 15)
         Ui(Sub() window.Mdi.Page_item_set(7))
-        Assert.True(WaitFor(Function() CStr(window.Mdi.BarButtonItemA117.EditValue) Like "##/##/#### ##:##:##", 15))
+        Soon(Function() CStr(window.Mdi.BarButtonItemA117.EditValue) Like "##/##/#### ##:##:##", 15)
         Ui(Sub() window.Mdi.Page_item_set(0))
     End Sub
 
@@ -180,14 +199,16 @@ Public Class SerialTests
         Ui(Sub()
                TempScan.Module1.SetpChanSelA = 3
                TempScan.Module1.CtlNameSpinEnter = setp.SpinEditA0017
+               TempScan.Module1.CtlNameSpinLeave = setp.SpinEditA0017
                TempScan.Module1.OldValue = setp.SpinEditA0017.Text
                setp.SpinEditA0017.EditValue = -2.5D
                setp.SpinEditUpdate(17, setp.SpinEditA0017)
            End Sub)
-        Assert.True(WaitFor(Function() TempScan.Module1.ChangingChanConName = 0 AndAlso TempScan.Module1.re_send_count = 0, 5))
+        Soon(Function() TempScan.Module1.ChangingChanConName = 0 AndAlso TempScan.Module1.re_send_count = 0, 5)
         Ui(Sub() TempScan.Module1.DsSetp1A.Tables("setp").Rows(3).Item(19) = 0)
         window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(6))
-        Assert.True(WaitFor(Function() CDbl(TempScan.Module1.DsSetp1A.Tables("setp").Rows(3).Item(19)) = -2.5, 10))
+        Soon(Function() CDbl(TempScan.Module1.DsSetp1A.Tables("setp").Rows(3).Item(19)) = -2.5, 10)
+        Settled()
         Assert.Empty(window.Boxes)
     End Sub
 
@@ -195,8 +216,8 @@ Public Class SerialTests
     Public Sub CompressorAndCondenserStatusFillsFromPlantPolls()
         Connected()
         Ui(Sub() window.Mdi.Page_item_set(8))
-        Assert.True(WaitFor(Function() CStr(window.Mdi.BarButtonItemA118.EditValue) Like "##/##/#### ##:##:##", 15))
-        Assert.True(WaitFor(Function() window.Mdi.BarStaticItem13.Caption = "CompScans Updated", 15))
+        Soon(Function() CStr(window.Mdi.BarButtonItemA118.EditValue) Like "##/##/#### ##:##:##", 15)
+        Soon(Function() window.Mdi.BarStaticItem13.Caption = "CompScans Updated", 15)
         Ui(Sub() window.Mdi.Page_item_set(0))
     End Sub
 
@@ -205,7 +226,8 @@ Public Class SerialTests
         Connected()
         Ui(Sub() TempScan.Module1.DsSetp1A.Tables("setp").Rows(215).Item(25) = "")
         window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(7))
-        Assert.True(WaitFor(Function() CStr(TempScan.Module1.DsSetp1A.Tables("setp").Rows(215).Item(25)).Trim() = "Ch216", 300))
+        Soon(Function() CStr(TempScan.Module1.DsSetp1A.Tables("setp").Rows(215).Item(25)).Trim() = "Ch216", 300)
+        Settled()
         Assert.Equal("Ch101", Ui(Function() CStr(TempScan.Module1.DsSetp1A.Tables("setp").Rows(100).Item(25)).Trim()))
         Assert.Empty(window.Boxes)
     End Sub
@@ -220,21 +242,25 @@ Public Class SerialTests
                TempScan.Module1.SetpChanSelA = 5
            End Sub)
         window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(8))
-        Assert.True(WaitFor(Function() Not TempScan.Module1.downloading, 20))
+        Soon(Function() Not TempScan.Module1.downloading, 20)
+        Settled()
         Ui(Sub()
                setp1.Rows(5).Item(19) = 0
                setp1.Rows(150).Item(19) = 12.5
            End Sub)
         window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(6))
-        Assert.True(WaitFor(Function() CDbl(setp1.Rows(5).Item(19)) = -7, 10))
+        Soon(Function() CDbl(setp1.Rows(5).Item(19)) = -7, 10)
+        Settled()
         window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(9))
-        Assert.True(WaitFor(Function() Not TempScan.Module1.downloading, 300))
+        Soon(Function() Not TempScan.Module1.downloading, 300)
+        Settled()
         Ui(Sub()
                setp1.Rows(150).Item(19) = 0
                TempScan.Module1.SetpChanSelA = 150
            End Sub)
         window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(6))
-        Assert.True(WaitFor(Function() CDbl(setp1.Rows(150).Item(19)) = 12.5, 10))
+        Soon(Function() CDbl(setp1.Rows(150).Item(19)) = 12.5, 10)
+        Settled()
         Assert.Empty(window.Boxes)
     End Sub
 
@@ -252,24 +278,28 @@ Public Class SerialTests
         Ui(Sub() window.Mdi.Page_item_set(3))
         Ui(Sub() window.Mdi.BarButtonItemA23.EditValue = "Current History")
         window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(14))
-        Assert.True(WaitFor(Function() DataLines(history) = before(0) + 1 AndAlso window.Mdi.BarButtonItemA14.Enabled, 10))
+        Soon(Function() DataLines(history) = before(0) + 1 AndAlso window.Mdi.BarButtonItemA14.Enabled, 10)
+        Assert.Matches(" \d{1,2}:\d\d:00 [AP]M,1,", File.ReadAllLines(history).Last())
         Ui(Sub() window.Mdi.Page_item_set(4))
         window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(54))
-        Assert.True(WaitFor(Function() DataLines(power) = before(1) + 1 AndAlso window.Mdi.BarButtonItemA054.Enabled, 10))
+        Soon(Function() DataLines(power) = before(1) + 1 AndAlso window.Mdi.BarButtonItemA054.Enabled, 10)
         Ui(Sub() window.Mdi.Page_item_set(5))
         window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(90))
-        Assert.True(WaitFor(Function() DataLines(alarms) > before(2) AndAlso window.Mdi.BarButtonItemA090.Enabled, 10))
+        Soon(Function() DataLines(alarms) > before(2) AndAlso window.Mdi.BarButtonItemA090.Enabled, 10)
         Assert.Empty(window.Boxes)
 
         window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(20))
-        Assert.True(BoxShown("TempScan Data Logged Reset", 10))
+        Soon(Function() window.Boxes.Any(Function(b) b.Contains("All data logged in the Tempscan has been reset")), 10)
         window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(63))
-        Assert.True(BoxShown("TempScan Power Data Logged Reset", 10))
+        Soon(Function() window.Boxes.Any(Function(b) b.Contains("All power data logged in the Tempscan has been reset")), 10)
         window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(94))
-        Assert.True(BoxShown("Alarms Reset", 10))
+        Soon(Function() window.Boxes.Any(Function(b) b.Contains("The Alarm or Alarms have been reset")), 10)
         Ui(Sub() window.Mdi.Page_item_set(3))
+        Dim uploaded = DataLines(history)
+        Ui(Sub() TempScan.Module1.Uploading = 0)
         window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(14))
-        Assert.True(BoxShown("No Data Logged", 10))
+        Soon(Function() TempScan.Module1.Uploading = 1 AndAlso window.Mdi.BarButtonItemA14.Enabled, 10)
+        Assert.Equal(uploaded, DataLines(history))
         Ui(Sub() window.Mdi.Page_item_set(0))
     End Sub
 
@@ -278,7 +308,7 @@ Public Class SerialTests
         Connected()
         Ui(Sub() window.Mdi.Page_item_set(2))
         window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(10))
-        Assert.True(WaitFor(Function() TempScan.Module1.ChangingChanConName = 0 AndAlso TempScan.Module1.re_send_count = 0, 10))
+        Soon(Function() TempScan.Module1.ChangingChanConName = 0 AndAlso TempScan.Module1.re_send_count = 0, 10)
         Ui(Sub() window.Mdi.Page_item_set(0))
         Assert.Empty(window.Boxes)
     End Sub
