@@ -9,6 +9,17 @@ Namespace DevExpress.XtraEditors
     Public Class XtraForm
         Inherits Form
         Public Shadows ReadOnly Property [Appearance] As New AppearanceObject
+        Private ending As Boolean
+
+        ' Hiding a dialog ends it, as on Windows; Mono's Hide alone leaves the other windows disabled.
+        Protected Overrides Sub SetVisibleCore(value As Boolean)
+            If Not value AndAlso Modal AndAlso Not ending Then
+                ending = True
+                DialogResult = DialogResult.Cancel
+                ending = False
+            End If
+            MyBase.SetVisibleCore(value)
+        End Sub
     End Class
 
     Public Class XtraMessageBox

@@ -4,13 +4,14 @@ Imports System.Reflection
 ' STA thread of its own, in a folder of its own holding copies of the shipped databases. Default
 ' form instances belong to their thread and Module1 is set up afresh, so each test class that takes
 ' this fixture gets a program of its own. Message boxes are answered Yes and their captions and texts
-' kept; the progress dialog FRMload and other threads' windows are left alone.
+' kept; the progress dialog FRMload is left to the program.
 Public Class TheProgram
     Implements IDisposable
     Public Mdi As TempScan.FRMmdi
     Public ReadOnly Boxes As New Concurrent.ConcurrentQueue(Of String)
     Public ReadOnly Texts As New Concurrent.ConcurrentQueue(Of String)
     Public ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "ts-" & Guid.NewGuid().ToString("N"))
+    Private answer As Timer
 
     Public Sub New()
         Directory.CreateDirectory(Folder)
@@ -25,10 +26,10 @@ Public Class TheProgram
             Sub()
                 Try
                     Directory.SetCurrentDirectory(Folder)
-                    GetType(TempScan.Module1).TypeInitializer.Invoke(Nothing, Nothing)
-                    Dim answer As New Timer With {.Interval = 100}
+                    ResetModule1()
+                    answer = New Timer With {.Interval = 100}
                     AddHandler answer.Tick, Sub()
-                                                For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso Not f.InvokeRequired AndAlso TypeOf f IsNot TempScan.FRMload).ToList()
+                                                For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso TypeOf f IsNot TempScan.FRMload).ToList()
                                                     Boxes.Enqueue(dialog.Text)
                                                     Dim text = dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                                                     If text IsNot Nothing Then Texts.Enqueue(CStr(text.GetValue(dialog)))
@@ -51,6 +52,17 @@ Public Class TheProgram
         If failure IsNot Nothing Then Throw New InvalidOperationException("The main window did not open.", failure)
         Do While Boxes.TryDequeue(Nothing) OrElse Texts.TryDequeue(Nothing)
         Loop
+    End Sub
+
+    ' Module1 is set up afresh, as at a first start (FRMmdi_Load adds to its column lists): once the
+    ' runtime has set it up, its initializer runs again.
+    Private Shared Sub ResetModule1()
+        If TempScan.Module1.setpF1A <> "" Then GetType(TempScan.Module1).TypeInitializer.Invoke(Nothing, Nothing)
+        TempScan.Module1.DbSourceTempSansA = "Data Source = " & CurDir() & "\tempscan.accdb"
+        TempScan.Module1.DbSourceTempSanCurrentA = "Data Source = " & CurDir()
+        TempScan.Module1.HisFileFolder = CurDir() & "\DataLogFiles\History\"
+        TempScan.Module1.PowFileFolder = CurDir() & "\DataLogFiles\Power\"
+        TempScan.Module1.AlmFileFolder = CurDir() & "\DataLogFiles\Alarm\"
     End Sub
 
     ''' <summary>Runs steps on the program's own thread, as a user's clicks run.</summary>
@@ -79,6 +91,7 @@ Public Class TheProgram
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Ui(Sub()
+               answer.Dispose()
                If TempScan.Module1.SPA.IsOpen Then TempScan.Module1.SPA.Close()
                TempScan.Module1.DsConnectionTempCurrentA.Close()
                TempScan.Module1.DsConnectionTempNamesA.Close()
