@@ -54,10 +54,11 @@ Public Class TheProgram
         Loop
     End Sub
 
-    ' Module1 is set up afresh, as at a first start (FRMmdi_Load adds to its column lists): once the
-    ' runtime has set it up, its initializer runs again.
+    ' Module1 is set up afresh, as at a first start (FRMmdi_Load adds to its column lists, other tests
+    ' fill its tables): once the runtime has set it up, its initializer runs again.
     Private Shared Sub ResetModule1()
-        If TempScan.Module1.setpF1A <> "" Then GetType(TempScan.Module1).TypeInitializer.Invoke(Nothing, Nothing)
+        TempScan.Module1.setpF1A = ""
+        GetType(TempScan.Module1).TypeInitializer.Invoke(Nothing, Nothing)
         TempScan.Module1.DbSourceTempSansA = "Data Source = " & CurDir() & "\tempscan.accdb"
         TempScan.Module1.DbSourceTempSanCurrentA = "Data Source = " & CurDir()
         TempScan.Module1.HisFileFolder = CurDir() & "\DataLogFiles\History\"
