@@ -409,7 +409,7 @@ Partial Public Class FRMmdi
         DaGenInfoA.Update(DsGenInfoA, "GenInfo")
     End Sub
 
-    Private Sub BarButtonItemA076Edit_CloseUp(sender As Object, e As DevExpress.XtraEditors.Controls.CloseUpEventArgs)
+    Private Sub BarButtonItemA076Edit_CloseUp(sender As Object, e As DevExpress.XtraEditors.Controls.CloseUpEventArgs) Handles BarButtonItemA076Edit.CloseUp
         ' The new value is stored on the item before the pair is read. The first argument always
         ' comes from A077 and the second from A076, whichever of the two closed.
         BarButtonItemA076.EditValue = e.Value
@@ -418,14 +418,14 @@ Partial Public Class FRMmdi
         FRMHistory.UpdateAboveBelow(NewVal2, NewVal)
     End Sub
 
-    Private Sub BarButtonItemA077Edit_CloseUp(sender As Object, e As DevExpress.XtraEditors.Controls.CloseUpEventArgs)
+    Private Sub BarButtonItemA077Edit_CloseUp(sender As Object, e As DevExpress.XtraEditors.Controls.CloseUpEventArgs) Handles BarButtonItemA077Edit.CloseUp
         BarButtonItemA077.EditValue = e.Value
         Dim NewVal2 As Decimal = Convert.ToInt32(e.Value)
         Dim NewVal As Decimal = BarButtonItemA076.EditValue
         FRMHistory.UpdateAboveBelow(NewVal2, NewVal)
     End Sub
 
-    Private Sub BarButtonItemA072Edit_CloseUp(sender As Object, e As DevExpress.XtraEditors.Controls.CloseUpEventArgs)
+    Private Sub BarButtonItemA072Edit_CloseUp(sender As Object, e As DevExpress.XtraEditors.Controls.CloseUpEventArgs) Handles BarButtonItemA072Edit.CloseUp
         ' Same order for power: the first argument always comes from A073 and the second from
         ' A072.
         BarButtonItemA072.EditValue = e.Value
@@ -434,7 +434,7 @@ Partial Public Class FRMmdi
         FrmPower.UpdateAboveBelow(NewVal2, NewVal)
     End Sub
 
-    Private Sub BarButtonItemA073Edit_CloseUp(sender As Object, e As DevExpress.XtraEditors.Controls.CloseUpEventArgs)
+    Private Sub BarButtonItemA073Edit_CloseUp(sender As Object, e As DevExpress.XtraEditors.Controls.CloseUpEventArgs) Handles BarButtonItemA073Edit.CloseUp
         BarButtonItemA073.EditValue = e.Value
         Dim NewVal2 As Decimal = Convert.ToInt32(e.Value)
         Dim NewVal As Decimal = Convert.ToDecimal(BarButtonItemA072.EditValue)

@@ -379,14 +379,17 @@ Namespace DevExpress.XtraBars
         End Sub
 
         Private Sub ComboCommitted(cb As ComboBox)
+            Dim v As Object
             If Kind() = "RepositoryItemLookUpEdit" Then
-                Dim v As Object = If(cb.ValueMember = "", cb.Text, cb.SelectedValue)
-                Dim e As Object = Activator.CreateInstance(GetType(Global.DevExpress.XtraEditors.Controls.CloseUpEventArgs), v)
-                RaiseOf(_edit, "CloseUp", cb, e)
-                Commit(e.Value)
+                v = If(cb.ValueMember = "", cb.Text, cb.SelectedValue)
             ElseIf cb.SelectedItem IsNot Nothing Then
-                Commit(CType(cb.SelectedItem, ComboEntry).Value)
+                v = CType(cb.SelectedItem, ComboEntry).Value
+            Else
+                Return
             End If
+            Dim e As Object = Activator.CreateInstance(GetType(Global.DevExpress.XtraEditors.Controls.CloseUpEventArgs), v)
+            RaiseOf(_edit, "CloseUp", cb, e)
+            Commit(e.Value)
         End Sub
 
         ' Shows EditValue in an editor made by CreateEditor.

@@ -130,6 +130,7 @@ Namespace DevExpress.XtraEditors.Repository
         Public ReadOnly Property [Items] As New ItemCollection(Of Object)
         Public Property [Sorted] As Boolean
         Public Property [TextEditStyle] As TextEditStyles
+        Public Event [CloseUp](sender As Object, e As CloseUpEventArgs)
 
         Public Sub New()
             AddHandler Items.Changed, AddressOf OnChanged
