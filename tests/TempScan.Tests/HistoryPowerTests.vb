@@ -16,6 +16,10 @@ Public Class HistoryPowerTests
         ribbon.SelectedPage = ribbon.Pages.First(Function(p) p.Text = name)
     End Sub
 
+    Private Shared Function Descendants(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(child) {child}.Concat(Descendants(child)))
+    End Function
+
     Private Shared Function Column(grid As DevExpress.XtraGrid.Views.Grid.GridView, field As String) As String()
         Return Enumerable.Range(0, grid.RowCount).Select(Function(r) CStr(grid.GetRowCellValue(r, field))).ToArray()
     End Function
@@ -51,6 +55,22 @@ Public Class HistoryPowerTests
                 Next
                 Dim range = history.ChartHistoryA.Diagram.AxisY.WholeRange
                 Assert.Equal({18.0, 22.25}, {range.MinValue, range.MaxValue})
+
+                ' Above (A076), picked in its ribbon list: the grid is drawn again, the cells over it
+                ' in the high colour.
+                Dim cells = history.GridHistoryA.Controls.OfType(Of DataGridView)().Single(), redrawn = False
+                AddHandler cells.Invalidated, Sub() redrawn = True
+                Dim picker = Descendants(window.Mdi.ribbonControl1).First(Function(c) c.Tag Is window.Mdi.BarButtonItemA076).Controls.OfType(Of ComboBox)().Single()
+                GetType(ComboBox).GetMethod("OnDropDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(picker, {EventArgs.Empty})
+                picker.SelectedIndex = picker.Items.Cast(Of Object)().ToList().FindIndex(Function(i) i.ToString() = "21")
+                GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(picker, {EventArgs.Empty})
+                Assert.True(redrawn)
+                Assert.Equal(21.0, CDbl(window.Mdi.BarButtonItemA076.EditValue))
+                Dim colours As New List(Of Drawing.Color)
+                AddHandler grid.RowCellStyle, Sub(s, e) If e.Column.FieldName = "Ch001" Then colours.Add(e.Appearance.ForeColor)
+                Dim shown = Enumerable.Range(0, 3).Select(Function(r) cells.Rows(r).Cells(3).FormattedValue).ToList()
+                Dim high = Drawing.Color.FromArgb(CInt(TempScan.Module1.DsGenInfoA.Tables("GenInfo").Rows(1)(20)))
+                Assert.Equal({False, True, True}, colours.Select(Function(c) c = high))
             End Sub)
         Assert.Empty(window.Boxes)
     End Sub
