@@ -20,6 +20,22 @@ Namespace DevExpress.XtraEditors
             End If
             MyBase.SetVisibleCore(value)
         End Sub
+
+        ' Disposing a dialog ends it too. Mono would leave ShowDialog waiting forever when that happens
+        ' before its loop has started (replies are handled while the dialog is being shown), so the
+        ' dialog ends first and is disposed once it has let go.
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing AndAlso Modal Then
+                DialogResult = DialogResult.Cancel
+                Dim later As New Timer With {.Interval = 1, .Enabled = True}
+                AddHandler later.Tick, Sub()
+                                           later.Dispose()
+                                           Dispose()
+                                       End Sub
+                Return
+            End If
+            MyBase.Dispose(disposing)
+        End Sub
     End Class
 
     Public Class XtraMessageBox

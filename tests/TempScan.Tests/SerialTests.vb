@@ -37,9 +37,9 @@ Public Class SerialTests
         Return window.WaitFor(condition, seconds)
     End Function
 
-    ' A transfer is over once its progress dialog has let go of the main window.
+    ' A transfer is over once its progress dialog has let go of the main window and ended.
     Private Sub Settled()
-        Soon(Function() window.Mdi.Enabled, 10)
+        Soon(Function() window.Mdi.Enabled AndAlso Application.OpenForms.OfType(Of TempScan.FRMload)().All(Function(f) Not f.Modal), 10)
     End Sub
 
     Private Sub Soon(condition As Func(Of Boolean), seconds As Integer)

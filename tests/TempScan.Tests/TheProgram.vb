@@ -12,6 +12,7 @@ Public Class TheProgram
     Public ReadOnly Texts As New Concurrent.ConcurrentQueue(Of String)
     Public ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "ts-" & Guid.NewGuid().ToString("N"))
     Private answer As Timer
+    Private program As Threading.Thread
 
     Public Sub New()
         Directory.CreateDirectory(Folder)
@@ -22,7 +23,7 @@ Public Class TheProgram
             Directory.CreateDirectory(Path.Combine(Folder, "DataLogFiles", log))
         Next
         Dim ready As New Threading.ManualResetEventSlim(), failure As Exception = Nothing
-        Dim ui As New Threading.Thread(
+        program = New Threading.Thread(
             Sub()
                 Try
                     Directory.SetCurrentDirectory(Folder)
@@ -45,9 +46,9 @@ Public Class TheProgram
                     ready.Set()
                 End Try
             End Sub)
-        ui.SetApartmentState(Threading.ApartmentState.STA)
-        ui.IsBackground = True
-        ui.Start()
+        program.SetApartmentState(Threading.ApartmentState.STA)
+        program.IsBackground = True
+        program.Start()
         If Not ready.Wait(120000) Then Throw New TimeoutException("The main window did not open.")
         If failure IsNot Nothing Then Throw New InvalidOperationException("The main window did not open.", failure)
         Do While Boxes.TryDequeue(Nothing) OrElse Texts.TryDequeue(Nothing)
@@ -96,7 +97,13 @@ Public Class TheProgram
                If TempScan.Module1.SPA.IsOpen Then TempScan.Module1.SPA.Close()
                TempScan.Module1.DsConnectionTempCurrentA.Close()
                TempScan.Module1.DsConnectionTempNamesA.Close()
+               ' A dialog still open would keep the thread in its own loop, taking the display's
+               ' events from the tests that follow.
+               For Each open In Application.OpenForms.Cast(Of Form)().ToList()
+                   open.Dispose()
+               Next
                Application.ExitThread()
            End Sub)
+        If Not program.Join(20000) Then Throw New TimeoutException("The program's thread did not end.")
     End Sub
 End Class
