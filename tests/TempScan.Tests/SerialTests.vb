@@ -37,9 +37,10 @@ Public Class SerialTests
         Return window.WaitFor(condition, seconds)
     End Function
 
-    ' A transfer is over once its progress dialog has let go of the main window and ended.
+    ' A transfer is over once its progress dialog has let go of the main window and its loop has
+    ' ended (Mono's ends a message after the dialog hides).
     Private Sub Settled()
-        Soon(Function() window.Mdi.Enabled AndAlso Application.OpenForms.OfType(Of TempScan.FRMload)().All(Function(f) Not f.Modal), 10)
+        Soon(Function() window.Mdi.Enabled AndAlso Not TempScan.My.MyProject.Forms.FRMload.Modal, 10)
     End Sub
 
     Private Sub Soon(condition As Func(Of Boolean), seconds As Integer)
@@ -207,13 +208,16 @@ Public Class SerialTests
         Ui(Sub() window.Mdi.BarButtonItemA23.EditValue = "Current History")
         window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(14))
         Soon(Function() DataLines(history) = before(0) + 1 AndAlso window.Mdi.BarButtonItemA14.Enabled, 10)
+        Settled()
         Assert.Matches(" \d{1,2}:\d\d:00 [AP]M,1,", File.ReadAllLines(history).Last())
         Ui(Sub() window.Mdi.Page_item_set(4))
         window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(54))
         Soon(Function() DataLines(power) = before(1) + 1 AndAlso window.Mdi.BarButtonItemA054.Enabled, 10)
+        Settled()
         Ui(Sub() window.Mdi.Page_item_set(5))
         window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(90))
         Soon(Function() DataLines(alarms) > before(2) AndAlso window.Mdi.BarButtonItemA090.Enabled, 10)
+        Settled()
         Assert.Empty(window.Texts)
 
         window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(20))
@@ -227,6 +231,7 @@ Public Class SerialTests
         Ui(Sub() TempScan.Module1.Uploading = 0)
         window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(14))
         Soon(Function() TempScan.Module1.Uploading = 1 AndAlso window.Mdi.BarButtonItemA14.Enabled, 10)
+        Settled()
         Assert.Equal(uploaded, DataLines(history))
         Ui(Sub() window.Mdi.Page_item_set(0))
     End Sub
