@@ -48,7 +48,7 @@ Public Class SerialTests
     End Sub
 
     Private Function Connect() As TempScan.FRMConnect
-        Return Application.OpenForms.OfType(Of TempScan.FRMConnect)().First()
+        Return window.Part(Of TempScan.FRMConnect)("FRMConnect")
     End Function
 
     ' A socat line, with the unit on its far end when an ID is given, and the program's selected

@@ -56,9 +56,8 @@ Public Class TheProgram
     End Sub
 
     ' Module1 is set up afresh, as at a first start (FRMmdi_Load adds to its column lists, other tests
-    ' fill its tables): once the runtime has set it up, its initializer runs again.
+    ' fill its tables): its initializer runs again.
     Private Shared Sub ResetModule1()
-        TempScan.Module1.setpF1A = ""
         GetType(TempScan.Module1).TypeInitializer.Invoke(Nothing, Nothing)
         TempScan.Module1.DbSourceTempSansA = "Data Source = " & CurDir() & "\tempscan.accdb"
         TempScan.Module1.DbSourceTempSanCurrentA = "Data Source = " & CurDir()
@@ -97,13 +96,9 @@ Public Class TheProgram
                If TempScan.Module1.SPA.IsOpen Then TempScan.Module1.SPA.Close()
                TempScan.Module1.DsConnectionTempCurrentA.Close()
                TempScan.Module1.DsConnectionTempNamesA.Close()
-               ' A dialog still open would keep the thread in its own loop, taking the display's
-               ' events from the tests that follow.
-               For Each open In Application.OpenForms.Cast(Of Form)().ToList()
-                   open.Dispose()
-               Next
                Application.ExitThread()
            End Sub)
+        ' A thread left running would take the display's events from the tests that follow.
         If Not program.Join(20000) Then Throw New TimeoutException("The program's thread did not end.")
     End Sub
 End Class
