@@ -19,7 +19,7 @@ Namespace DevExpress.XtraGrid
         Inherits Control
         Implements ISupportInitialize
 
-        Friend ReadOnly Grid As New DataGridView With {.Dock = DockStyle.Fill, .AllowUserToAddRows = False,
+        Friend ReadOnly Grid As DataGridView = New SameWhenDisabledGrid With {.Dock = DockStyle.Fill, .AllowUserToAddRows = False,
             .AllowUserToDeleteRows = False, .MultiSelect = False, .BackgroundColor = SystemColors.Window}
         Private _dataSource As Object
         Private _mainView As GridView
@@ -27,6 +27,26 @@ Namespace DevExpress.XtraGrid
         Public Sub New()
             Controls.Add(Grid)
         End Sub
+
+        ''' <summary>A grid looks the same enabled or not, so it is not drawn again because Enabled
+        ''' changed (Mono's OnEnabledChanged refreshes, and each dialog switches every open form).</summary>
+        Private Class SameWhenDisabledGrid
+            Inherits DataGridView
+            Private _enabledChanging As Boolean
+
+            Protected Overrides Sub OnEnabledChanged(e As EventArgs)
+                _enabledChanging = True
+                Try
+                    MyBase.OnEnabledChanged(e)
+                Finally
+                    _enabledChanging = False
+                End Try
+            End Sub
+
+            Public Overrides Sub Refresh()
+                If Not _enabledChanging Then MyBase.Refresh()
+            End Sub
+        End Class
 
         Public Property DataMember As String
         ''' <summary>A DataTable, or Nothing / DBNull.Value to clear the grid.</summary>
