@@ -536,13 +536,16 @@ Namespace DevExpress.XtraEditors
         Public Property [ToolTip] As String
         Public Property [ToolTipTitle] As String
         Public ReadOnly Property [Properties] As New RepositoryItemColorPickEdit
+        ' The colour as given, Color.Empty included (the button's BackColor reads Empty back as its default).
+        Private _color As Color
 
         Public Property [Color] As Color
             Get
-                Return BackColor
+                Return _color
             End Get
             Set(value As Color)
-                If value = BackColor Then Return
+                If value = _color Then Return
+                _color = value
                 BackColor = value
                 If Not Properties.IsLoading Then RaiseEvent EditValueChanged(Me, EventArgs.Empty)
             End Set

@@ -167,6 +167,49 @@ Public Class StatusTests
     End Sub
 
     <Fact>
+    Public Sub PanelPlacedOnPageEightAfterARoomPanelEditIsDrawnWithItsTextApartFromItsFill()
+        RunSta(Sub()
+                   LoadUnit()
+                   Directory.SetCurrentDirectory(Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "ts-" & Guid.NewGuid().ToString("N"))).FullName)
+                   RibbonPageOpen = 6
+                   DiagramRightClick = False
+                   DonePanelSetup = False
+                   ShapetoUse = 0
+                   Dim forms = TempScan.My.MyProject.Forms
+                   forms.FrmStatusRA.Show()
+                   forms.FrmStatusRA.Timer1.Enabled = False
+                   forms.FrmStatusRA.UnLockPanels()
+                   Dim ok As New System.Windows.Forms.Timer With {.Interval = 200}
+                   AddHandler ok.Tick, Sub()
+                                           For Each panel In Application.OpenForms.OfType(Of TempScan.FrmPanel)().Where(Function(f) f.Visible).ToList()
+                                               panel.SimpleButton1.PerformClick()
+                                           Next
+                                       End Sub
+                   ok.Start()
+                   forms.FrmStatusRA.PlacePanel()
+                   ' A right-click edits the room panel; the edit closes FrmPanel, so page 8 gets a fresh one.
+                   GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(forms.FrmStatusRA.DiagramControl1, {New MouseEventArgs(MouseButtons.Right, 1, 100, 200, 0)})
+                   Assert.False(DiagramRightClick)
+                   RibbonPageOpen = 8
+                   DsGenInfoA.Tables(0).Rows(12)(1) = 1
+                   forms.FrmStatusCA.Show()
+                   forms.FrmStatusCA.PlacePanel()
+                   ok.Dispose()
+                   Dim diagram = forms.FrmStatusCA.DiagramControl1
+                   Assert.Equal(1, diagram.Items.Count)
+                   ' FrmPanel places its panel at (10, 150), 200 by 100.
+                   Using shot As New Drawing.Bitmap(diagram.Width, diagram.Height)
+                       diagram.DrawToBitmap(shot, New Drawing.Rectangle(0, 0, shot.Width, shot.Height))
+                       Dim fill = shot.GetPixel(25, 160)
+                       Dim inside = From x In Enumerable.Range(20, 180) From y In Enumerable.Range(160, 80) Select shot.GetPixel(x, y)
+                       Assert.Contains(inside, Function(c) c <> fill)
+                   End Using
+                   forms.FrmStatusCA.Dispose()
+                   forms.FrmStatusRA.Dispose()
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub CompressorRepliesFillTheStandardCompScanAndPanelViews()
         RunSta(Sub()
                    LoadUnit()
