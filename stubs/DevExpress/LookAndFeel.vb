@@ -6,7 +6,8 @@ Namespace DevExpress.LookAndFeel
             If container IsNot Nothing Then container.Add(Me)
         End Sub
         Public Property [EnableBonusSkins] As Boolean
-        Public ReadOnly Property [LookAndFeel] As New UserLookAndFeel
+        ' The component's look and feel is the default one.
+        Public ReadOnly Property [LookAndFeel] As UserLookAndFeel = UserLookAndFeel.Default
     End Class
 
     Public Enum LookAndFeelStyle

@@ -212,15 +212,22 @@ Namespace DevExpress.XtraBars
         Inherits BarItem
     End Class
 
-    ' The skin gallery: skins are looks here, so a click only reports that the gallery was used.
+    ' The skin gallery: a list of the skin names. A pick sets the default look and feel's skin and
+    ' raises GalleryItemClick; skins are looks here and draw nothing.
     Public Class SkinRibbonGalleryBarItem
         Inherits BarItem
         Public Event GalleryItemClick(sender As Object, e As Global.DevExpress.XtraBars.Ribbon.GalleryItemClickEventArgs)
 
         Friend Overrides Function CreateLink() As Control
-            Dim b As New Button With {.AutoSize = True}
-            AddHandler b.Click, Sub() RaiseEvent GalleryItemClick(Me, New Global.DevExpress.XtraBars.Ribbon.GalleryItemClickEventArgs)
-            Return b
+            Dim list As New ListBox With {.Size = New Size(120, 78), .IntegralHeight = False}
+            list.Items.AddRange(Global.DevExpress.UserSkins.BonusSkins.Names)
+            AddHandler list.SelectedIndexChanged,
+                Sub()
+                    If list.SelectedIndex < 0 Then Return
+                    Global.DevExpress.LookAndFeel.UserLookAndFeel.Default.SkinName = CStr(list.SelectedItem)
+                    RaiseEvent GalleryItemClick(Me, New Global.DevExpress.XtraBars.Ribbon.GalleryItemClickEventArgs)
+                End Sub
+            Return list
         End Function
     End Class
 
@@ -533,8 +540,13 @@ End Namespace
 
 Namespace DevExpress.XtraBars.Helpers
     Public Class SkinHelper
-        ' Skins are looks only in this stand-in, so there are no skins to list in the menu.
+        ' Lists the skin names in the menu; a pick sets the default look and feel's skin.
         Public Shared Sub InitSkinPopupMenu(menu As PopupMenu)
+            For Each name In Global.DevExpress.UserSkins.BonusSkins.Names
+                Dim item As New BarButtonItem With {.Caption = name}
+                AddHandler item.ItemClick, Sub() Global.DevExpress.LookAndFeel.UserLookAndFeel.Default.SkinName = name
+                menu.ItemLinks.Add(item)
+            Next
         End Sub
     End Class
 End Namespace

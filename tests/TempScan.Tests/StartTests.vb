@@ -26,6 +26,21 @@ Public Class StartTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub ASkinPickedInTheGalleryIsSavedInGenInfoAndRestoredAtTheNextStart()
+        Dim name = window.Ui(Function()
+                                 Dim gallery = CType(Descendants(window.Mdi.ribbonControl1).First(Function(c) c.Tag Is window.Mdi.SkinRibbonGalleryBarItem1), ListBox)
+                                 gallery.SelectedIndex = 1
+                                 Return CStr(gallery.SelectedItem)
+                             End Function)
+        ' The gallery's click starts Timer3, whose tick saves the skin name.
+        Assert.True(window.WaitFor(Function() name.Equals(TempScan.Module1.DsGenInfoA.Tables("GenInfo").Rows(0)(1)), 10))
+        DevExpress.LookAndFeel.UserLookAndFeel.Default.SkinName = Nothing
+        Using again As New TheProgram(window.Folder)
+            Assert.Equal(name, again.Ui(Function() again.Mdi.DefaultLookAndFeel1.LookAndFeel.SkinName))
+        End Using
+    End Sub
+
     Private Shared Function Descendants(c As Control) As IEnumerable(Of Control)
         Return c.Controls.Cast(Of Control)().SelectMany(Function(child) {child}.Concat(Descendants(child)))
     End Function

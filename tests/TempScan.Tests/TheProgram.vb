@@ -15,8 +15,13 @@ Public Class TheProgram
     Private program As Threading.Thread
 
     Public Sub New()
+        Me.New(AppDomain.CurrentDomain.BaseDirectory)
+    End Sub
+
+    ''' <summary>A start on copies of the databases in the given folder: another program's, for a restart.</summary>
+    Friend Sub New(databases As String)
         Directory.CreateDirectory(Folder)
-        For Each db In Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory, "*.accdb")
+        For Each db In Directory.GetFiles(databases, "*.accdb")
             File.Copy(db, Path.Combine(Folder, Path.GetFileName(db)))
         Next
         For Each log In {"History", "Power", "Alarm"}
