@@ -310,7 +310,7 @@ Partial Public Class FRMsetp
         End Try
     End Sub
 
-    Private Sub TimeEditA0001_Leave(sender As Object, e As EventArgs) Handles TimeEditA0004.Leave, TimeEditA0001.Leave, TimeEditA0016.Leave, TimeEditA0014.Leave, TimeEditA0015.Leave, TimeEditA0013.Leave, TimeEditA0020.Leave, TimeEditA0018.Leave, TimeEditA0019.Leave, TimeEditA0017.Leave, TimeEditA0012.Leave, TimeEditA0011.Leave, TimeEditA0010.Leave, TimeEditA0009.Leave, TimeEditA0008.Leave, TimeEditA0007.Leave, TimeEditA0006.Leave, TimeEditA0005.Leave
+    Private Sub TimeEditA0001_Leave(sender As Object, e As EventArgs) Handles TimeEditA0004.Leave, TimeEditA0003.Leave, TimeEditA0002.Leave, TimeEditA0001.Leave, TimeEditA0016.Leave, TimeEditA0014.Leave, TimeEditA0015.Leave, TimeEditA0013.Leave, TimeEditA0020.Leave, TimeEditA0018.Leave, TimeEditA0019.Leave, TimeEditA0017.Leave, TimeEditA0012.Leave, TimeEditA0011.Leave, TimeEditA0010.Leave, TimeEditA0009.Leave, TimeEditA0008.Leave, TimeEditA0007.Leave, TimeEditA0006.Leave, TimeEditA0005.Leave
 
         Dim ActionRow As Decimal
 

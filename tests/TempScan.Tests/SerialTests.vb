@@ -141,6 +141,31 @@ Public Class SerialTests
         Assert.Empty(window.Texts)
     End Sub
 
+    ' Time 2 of view A01, raised and left for the next box, reaches the unit: an upload brings it back.
+    <Fact>
+    Public Sub ATimeEditIsSentWhenItsBoxIsLeftAndUploadsBack()
+        Connected()
+        Dim setp = Ui(Function() Application.OpenForms.OfType(Of TempScan.FRMsetp)().First())
+        Ui(Sub()
+               window.Mdi.Page_item_set(1)
+               window.Mdi.Bar_item_setA(1)
+               setp.GridView1.FocusedRowHandle = 3
+           End Sub)
+        Soon(Function() Not setp.TimerSetpA.Enabled AndAlso Not setp.StopDoingTime, 10)
+        Ui(Sub()
+               setp.TimeEditA0002.Focus()
+               setp.TimeEditA0002.Time = setp.TimeEditA0002.Time.Date.AddHours(6)
+               setp.TimeEditA0003.Focus()
+           End Sub)
+        Soon(Function() TempScan.Module1.ChangingChanConName = 0 AndAlso TempScan.Module1.re_send_count = 0, 5)
+        Ui(Sub() TempScan.Module1.DsSetp1A.Tables("setp").Rows(3).Item(7) = "")
+        window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(6))
+        Soon(Function() CStr(TempScan.Module1.DsSetp1A.Tables("setp").Rows(3).Item(7)) = "06:00", 10)
+        Settled()
+        Ui(Sub() window.Mdi.Page_item_set(0))
+        Assert.Empty(window.Texts)
+    End Sub
+
     <Fact>
     Public Sub CompressorAndCondenserStatusFillsFromPlantPolls()
         Connected()
