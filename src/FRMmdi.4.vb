@@ -37,13 +37,13 @@ Partial Public Class FRMmdi
                     Me.FRMsetp.PanelA005.Visible = False
                     Me.FRMsetp.GridView1.Columns.Item(1).Visible = True
                     Me.FRMsetp.GroupControl2.Visible = True
+                    DisplayingA = 0
                     Me.FRMsetp.GridView1.ActiveFilterString = "[ID] < 217"
                     Me.FRMsetp.GridView1.RefreshData()
 
                     ' Column 24's caption is set in every view case, because cases 3 and 4 change
                     ' it to "Select Channel".
                     Me.FRMsetp.GridView1.Columns.Item(24).Caption = "Channel No."
-                    DisplayingA = 0
 
                     ' Cases 3, 4 and 5 set ResettoChan1. The next visit to view 1 or 2 therefore
                     ' starts from the first channel. The selector is shown one-based: SetpChanSelA
@@ -69,11 +69,11 @@ Partial Public Class FRMmdi
                     Me.FRMsetp.PanelA005.Visible = False
                     Me.FRMsetp.GridView1.Columns.Item(1).Visible = True
                     Me.FRMsetp.GroupControl2.Visible = True
+                    DisplayingA = 1
                     Me.FRMsetp.GridView1.ActiveFilterString = "[ID] < 217"
                     Me.FRMsetp.GridView1.RefreshData()
 
                     Me.FRMsetp.GridView1.Columns.Item(24).Caption = "Channel No."
-                    DisplayingA = 1
 
                     If ResettoChan1 Then
                         ResettoChan1 = False
@@ -154,6 +154,7 @@ Partial Public Class FRMmdi
                     Me.FRMsetp.PanelA005.Visible = True
                     Me.FRMsetp.GroupControl2.Visible = False
                     Me.FRMsetp.GridView1.Columns.Item(1).Visible = True
+                    DisplayingA = 4
                     Me.FRMsetp.GridView1.ActiveFilterString = "[ID] < 217"
                     Me.FRMsetp.GridView1.RefreshData()
 
@@ -162,7 +163,6 @@ Partial Public Class FRMmdi
 
 
                     ResettoChan1 = True
-                    DisplayingA = 4
 
                 Case 6
                     ' StopLoad is cleared before each transfer starts, so an earlier stop request

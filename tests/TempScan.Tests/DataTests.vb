@@ -61,6 +61,23 @@ Public Class DataTests
     End Sub
 
     <Fact>
+    Public Sub GenSettingsViewsChangeWithoutErrorAndComeBackToTheLastPickedChannel()
+        program.Ui(
+            Sub()
+                Dim setp = Part(Of FRMsetp)("FRMsetp")
+                program.Mdi.Page_item_set(1)
+                program.Mdi.Bar_item_setA(1)
+                setp.GridView1.FocusedRowHandle = 5
+                For Each view In {4, 1, 3, 2, 3, 5}
+                    program.Mdi.Bar_item_setA(view)
+                    If view < 3 Then Assert.Equal(5, setp.GridView1.FocusedRowHandle)
+                Next
+                Assert.DoesNotContain(Shown, Function(s) s.Contains("position -1"))
+                program.Mdi.Page_item_set(0)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ASetpointEditIsSavedToSetp()
         program.Ui(
             Sub()
