@@ -464,6 +464,7 @@ Partial Public Class FRMConnect
             CurrentTempScanA = "\t-" & Convert.ToString(DsTempScanNamesA.Tables("TempScanNames").
                                           Rows(TempscanDoing).Item(1)) & ".accdb"
             FRMmdi.LoadTempScanA()
+            TempScanIDdoing = Convert.ToInt16(DsTempScanNamesA.Tables("TempScanNames").Rows(TempscanDoing)(1))
 
             TempScanChange = False
         Catch ex As Exception

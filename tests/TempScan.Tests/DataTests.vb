@@ -53,8 +53,12 @@ Public Class DataTests
                 Assert.Equal("\t-7.accdb", CurrentTempScanA)
                 Assert.Equal("t-7.accdb", connect.TempScanDatabaseA.Text)
                 Assert.Equal(258, DsSetp1A.Tables("setp").Rows.Count)
+                File.WriteAllText(Folder & "Diagram1-1.xml", "")
+                File.WriteAllText(Folder & "Diagram1-7.xml", "")
                 connect.DeletTempScanA.PerformClick()
                 Assert.False(File.Exists(Folder & "t-7.accdb"))
+                Assert.False(File.Exists(Folder & "Diagram1-7.xml"))
+                Assert.True(File.Exists(Folder & "Diagram1-1.xml"))
                 connect.GridView1.FocusedRowHandle = 0
                 Assert.Equal("\t-1.accdb", CurrentTempScanA)
             End Sub)
