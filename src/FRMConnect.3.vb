@@ -532,6 +532,8 @@ Partial Public Class FRMConnect
                 Next
                 ' The new row is saved only after the database file has been copied.
                 DaTempScanNamesA.Update(DsTempScanNamesA, "TempScanNames")
+                DsTempScanNamesA.Tables("TempScanNames").Clear()
+                DaTempScanNamesA.Fill(DsTempScanNamesA, "TempScanNames")
                 TextTempScanNameA.Text = String.Empty
                 TextTempScanIDA.Text = String.Empty
             Else

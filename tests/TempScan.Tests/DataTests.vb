@@ -61,6 +61,12 @@ Public Class DataTests
                 Assert.True(File.Exists(Folder & "Diagram1-1.xml"))
                 connect.GridView1.FocusedRowHandle = 0
                 Assert.Equal("\t-1.accdb", CurrentTempScanA)
+                ' The unit is gone from tempscan.accdb, and a port setting changed afterwards is saved.
+                connect.SerialPortCombo3A.SelectedIndex = 2
+                Dim saved As New DataSet
+                DaTempScanNamesA.Fill(saved, "TempScanNames")
+                Assert.Equal(1, saved.Tables(0).Rows.Count)
+                Assert.Equal(2, saved.Tables(0).Rows(0)(5))
             End Sub)
     End Sub
 
