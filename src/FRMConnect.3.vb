@@ -464,6 +464,7 @@ Partial Public Class FRMConnect
             CurrentTempScanA = "\t-" & Convert.ToString(DsTempScanNamesA.Tables("TempScanNames").
                                           Rows(TempscanDoing).Item(1)) & ".accdb"
             FRMmdi.LoadTempScanA()
+            TempScanIDdoing = Convert.ToInt16(DsTempScanNamesA.Tables("TempScanNames").Rows(TempscanDoing)(1))
 
             TempScanChange = False
         Catch ex As Exception
@@ -531,6 +532,8 @@ Partial Public Class FRMConnect
                 Next
                 ' The new row is saved only after the database file has been copied.
                 DaTempScanNamesA.Update(DsTempScanNamesA, "TempScanNames")
+                DsTempScanNamesA.Tables("TempScanNames").Clear()
+                DaTempScanNamesA.Fill(DsTempScanNamesA, "TempScanNames")
                 TextTempScanNameA.Text = String.Empty
                 TextTempScanIDA.Text = String.Empty
             Else

@@ -53,10 +53,37 @@ Public Class DataTests
                 Assert.Equal("\t-7.accdb", CurrentTempScanA)
                 Assert.Equal("t-7.accdb", connect.TempScanDatabaseA.Text)
                 Assert.Equal(258, DsSetp1A.Tables("setp").Rows.Count)
+                File.WriteAllText(Folder & "Diagram1-1.xml", "")
+                File.WriteAllText(Folder & "Diagram1-7.xml", "")
                 connect.DeletTempScanA.PerformClick()
                 Assert.False(File.Exists(Folder & "t-7.accdb"))
+                Assert.False(File.Exists(Folder & "Diagram1-7.xml"))
+                Assert.True(File.Exists(Folder & "Diagram1-1.xml"))
                 connect.GridView1.FocusedRowHandle = 0
                 Assert.Equal("\t-1.accdb", CurrentTempScanA)
+                ' The unit is gone from tempscan.accdb, and a port setting changed afterwards is saved.
+                connect.SerialPortCombo3A.SelectedIndex = 2
+                Dim saved As New DataSet
+                DaTempScanNamesA.Fill(saved, "TempScanNames")
+                Assert.Equal(1, saved.Tables(0).Rows.Count)
+                Assert.Equal(2, saved.Tables(0).Rows(0)(5))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub GenSettingsViewsChangeWithoutErrorAndComeBackToTheLastPickedChannel()
+        program.Ui(
+            Sub()
+                Dim setp = Part(Of FRMsetp)("FRMsetp")
+                program.Mdi.Page_item_set(1)
+                program.Mdi.Bar_item_setA(1)
+                setp.GridView1.FocusedRowHandle = 5
+                For Each view In {4, 1, 3, 2, 3, 5}
+                    program.Mdi.Bar_item_setA(view)
+                    If view < 3 Then Assert.Equal(5, setp.GridView1.FocusedRowHandle)
+                Next
+                Assert.DoesNotContain(Shown, Function(s) s.Contains("position -1"))
+                program.Mdi.Page_item_set(0)
             End Sub)
     End Sub
 
