@@ -267,7 +267,7 @@ Partial Public Class FRMmdi
         Me.BarButtonItemA122Edit.AppearanceReadOnly.Font = New System.Drawing.Font("Arial", 9.0!)
         Me.BarButtonItemA122Edit.AppearanceReadOnly.Options.UseFont = True
         Me.BarButtonItemA122Edit.Columns = 1
-        Me.BarButtonItemA122Edit.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(Nothing, "Channel Name"), New DevExpress.XtraEditors.Controls.RadioGroupItem(Nothing, "Channel Number")})
+        Me.BarButtonItemA122Edit.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(CType(0, Short), "Channel Name"), New DevExpress.XtraEditors.Controls.RadioGroupItem(CType(1, Short), "Channel Number")})
         Me.BarButtonItemA122Edit.Name = "BarButtonItemA122Edit"
         Me.BarButtonItemA123.Edit = Me.BarButtonItemA123Edit
         Me.BarButtonItemA123.EditHeight = 50
@@ -293,7 +293,7 @@ Partial Public Class FRMmdi
         Me.BarButtonItemA123Edit.AppearanceReadOnly.Font = New System.Drawing.Font("Arial", 9.0!)
         Me.BarButtonItemA123Edit.AppearanceReadOnly.Options.UseFont = True
         Me.BarButtonItemA123Edit.Columns = 1
-        Me.BarButtonItemA123Edit.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(Nothing, "Channel Name"), New DevExpress.XtraEditors.Controls.RadioGroupItem(Nothing, "Channel Number")})
+        Me.BarButtonItemA123Edit.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(CType(0, Short), "Channel Name"), New DevExpress.XtraEditors.Controls.RadioGroupItem(CType(1, Short), "Channel Number")})
         Me.BarButtonItemA123Edit.Name = "BarButtonItemA123Edit"
         Me.BarEditItem11.Edit = Me.BarEditItem11Edit
         Me.BarEditItem11.EditHeight = 25

@@ -26,6 +26,22 @@ Public Class StartTests
             End Sub)
     End Sub
 
+    ' Channel Number (A122 on Room Status, A123 on Multi Temp Rooms), clicked in the ribbon:
+    ' each page's headings switch from the channel names to the unit's channel numbers.
+    <Fact>
+    Public Sub ChannelNumberInTheRibbonSwitchesTheRoomHeadings()
+        window.Ui(Sub()
+                      Dim mdi = window.Mdi
+                      mdi.ribbonControl1.SelectedPage = mdi.ribbonControl1.Pages.First(Function(p) p.Text = "Room Status")
+                      For Each item In {mdi.BarButtonItemA122, mdi.BarButtonItemA123}
+                          Dim choice = Descendants(mdi.ribbonControl1).First(Function(c) c.Tag Is item).Controls.OfType(Of DevExpress.XtraEditors.RadioGroup)().Single()
+                          CType(choice.Controls(1), RadioButton).PerformClick()
+                      Next
+                      Assert.Equal({1, 1}, {TempScan.Module1.StatusRAChannelHeading, TempScan.Module1.MultiRAChannelHeading})
+                      Assert.Equal("Ch001", TempScan.My.MyProject.Forms.FrmStatusRA.GroupControl01.Text)
+                  End Sub)
+    End Sub
+
     Private Shared Function Descendants(c As Control) As IEnumerable(Of Control)
         Return c.Controls.Cast(Of Control)().SelectMany(Function(child) {child}.Concat(Descendants(child)))
     End Function
