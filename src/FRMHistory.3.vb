@@ -34,8 +34,7 @@ Partial Public Class FRMHistory
             fore_color = Color.FromArgb(Convert.ToInt32(DsGenInfoA.Tables("GenInfo").Rows(1).Item(20)))
 
             ' This handler runs once per cell. Each branch walks every row, but only the pass
-            ' whose index equals e.RowHandle styles the cell, and that row handle is used directly
-            ' as the row index into dt.
+            ' whose index equals e.RowHandle styles the cell, reading the dt row that handle shows.
             Select Case HistoryGraphTypeRA
                 Case 0  'A channels
                     k = 0
@@ -51,9 +50,9 @@ Partial Public Class FRMHistory
                     Next
                     For ColumnCounter = 0 To GridView1.RowCount - 1
                         ' Cells holding NotLogged are never coloured, whatever the limits are.
-                        If dt.Rows(ColumnCounter).Item(GridColAl) <> NotLogged Then
+                        If dt.Rows(GridView1.GetDataSourceRowIndex(ColumnCounter)).Item(GridColAl) <> NotLogged Then
                             ' A value above the A076 limit gets the high colour in italic.
-                            If dt.Rows(ColumnCounter).Item(GridColAl) > FRMmdi.BarButtonItemA076.EditValue Then
+                            If dt.Rows(GridView1.GetDataSourceRowIndex(ColumnCounter)).Item(GridColAl) > FRMmdi.BarButtonItemA076.EditValue Then
                                 If e.Column.AbsoluteIndex = 3 + k + j AndAlso e.RowHandle = ColumnCounter Then
                                     e.Appearance.ForeColor = fore_color
                                     e.Appearance.FontStyleDelta = FontStyle.Italic
@@ -62,7 +61,7 @@ Partial Public Class FRMHistory
                             ' A value below the A077 limit gets the low colour. If the cell
                             ' already carries the high colour, it is underlined instead, marking
                             ' that both limits were crossed.
-                            If dt.Rows(ColumnCounter).Item(GridColAl) < FRMmdi.BarButtonItemA077.EditValue Then
+                            If dt.Rows(GridView1.GetDataSourceRowIndex(ColumnCounter)).Item(GridColAl) < FRMmdi.BarButtonItemA077.EditValue Then
                                 If e.Column.AbsoluteIndex = 3 + k + j AndAlso e.RowHandle = ColumnCounter Then
                                     If e.Appearance.ForeColor = fore_color Then
                                         e.Appearance.FontStyleDelta = FontStyle.Italic Or FontStyle.Underline
@@ -83,8 +82,8 @@ Partial Public Class FRMHistory
                     For i = 0 To 15
                         If GridColAp(i) <> 0 Then
                             For ColumnCounter = 0 To GridView1.RowCount - 1
-                                If dt.Rows(ColumnCounter).Item(GridColAp(i)) <> NotLogged Then
-                                    If dt.Rows(ColumnCounter).Item(GridColAp(i)) > FRMmdi.BarButtonItemA076.EditValue Then
+                                If dt.Rows(GridView1.GetDataSourceRowIndex(ColumnCounter)).Item(GridColAp(i)) <> NotLogged Then
+                                    If dt.Rows(GridView1.GetDataSourceRowIndex(ColumnCounter)).Item(GridColAp(i)) > FRMmdi.BarButtonItemA076.EditValue Then
                                         ' The P column position uses the slot number i, not a
                                         ' count of enabled P slots. P slot 2 with k = 10 maps to
                                         ' column 15.
@@ -93,7 +92,7 @@ Partial Public Class FRMHistory
                                             e.Appearance.FontStyleDelta = FontStyle.Italic
                                         End If
                                     End If
-                                    If dt.Rows(ColumnCounter).Item(GridColAp(i)) < FRMmdi.BarButtonItemA077.EditValue Then
+                                    If dt.Rows(GridView1.GetDataSourceRowIndex(ColumnCounter)).Item(GridColAp(i)) < FRMmdi.BarButtonItemA077.EditValue Then
                                         If e.Column.AbsoluteIndex = i + 3 + k AndAlso e.RowHandle = ColumnCounter Then
                                             If e.Appearance.ForeColor = fore_color Then
                                                 e.Appearance.FontStyleDelta = FontStyle.Italic Or FontStyle.Underline
@@ -111,8 +110,8 @@ Partial Public Class FRMHistory
                     For i = 0 To 55
                         If GridColAt(i) <> 0 Then
                             For ColumnCounter = 0 To GridView1.RowCount - 1
-                                If dt.Rows(ColumnCounter).Item(GridColAt(i)) <> NotLogged Then
-                                    If dt.Rows(ColumnCounter).Item(GridColAt(i)) > FRMmdi.BarButtonItemA076.EditValue Then
+                                If dt.Rows(GridView1.GetDataSourceRowIndex(ColumnCounter)).Item(GridColAt(i)) <> NotLogged Then
+                                    If dt.Rows(GridView1.GetDataSourceRowIndex(ColumnCounter)).Item(GridColAt(i)) > FRMmdi.BarButtonItemA076.EditValue Then
                                         ' The T column position is simply slot i + 3, so T slot 0
                                         ' is column 3.
                                         If e.Column.AbsoluteIndex = (i + 3) AndAlso e.RowHandle = ColumnCounter Then
@@ -120,7 +119,7 @@ Partial Public Class FRMHistory
                                             e.Appearance.FontStyleDelta = FontStyle.Italic
                                         End If
                                     End If
-                                    If dt.Rows(ColumnCounter).Item(GridColAt(i)) < FRMmdi.BarButtonItemA077.EditValue Then
+                                    If dt.Rows(GridView1.GetDataSourceRowIndex(ColumnCounter)).Item(GridColAt(i)) < FRMmdi.BarButtonItemA077.EditValue Then
                                         If e.Column.AbsoluteIndex = (i + 3) AndAlso e.RowHandle = ColumnCounter Then
                                             If e.Appearance.ForeColor = fore_color Then
                                                 e.Appearance.FontStyleDelta = FontStyle.Italic Or FontStyle.Underline

@@ -248,7 +248,7 @@ Partial Public Class FRMHistory
             ' The selection starts out as the whole grid, and the two range editors are set to
             ' match.
             GridHistoryStart = 1
-            GridHistoryFinish = GridView1.RowCount - 1
+            GridHistoryFinish = GridView1.RowCount
 
             FRMmdi.BarButtonItemA42.EditValue = GridHistoryStart
             FRMmdi.BarButtonItemA43.EditValue = GridHistoryFinish

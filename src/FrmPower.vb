@@ -183,7 +183,7 @@ Partial Public Class FrmPower
 
             ' This start and finish are the Xposition range that GridChange narrows.
             GridPowerStart = 1
-            GridPowerFinish = GridView1.RowCount - 1
+            GridPowerFinish = GridView1.RowCount
             FRMmdi.BarButtonItemA069.EditValue = GridPowerStart
             FRMmdi.BarButtonItemA070.EditValue = GridPowerFinish
 
@@ -416,12 +416,11 @@ Partial Public Class FrmPower
             iBless = Color.FromArgb(Convert.ToInt32(DsGenInfoA.Tables("GenInfo").Rows(0).Item(20)))
             iBmore = Color.FromArgb(Convert.ToInt32(DsGenInfoA.Tables("GenInfo").Rows(1).Item(20)))
 
-            ' Grid row handle i is paired with dt.Rows(i), so the colours only match while the
-            ' grid shows dt's rows in dt's order.
+            ' Grid row handle i is paired with the dt row it shows.
             For i = 0 To GridView1.RowCount - 1
                 ' Readings marked NotLogged are never coloured.
-                If dt.Rows(i)(4) <> NotLogged Then
-                    If dt.Rows(i)(4) > FRMmdi.BarButtonItemA072.EditValue Then
+                If dt.Rows(GridView1.GetDataSourceRowIndex(i))(4) <> NotLogged Then
+                    If dt.Rows(GridView1.GetDataSourceRowIndex(i))(4) > FRMmdi.BarButtonItemA072.EditValue Then
 
                         If e.Column.AbsoluteIndex = 4 Then
                             If e.RowHandle = i Then
@@ -431,7 +430,7 @@ Partial Public Class FrmPower
                         End If
                     End If
 
-                    If dt.Rows(i)(4) < FRMmdi.BarButtonItemA073.EditValue Then
+                    If dt.Rows(GridView1.GetDataSourceRowIndex(i))(4) < FRMmdi.BarButtonItemA073.EditValue Then
 
                         If e.Column.AbsoluteIndex = 4 Then
                             If e.RowHandle = i Then

@@ -396,6 +396,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return _rows(rowHandle).Row
         End Function
 
+        ''' <summary>The index in the bound DataTable of the row a row handle shows.</summary>
+        Public Function GetDataSourceRowIndex(rowHandle As Integer) As Integer
+            Dim row = RowOf(rowHandle)
+            Return If(row Is Nothing, InvalidRowHandle, row.Table.Rows.IndexOf(row))
+        End Function
+
         ''' <summary>The column named by a field name, a column index or the GridColumn itself.</summary>
         Private Function ColumnOf(column As Object) As GridColumn
             If TypeOf column Is GridColumn Then Return column

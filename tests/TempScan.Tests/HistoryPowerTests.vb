@@ -20,6 +20,14 @@ Public Class HistoryPowerTests
         Return c.Controls.Cast(Of Control)().SelectMany(Function(child) {child}.Concat(Descendants(child)))
     End Function
 
+    ' Picks an entry in a bar item's ribbon list, as the user does.
+    Private Sub Pick(item As Object, entry As String)
+        Dim picker = Descendants(window.Mdi.ribbonControl1).First(Function(c) c.Tag Is item).Controls.OfType(Of ComboBox)().Single()
+        GetType(ComboBox).GetMethod("OnDropDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(picker, {EventArgs.Empty})
+        picker.SelectedIndex = picker.FindStringExact(entry)
+        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(picker, {EventArgs.Empty})
+    End Sub
+
     Private Shared Function Column(grid As DevExpress.XtraGrid.Views.Grid.GridView, field As String) As String()
         Return Enumerable.Range(0, grid.RowCount).Select(Function(r) CStr(grid.GetRowCellValue(r, field))).ToArray()
     End Function
@@ -60,10 +68,7 @@ Public Class HistoryPowerTests
                 ' in the high colour.
                 Dim cells = history.GridHistoryA.Controls.OfType(Of DataGridView)().Single(), redrawn = False
                 AddHandler cells.Invalidated, Sub() redrawn = True
-                Dim picker = Descendants(window.Mdi.ribbonControl1).First(Function(c) c.Tag Is window.Mdi.BarButtonItemA076).Controls.OfType(Of ComboBox)().Single()
-                GetType(ComboBox).GetMethod("OnDropDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(picker, {EventArgs.Empty})
-                picker.SelectedIndex = picker.Items.Cast(Of Object)().ToList().FindIndex(Function(i) i.ToString() = "21")
-                GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(picker, {EventArgs.Empty})
+                Pick(window.Mdi.BarButtonItemA076, "21")
                 Assert.True(redrawn)
                 Assert.Equal(21.0, CDbl(window.Mdi.BarButtonItemA076.EditValue))
                 Dim colours As New List(Of Drawing.Color)
@@ -71,6 +76,15 @@ Public Class HistoryPowerTests
                 Dim shown = Enumerable.Range(0, 3).Select(Function(r) cells.Rows(r).Cells(3).FormattedValue).ToList()
                 Dim high = Drawing.Color.FromArgb(CInt(TempScan.Module1.DsGenInfoA.Tables("GenInfo").Rows(1)(20)))
                 Assert.Equal({False, True, True}, colours.Select(Function(c) c = high))
+
+                ' From the second record: the range still ends at the newest, and Above 21 marks
+                ' the rows the grid shows.
+                history.GridChange(2, 42)
+                Assert.Equal({"2", "3"}, Column(grid, "Xposition"))
+                Pick(window.Mdi.BarButtonItemA076, "21")
+                colours.Clear()
+                shown = Enumerable.Range(0, 2).Select(Function(r) cells.Rows(r).Cells(3).FormattedValue).ToList()
+                Assert.Equal({True, True}, colours.Select(Function(c) c = high))
             End Sub)
         Assert.Empty(window.Boxes)
     End Sub
@@ -92,11 +106,17 @@ Public Class HistoryPowerTests
                 Dim range = power.ChartPowerA.Diagram.AxisY.WholeRange
                 Assert.Equal({900.0, 1500.0}, {range.MinValue, range.MaxValue})
 
-                ' From position 3 up to the finish GridSetup set (3): one row is left in the grid and
-                ' in the chart.
+                ' From position 3 up to the finish GridSetup set (the newest, 4): two rows are left in
+                ' the grid and in the chart. Above 1300 (A072) then marks the first row shown.
                 power.GridChange(3, 69)
-                Assert.Equal({"1500"}, Column(power.GridView1, "Watts"))
-                Assert.Equal({1500.0, 1500.0}, {range.MinValue, range.MaxValue})
+                Assert.Equal({"1500", "1200"}, Column(power.GridView1, "Watts"))
+                Assert.Equal({1200.0, 1500.0}, {range.MinValue, range.MaxValue})
+                Pick(window.Mdi.BarButtonItemA072, "1300")
+                Dim colours As New List(Of Drawing.Color), cells = power.GridPowerA.Controls.OfType(Of DataGridView)().Single()
+                AddHandler power.GridView1.RowCellStyle, Sub(s, e) If e.Column.FieldName = "Watts" Then colours.Add(e.Appearance.ForeColor)
+                Dim shown = Enumerable.Range(0, 2).Select(Function(r) cells.Rows(r).Cells(4).FormattedValue).ToList()
+                Dim high = Drawing.Color.FromArgb(CInt(TempScan.Module1.DsGenInfoA.Tables("GenInfo").Rows(1)(20)))
+                Assert.Equal({True, False}, colours.Select(Function(c) c = high))
             End Sub)
         Assert.Empty(window.Boxes)
     End Sub
