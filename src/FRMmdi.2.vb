@@ -242,7 +242,7 @@ Partial Public Class FRMmdi
                 bf = bf & "Ch 202" & ","
                 bf = bf & "Disch " & ","
                 bf = bf & "Pressure" & ","
-                bf = bf & "1355"
+                bf = bf & "1355" & vbCrLf
                 File.AppendAllText(AlmFileFolder & "Current Alarm.csv", bf)
 
             End If

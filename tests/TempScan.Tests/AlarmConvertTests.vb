@@ -16,6 +16,14 @@ Public Class AlarmConvertTests
     Public Sub AlarmsPageShowsTheAlarmLogNumberedInFileOrder()
         Dim boxes = window.Boxes.Count
         window.Ui(Sub()
+                      ' The unit's first new alarm (channel 3 at -18.5, the last record) is uploaded
+                      ' onto the log the program wrote at its start, on a line of its own.
+                      AllNew = True
+                      FirstDoing = True
+                      window.Mdi.TextInA.Text = "000003Freezr000001000000000005000001000010000015-001850almlog"
+                      Forms.FrmAlarm.AlarmUpload()
+                      Assert.Equal({"554", "1355", "-18.5"}, Column(Forms.FrmAlarm.GridView1, "ValueofAlarm"))
+
                       File.WriteAllLines(AlmFileFolder & "Current Alarm.csv", {
                           "Number,TimeandDate,ChannelNumber,ChannelName,TypeofAlarm,ValueofAlarm",
                           "1,January  5     10:15,Ch 3,Freezer,Temperature,-18.5",
