@@ -458,12 +458,12 @@ Partial Public Class FRMConnect
             DsGenInfoA.Tables("GenInfo").Rows(0).Item(5) = e.FocusedRowHandle
             DaGenInfoA.Update(DsGenInfoA, "GenInfo")
             TempscanDoing = GridView1.FocusedRowHandle
-            FRMmdi.SetSerialPortA()
             ' The file name is built from the unit's ID in column 1, the same "t-<ID>.accdb"
             ' pattern AddTempScanA uses when it copies the database.
             CurrentTempScanA = "\t-" & Convert.ToString(DsTempScanNamesA.Tables("TempScanNames").
                                           Rows(TempscanDoing).Item(1)) & ".accdb"
             FRMmdi.LoadTempScanA()
+            FRMmdi.SetSerialPortA()
             TempScanIDdoing = Convert.ToInt16(DsTempScanNamesA.Tables("TempScanNames").Rows(TempscanDoing)(1))
 
             TempScanChange = False
@@ -532,8 +532,11 @@ Partial Public Class FRMConnect
                 Next
                 ' The new row is saved only after the database file has been copied.
                 DaTempScanNamesA.Update(DsTempScanNamesA, "TempScanNames")
+                DoingLoad = True
                 DsTempScanNamesA.Tables("TempScanNames").Clear()
                 DaTempScanNamesA.Fill(DsTempScanNamesA, "TempScanNames")
+                GridView1.FocusedRowHandle = TempscanDoing
+                DoingLoad = False
                 TextTempScanNameA.Text = String.Empty
                 TextTempScanIDA.Text = String.Empty
             Else

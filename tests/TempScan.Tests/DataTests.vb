@@ -53,6 +53,20 @@ Public Class DataTests
                 Assert.Equal("\t-7.accdb", CurrentTempScanA)
                 Assert.Equal("t-7.accdb", connect.TempScanDatabaseA.Text)
                 Assert.Equal(258, DsSetp1A.Tables("setp").Rows.Count)
+                ' Two settings of the selected unit changed in turn are both saved.
+                connect.SerialPortCombo2A.SelectedIndex = 3
+                connect.SerialPortCombo5A.SelectedIndex = 1
+                Dim saved As New DataSet
+                DaTempScanNamesA.Fill(saved, "TempScanNames")
+                Assert.Equal(3, saved.Tables(0).Rows(1)(4))
+                Assert.Equal(1, saved.Tables(0).Rows(1)(7))
+                ' An add with the second unit selected leaves the selection on it.
+                connect.TextTempScanNameA.Text = "Spare"
+                connect.TextTempScanIDA.Text = "8"
+                connect.AddTempScanA.PerformClick()
+                Assert.DoesNotContain(Shown, Function(s) s.StartsWith("FRMmidi"))
+                Assert.Equal(1, connect.GridView1.FocusedRowHandle)
+                Assert.Equal("t-7.accdb", connect.TempScanDatabaseA.Text)
                 File.WriteAllText(Folder & "Diagram1-1.xml", "")
                 File.WriteAllText(Folder & "Diagram1-7.xml", "")
                 connect.DeletTempScanA.PerformClick()
@@ -63,9 +77,9 @@ Public Class DataTests
                 Assert.Equal("\t-1.accdb", CurrentTempScanA)
                 ' The unit is gone from tempscan.accdb, and a port setting changed afterwards is saved.
                 connect.SerialPortCombo3A.SelectedIndex = 2
-                Dim saved As New DataSet
+                saved.Clear()
                 DaTempScanNamesA.Fill(saved, "TempScanNames")
-                Assert.Equal(1, saved.Tables(0).Rows.Count)
+                Assert.Equal(2, saved.Tables(0).Rows.Count)
                 Assert.Equal(2, saved.Tables(0).Rows(0)(5))
             End Sub)
     End Sub
