@@ -463,7 +463,9 @@ Partial Public Class FRMConnect
             CurrentTempScanA = "\t-" & Convert.ToString(DsTempScanNamesA.Tables("TempScanNames").
                                           Rows(TempscanDoing).Item(1)) & ".accdb"
             FRMmdi.LoadTempScanA()
+            DoingLoad = True
             FRMmdi.SetSerialPortA()
+            DoingLoad = False
             TempScanIDdoing = Convert.ToInt16(DsTempScanNamesA.Tables("TempScanNames").Rows(TempscanDoing)(1))
 
             TempScanChange = False

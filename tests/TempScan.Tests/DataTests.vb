@@ -81,6 +81,8 @@ Public Class DataTests
                 DaTempScanNamesA.Fill(saved, "TempScanNames")
                 Assert.Equal(2, saved.Tables(0).Rows.Count)
                 Assert.Equal(2, saved.Tables(0).Rows(0)(5))
+                ' The focus move after the delete left unit 1's own Parity, not unit 7's.
+                Assert.Equal(2, saved.Tables(0).Rows(0)(7))
             End Sub)
     End Sub
 
