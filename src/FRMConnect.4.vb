@@ -196,7 +196,9 @@ Partial Public Class FRMConnect
             FRMmdi.TextInA.Text += Chr(i)
             FRMmdi.SearchTextA()
         Catch ex As Exception
+            TimerConnectTimeOutA.Enabled = False
             SPA.Close()
+            TempScanConA = False
             ConnectTempScanA.Image = My.Resources.computer_network_red
             DisConnectTempScanA.Image = My.Resources.computer_network_red
             Me.GroupControl80.Enabled = True
