@@ -310,12 +310,15 @@ NoError:
 
     Private Sub StatusUpdateA_EditValueChanged(sender As Object, e As EventArgs) Handles StatusUpdateA.EditValueChanged
 
-        ' Errors are skipped line by line, so StatusDelay is already set even if writing to
-        ' GenInfo row 10 or the update fails.
-        On Error Resume Next
-        StatusDelay = StatusUpdateA.Value
-        DsGenInfoA.Tables("GenInfo").Rows(10)(1) = StatusUpdateA.Value
-        DaGenInfoA.Update(DsGenInfoA, "GenInfo")
+        ' StatusDelay is set first, so it is already changed even if writing to
+        ' GenInfo row 10 or the update fails; that error is shown to the user.
+        Try
+            StatusDelay = StatusUpdateA.Value
+            DsGenInfoA.Tables("GenInfo").Rows(10)(1) = StatusUpdateA.Value
+            DaGenInfoA.Update(DsGenInfoA, "GenInfo")
+        Catch ex As Exception
+            XtraMessageBox.Show("StatusUpdateA_EditValueChanged" & vbCrLf & ex.Message)
+        End Try
     End Sub
 
     Private Sub GroupControl80_Paint(sender As Object, e As PaintEventArgs) Handles GroupControl80.Paint
