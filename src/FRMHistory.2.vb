@@ -102,12 +102,12 @@ Partial Public Class FRMHistory
 
             Case Is < 10.1
                 DInterval = 0.1
-            Case 10.1 To 20
+            Case Is <= 20
                 DInterval = 0.2
-            Case 20.1 To 50
+            Case Is <= 50
                 DInterval = 0.5
 
-            Case 50.1 To 100
+            Case Is <= 100
                 DInterval = 1
             Case Else
                 DInterval = 2
@@ -176,13 +176,13 @@ Partial Public Class FRMHistory
             ' Pressure tick step from the spread: 150 kPa gives 2, and 800 gives 10.
             Case Is < 101
                 PInterval = 1
-            Case 101 To 200
+            Case Is <= 200
                 PInterval = 2
-            Case 201 To 500
+            Case Is <= 500
                 PInterval = 5
-            Case 501 To 1000
+            Case Is <= 1000
                 PInterval = 10
-            Case 1001 To 2000
+            Case Is <= 2000
                 PInterval = 20
             Case Else
                 PInterval = 50
@@ -351,6 +351,7 @@ Partial Public Class FRMHistory
 
         Rx = mitMin
         Factor = Rx
+        Factor1 = Rx
 
         FRMmdi.BarButtonItemA076Edit.Items.Clear()
         FRMmdi.BarButtonItemA077Edit.Items.Clear()
@@ -360,7 +361,7 @@ Partial Public Class FRMHistory
         ' stops repeated 0.1 additions from drifting. With a pressure minimum of 100, a maximum of
         ' 103 and a step of 1, the loop adds 100, 101 and 102, the line after it adds 103, and
         ' Factor1 ends at 103. If the minimum is not below the maximum, the loop never runs,
-        ' Factor1 stays 0 and only the rounded minimum is listed.
+        ' Factor1 stays at the minimum and only the rounded minimum is listed.
         While Rx < mitMax
 
             If HistoryGraphTypeRA = 2 Then
