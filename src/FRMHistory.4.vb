@@ -194,6 +194,7 @@ Partial Public Class FRMHistory
                     ' first line written.
                     File.AppendAllText(CurDir() & "\DataLogFiles\History\" & SaveCsv & ".csv", Convertedx)
 
+                    dsgoo = IO.Path.GetFileNameWithoutExtension(OpenFileDialogH.SafeFileName)
                     FRMload.Text = "Converting " & dsgoo & ".mdb" & " to file " & SaveCsv & ".csv"
                     FRMload.ProgressLoadA.Properties.Minimum = 0
                     FRMload.ProgressLoadA.Properties.Maximum = DsGenHis.Tables("History").Rows.Count - 2
@@ -286,6 +287,7 @@ Partial Public Class FRMHistory
             FRMload.Dispose()
             XtraMessageBox.Show("The file has been converted.", "Converted", MessageBoxButtons.OK)
         Catch ex As Exception
+            DsHistory.Close()
             FRMload.Dispose()
             XtraMessageBox.Show("The selected file cannot be coverted." & vbNewLine & "Make sure the selected file is a valid access database file" & vbNewLine & ex.Message)
         End Try
@@ -434,7 +436,7 @@ Partial Public Class FRMHistory
                 ' Only info rows with a nonzero column 28 take a grid column. The captions are
                 ' assigned in row order, one column each.
                 If DsInfoA.Tables("info").Rows(myrecord)(28) <> 0 Then
-                    If inntcount > noofcolumms Then
+                    If inntcount >= noofcolumms Then
                         Exit For
                     End If
 
