@@ -95,9 +95,11 @@ Public Class FRMselectChannelsA
                 NumberSelected -= 1
             Else                       ' select
                 ' The new value has already been written and saved above, so a rejected tick is
-                ' undone only later: NoChange and Timer1 make CellValueChanged set the cell back
-                ' to False.
+                ' set back to False and saved here, and NoChange and Timer1 make CellValueChanged
+                ' set the grid cell back to False.
                 If NumberSelected >= 50 Then ' too many selected
+                    DsInfoA.Tables("info").Rows(Grid1Row).Item(Grid1Col) = False
+                    DaInfoA.Update(DsInfoA, "info")
                     XtraMessageBox.Show("You cannot select more than 50 channels." & vbCrLf & "This channel will be set to """ & "Not Selected" & """." & vbCrLf & "Deselect other channels, then select this channel if required.", "To Many Channels Selected", MessageBoxButtons.OK)
                     NoChange = True
                     Timer1.Enabled = True
@@ -152,14 +154,16 @@ Public Class FRMselectChannelsA
         Try
             If SelectingPointer Then Exit Sub ' do nothing if we are selecting a pointer channel
             ProgressBarControl1.Visible = True
+            Dim ConnectedCount As Integer = 0
 
             i = 0
             Do Until i > 215
-                ' Column 1 of setp marks a connected channel. The count box and rows 220 and 221
-                ' are not updated here; CloseSelect recomputes them.
+                ' Column 1 of setp marks a connected channel. Rows 220 and 221 are not updated
+                ' here; CloseSelect recomputes them.
                 If DsSetp4A.Tables("setp").Rows(i).Item(1) = True Then
 
                     DsInfoA.Tables("info").Rows(i).Item(28) = True
+                    ConnectedCount += 1
                 Else
                     DsInfoA.Tables("info").Rows(i).Item(28) = False
                 End If
@@ -174,6 +178,7 @@ Public Class FRMselectChannelsA
             Loop
             DaInfoA.Update(DsInfoA, "info")
             ProgressBarControl1.Visible = False
+            TextNumberSelectedA.Text = Convert.ToString(ConnectedCount)
 
         Catch ex As Exception
             XtraMessageBox.Show("SimpleButton3_Click" & vbCrLf & ex.Message)
@@ -224,7 +229,7 @@ Public Class FRMselectChannelsA
             DsInfoA.Tables("info").Rows(220).Item(34) = SelectNum + 2
             DsInfoA.Tables("info").Rows(221).Item(34) = SelectNum - 1
             DaInfoA.Update(DsInfoA, "info")
-            TextNumberSelectedA.Text = Convert.ToString(SelectNum)
+            TextNumberSelectedA.Text = Convert.ToString(SelectNum - 1)
             CheckDisplays()
             Found = False
 
