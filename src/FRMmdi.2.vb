@@ -208,7 +208,7 @@ Partial Public Class FRMmdi
             ' 12000 inclusive.
             If File.Exists(PowFileFolder & "Current Power.csv") = False Then
                 Dim dateTimeString As String = "25-10-2016 20:00 PM"
-                Dim RecordDateTime As DateTime = DateTime.ParseExact(dateTimeString, "dd-MM-yyyy HH:mm tt", Nothing)
+                Dim RecordDateTime As DateTime = DateTime.ParseExact(dateTimeString, "dd-MM-yyyy HH:mm tt", System.Globalization.CultureInfo.InvariantCulture)
 
                 Dim gh As Integer = 10000
                 Dim ik As Integer = 12000
@@ -237,7 +237,7 @@ Partial Public Class FRMmdi
                 bf = bf & "Pressure" & ","
                 bf = bf & "554" & vbCrLf
                 File.AppendAllText(AlmFileFolder & "Current Alarm.csv", bf)
-                bf = "1" & ","
+                bf = "2" & ","
                 bf = bf & "January 04   20:15" & ","
                 bf = bf & "Ch 202" & ","
                 bf = bf & "Disch " & ","
@@ -351,12 +351,12 @@ Partial Public Class FRMmdi
 
             ' Column 1 of the selected TempScanNames row forms the file name, so a value of 3
             ' gives "\t-3.accdb". It is also converted to Int16 below, so it must be numeric.
-            CurrentTempScanA = "\t-" & Convert.ToString(DsTempScanNamesA.Tables("TempScanNames").Rows(TempscanDoing)(1)) & ".accdb"
-            LoadTempScanA()
-            TempScanIDdoing = Convert.ToInt16(DsTempScanNamesA.Tables("TempScanNames").Rows(TempscanDoing)(1))
             If MaxRowsTempScanNamesA = 0 Then
                 XtraMessageBox.Show("There are no TempScans in the database." & vbCrLf & "Add at least one TempScan to be able to connect to a TempScan.", "No TempScans", MessageBoxButtons.OK)
             Else
+                CurrentTempScanA = "\t-" & Convert.ToString(DsTempScanNamesA.Tables("TempScanNames").Rows(TempscanDoing)(1)) & ".accdb"
+                LoadTempScanA()
+                TempScanIDdoing = Convert.ToInt16(DsTempScanNamesA.Tables("TempScanNames").Rows(TempscanDoing)(1))
                 SetSerialPortA()
             End If
             SetSerialPortP()
@@ -429,12 +429,13 @@ Partial Public Class FRMmdi
             BarButtonItemA133.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
             SkinHelper.InitSkinPopupMenu(PopupMenu4)
         Catch ex As Exception
+            DsConnectionTempNamesA.Close()
             XtraMessageBox.Show("mdi.load" & vbCrLf & ex.Message)
         End Try
         DoingLoad = False
         ' Auto-connect starts only when the stored flag is 1 and either DemoState is set or
         ' ApplicationStatus is 1.
-        If Convert.ToInt16(DsGenInfoA.Tables("GenInfo").Rows(0).Item(7)) = 1 Then
+        If DsGenInfoA.Tables("GenInfo") IsNot Nothing AndAlso DsGenInfoA.Tables("GenInfo").Rows.Count > 0 AndAlso Not IsDBNull(DsGenInfoA.Tables("GenInfo").Rows(0).Item(7)) AndAlso Convert.ToInt16(DsGenInfoA.Tables("GenInfo").Rows(0).Item(7)) = 1 Then
             If DemoState = True Or ApplicationStatus = 1 Then
                 TimerAutoConnectA.Enabled = True
             Else
