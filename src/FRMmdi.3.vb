@@ -125,6 +125,8 @@ Partial Public Class FRMmdi
             ' Any failure ends the whole reload. Data sets already reset stay empty, and the
             ' caller is not told.
             XtraMessageBox.Show("FRMmidi LoadTempScanA" & vbCrLf & ex.Message)
+        Finally
+            DsConnectionTempCurrentA.Close()
         End Try
 
 
