@@ -28,8 +28,8 @@ Partial Public Class FRMmdi
                     FRMConnect.TextTempScanVersionA.Text = Mid(StrA, 1, 8)
 
                     Dim TempScanIDA As Double
-                    TempScanIDA = Convert.ToDouble((Mid(StrA, 8, 5)))
-                    If IsNumeric(TempScanIDA) Then
+                    If IsNumeric(Mid(StrA, 8, 5)) Then
+                        TempScanIDA = CDbl(Mid(StrA, 8, 5))
                         TempScanIDA = TempScanIDA / 1
                     Else
                         XtraMessageBox.Show("The Tempscan ID number Is invalid," & vbCrLf & _
