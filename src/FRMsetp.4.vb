@@ -211,6 +211,7 @@ Partial Public Class FRMsetp
                     XtraMessageBox.Show("The maximum number of charactures" + Chr(13) + Chr(10) + "that can be placed in each row is 6." + Chr(13) + Chr(10) + "All charactures after 6 will be deleted", "Confirmation", MessageBoxButtons.OK)
                     GridVal1 = Mid(GridVal1, 1, 6)
                     GridView1.SetRowCellValue(Grid1Row, "chandis", GridVal1)
+                    Exit Sub
                 End If
 
                 a = GridVal1.Length
@@ -224,6 +225,7 @@ Partial Public Class FRMsetp
                         GridVal1 += " "
                     Next
                     GridView1.SetRowCellValue(Grid1Row, "chandis", GridVal1)
+                    Exit Sub
                 End If
 
                 GridView1.Columns(1).OptionsColumn.ReadOnly = True
