@@ -67,13 +67,13 @@ Partial Public Class FRMsetp
             SpinEditA0038.Text = Convert.ToString(DsSetp1A.Tables("setp").Rows(0)(67))
             SpinEditA0039.Text = Convert.ToString(DsSetp1A.Tables("setp").Rows(0)(72))
             SpinEditA0040.Text = Convert.ToString(DsSetp1A.Tables("setp").Rows(0)(63))
-            SpinEditA0041.Text = Convert.ToString(DsSetp1A.Tables("setp").Rows(0)(67))
+            SpinEditA0041.Text = Convert.ToString(DsSetp1A.Tables("setp").Rows(0)(68))
             SpinEditA0042.Text = Convert.ToString(DsSetp1A.Tables("setp").Rows(0)(73))
             SpinEditA0043.Text = Convert.ToString(DsSetp1A.Tables("setp").Rows(0)(64))
-            SpinEditA0044.Text = Convert.ToString(DsSetp1A.Tables("setp").Rows(0)(68))
+            SpinEditA0044.Text = Convert.ToString(DsSetp1A.Tables("setp").Rows(0)(69))
             SpinEditA0045.Text = Convert.ToString(DsSetp1A.Tables("setp").Rows(0)(74))
             SpinEditA0046.Text = Convert.ToString(DsSetp1A.Tables("setp").Rows(0)(65))
-            SpinEditA0047.Text = Convert.ToString(DsSetp1A.Tables("setp").Rows(0)(69))
+            SpinEditA0047.Text = Convert.ToString(DsSetp1A.Tables("setp").Rows(0)(70))
             SpinEditA0048.Text = Convert.ToString(DsSetp2A.Tables("setp").Rows(0)(1))
             SpinEditA0049.Text = Convert.ToString(DsSetp2A.Tables("setp").Rows(0)(10))
             SpinEditA0050.Text = Convert.ToString(DsSetp2A.Tables("setp").Rows(0)(26))
@@ -383,6 +383,7 @@ Partial Public Class FRMsetp
             GridView1.OptionsView.ShowFilterPanelMode = DevExpress.XtraGrid.Views.Base.ShowFilterPanelMode.Never
 
         Catch ex As Exception
+            DoingChangeChannels = False
             ' The method name is put in front of the message so the source of the error can be
             ' told apart from other setup screens. A failure here leaves the controls partly
             ' loaded.
