@@ -540,7 +540,7 @@ Partial Public Class FRMsetp
 
             GridView1.RefreshData()
 
-            GridView1.FocusedRowHandle = 217
+            GridView1.FocusedRowHandle = 0
 
             CompOrder()
 
