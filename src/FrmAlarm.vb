@@ -244,7 +244,7 @@ Public Class FrmAlarm
 
                 ' Runs on the first record only. Characters 13-18 give the number of logs to
                 ' expect, which sizes the progress bar and the "x of y" label.
-                LogCount = Convert.ToInt16(Convert.ToDouble(Mid(showstr, 13, 6)) / 1)
+                LogCount = Convert.ToInt32(Convert.ToDouble(Mid(showstr, 13, 6)) / 1)
                 FRMload.ProgressLoadA.Properties.Maximum = LogCount
                 If AllNew = True Then
                     FRMload.LabelLoadA.Text = "Uploading Only New Alarms Logged " & vbCrLf & "Loading   " & Uploaded & " of " & LogCount
