@@ -14,7 +14,7 @@ Partial Public Class FrmMultiRoomA
         ' Rows 0 to 199 are read by index, so the info table must hold at least 200 rows or this
         ' raises an error.
         For i = 0 To 199
-            If DsInfoA.Tables("info").Rows(i).Item(7) = True Then
+            If DsInfoA.Tables("info").Rows(i).Item(11) = True Then
                 ChannelsDisplayed = ChannelsDisplayed + 1
             End If
         Next
@@ -94,7 +94,7 @@ Partial Public Class FrmMultiRoomA
             ' While SettingupMulti is nonzero, edits go to MultiSelecting and are neither saved
             ' nor counted here.
             If SettingupMulti = 0 Then
-                Grid1Row = e.RowHandle
+                Grid1Row = GridView1.GetDataSourceRowIndex(e.RowHandle)
                 Grid1Col = e.Column.ColumnHandle
                 GridVal1 = Convert.ToBoolean(e.Value)
                 If Grid1Col = 11 Then
@@ -103,6 +103,7 @@ Partial Public Class FrmMultiRoomA
                         ' is accepted and makes 20; with 20 the tick is refused and the cell is
                         ' forced back to False.
                         If ChannelsDisplayed >= 20 Then
+                            GridView1.HideEditor()
                             XtraMessageBox.Show("There is already 20 channels displayed." & vbCrLf & "Delete at least 1 channel and then select another channel.", "Channels Displayed Full", MessageBoxButtons.OK)
                             DsInfoA.Tables("info").Rows(Grid1Row)(Grid1Col) = False
                             ' Each change is written to the database at once, so a refused tick is

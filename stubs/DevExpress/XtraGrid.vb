@@ -337,6 +337,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private _syncing As Boolean
         Private _printRow As Integer
         Private _editor As TextBox
+        Private _editorHidden As Boolean
         Private ReadOnly _fonts As New Dictionary(Of FontStyle, Font)
 
         Public Sub New()
@@ -610,17 +611,25 @@ Namespace DevExpress.XtraGrid.Views.Grid
             RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs With {.RowHandle = e.RowIndex, .Column = col, .Value = GetRowCellValue(e.RowIndex, col)})
         End Sub
 
+        ''' <summary>Closes the editor without posting its value: a check box click that a
+        ''' CellValueChanging handler hides leaves the row as it is.</summary>
+        Public Sub HideEditor()
+            _editorHidden = True
+        End Sub
+
         ''' <summary>A click on an editable check box: CellValueChanging with the new value, then the
-        ''' value is posted to the row and CellValueChanged follows (the grid's own check cells stay
-        ''' read-only). Any other click raises RowCellClick.</summary>
+        ''' value is posted to the row, unless the handler hid the editor, and CellValueChanged
+        ''' follows (the grid's own check cells stay read-only). Any other click raises
+        ''' RowCellClick.</summary>
         Private Sub Grid_CellClick(sender As Object, e As DataGridViewCellEventArgs)
             Dim col = ColumnAt(e.ColumnIndex)
             If col Is Nothing OrElse e.RowIndex < 0 Then Return
             If TypeOf Grid(e.ColumnIndex, e.RowIndex) Is DataGridViewCheckBoxCell AndAlso OptionsBehavior.Editable _
                 AndAlso Not OptionsBehavior.ReadOnly AndAlso Not col.OptionsColumn.ReadOnly Then
                 Dim value = Not Equals(GetRowCellValue(e.RowIndex, col), True)
+                _editorHidden = False
                 RaiseEvent CellValueChanging(Me, New CellValueChangedEventArgs With {.RowHandle = e.RowIndex, .Column = col, .Value = value})
-                SetRowCellValue(e.RowIndex, col, value)
+                If Not _editorHidden Then SetRowCellValue(e.RowIndex, col, value)
             Else
                 RaiseEvent RowCellClick(Me, New RowCellClickEventArgs With {.RowHandle = e.RowIndex, .Column = col})
             End If
