@@ -89,6 +89,7 @@ Public Class FrmPanel
                         LabelControl6.Text = "Compressor Number"
                         MemoEdit1.Enabled = False
                         SpinEdit2.Visible = True
+                        LabelControl6.Visible = True
                         ' The limit is lowered before the value is reset, so the 27 compressors or
                         ' 12 condensers bound the row index passed to the lookup.
                         SpinEdit2.Properties.MaxValue = 27
@@ -103,6 +104,7 @@ Public Class FrmPanel
                         LabelControl6.Text = "Condenser Number"
                         MemoEdit1.Enabled = False
                         SpinEdit2.Visible = True
+                        LabelControl6.Visible = True
                         SpinEdit2.Properties.MaxValue = 12
                         SpinEdit2.Value = 1
                         chan = Convert.ToInt16(SpinEdit2.Value) - 1
