@@ -43,8 +43,8 @@ Partial Public Class FrmPower
             Uploading = 7
             ' ShowDialog is modal, so the lines after it run only once the loading form has
             ' closed.
-            FRMload.ShowDialog()
             FRMload.Text = "UpLoad"
+            FRMload.ShowDialog()
             doing_uncounted = False
         Catch ex As Exception
             XtraMessageBox.Show("UploadAll" + vbCrLf + ex.Message)
@@ -108,7 +108,9 @@ Partial Public Class FrmPower
             ' "13:45:00" becomes "1:45:00 PM" because the minutes and seconds from position 14 are
             ' kept.
             If Convert.ToDouble(Mid(temp_string, 12, 2)) >= 12 Then
-                temp_string = Mid(temp_string, 1, 11) + CStr(Convert.ToDouble(Mid(temp_string, 12, 2)) - 12) + Mid(temp_string, 14, 6) + " PM,"
+                temp_string = Mid(temp_string, 1, 11) + CStr((Convert.ToDouble(Mid(temp_string, 12, 2)) + 11) Mod 12 + 1) + Mid(temp_string, 14, 6) + " PM,"
+            ElseIf Convert.ToDouble(Mid(temp_string, 12, 2)) = 0 Then
+                temp_string = Mid(temp_string, 1, 11) + "12" + Mid(temp_string, 14, 6) + " AM,"
             Else
                 temp_string = temp_string + " AM,"
             End If
@@ -444,6 +446,7 @@ Partial Public Class FrmPower
             XtraMessageBox.Show("The file has been converted.", "Converted", MessageBoxButtons.OK)
         Catch ex As Exception
             FRMload.Dispose()
+            DsPower.Close()
             XtraMessageBox.Show("The selected file cannot be coverted." + vbCrLf + "Make sure the selected file is a valid access database file" + vbCrLf + ex.Message)
         End Try
     End Sub
