@@ -76,9 +76,7 @@ Partial Public Class FrmStatusRA
             ' rebuild the screen.
             If SettingCompOrder = True Then Exit Sub
             If SettingCondOrder = True Then Exit Sub
-            ' The row handle is used as the DataTable index, so this relies on the grid rows
-            ' staying in table order.
-            Grid1Row = e.RowHandle
+            Grid1Row = GridView1.GetDataSourceRowIndex(e.RowHandle)
             Grid1Col = e.Column.ColumnHandle
             GridVal1 = Convert.ToBoolean(e.Value)
 
@@ -87,6 +85,7 @@ Partial Public Class FrmStatusRA
                     ' 20 is the number of room slots in the control lists. Going past it would
                     ' overflow the slot indexes in Display_Rooms and BankNameNumber.
                     If ChannelsDisplayed >= 20 Then
+                        GridView1.HideEditor()
                         XtraMessageBox.Show("There is already 20 channels displayed." & vbCrLf & "Delete at least 1 channel and then select another channel.", "Channels Displayed Full", MessageBoxButtons.OK)
                         DsInfoA.Tables("info").Rows(Grid1Row)(Grid1Col) = False
                         DaInfoA.Update(DsInfoA, "info")
@@ -136,7 +135,7 @@ Partial Public Class FrmStatusRA
 
 295:        For i = 0 To 19
 300:            TbRnoRA(i).Visible = False
-301:            ChanNum(Slot).Text = "0"
+301:            ChanNum(i).Text = "0"
             Next
 80:         Slot = 0
 100:        CountA = Convert.ToInt16(DsSetp2A.Tables("setp").Rows(0)(4))
@@ -225,13 +224,15 @@ Partial Public Class FrmStatusRA
 2900:   CountA = Convert.ToInt16(DsSetp2A.Tables("setp").Rows(0)(9))
 125:    Select Case CountA
             ' Unit count n gives last suction index 3n-1, so the loop shows 3n boxes, three per
-            ' unit. For 2 units that is indexes 0 to 5. Any other count leaves CountB at the
-            ' bank-2 count read above.
+            ' unit. For 2 units that is indexes 0 to 5. A count above 5 shows all 15 boxes and
+            ' any other count shows none.
             Case 1 : CountB = 2
             Case 2 : CountB = 5
             Case 3 : CountB = 8
             Case 4 : CountB = 11
             Case 5 : CountB = 14
+            Case Is > 5 : CountB = 14
+            Case Else : CountB = -1
         End Select
 150:    For i = 0 To CountB
 155:        suc(i).Visible = True
