@@ -30,7 +30,7 @@ Partial Public Class FrmStatusRA
                 ' current text.
                 If j < 27 Then
                     ' DoThisRm fills the RetString field, so it must run before Content is read.
-                    ' If it fails part way, the shape still gets the partly built text.
+                    ' If it fails part way, the shape gets empty text.
                     DoThisRm(j)
                     shape.Content = RetString
                 End If
@@ -264,8 +264,8 @@ Partial Public Class FrmStatusRA
             End If
 
         Catch ex As Exception
-            ' RetString keeps whatever was built before the failure, and the caller still shows
-            ' it.
+            ' RetString is cleared, so the caller shows empty text rather than a partial status.
+            RetString = String.Empty
             StatusDelayCount = 0
         End Try
 
