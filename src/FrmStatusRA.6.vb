@@ -271,7 +271,7 @@ Partial Public Class FrmStatusRA
 
                     ' Only sizes 8 to 12 are honoured, and any other number falls back to Arial 9.
                     ' Non-numeric text throws.
-                    Select Case Convert.ToInt16(FrmPanel.ComboBoxEdit1.Text)
+                    Select Case Convert.ToInt16(Convert.ToDouble(FrmPanel.ComboBoxEdit1.Text))
                         Case 8
                             MouseSelectedItem.Appearance.Font = New Drawing.Font("Arial", 8)
                         Case 9
