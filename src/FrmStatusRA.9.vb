@@ -247,19 +247,18 @@ Partial Public Class FrmStatusRA
                 LabelControl152.Show()
                 LabelControl153.Show()
 
-                ' TextEdit006.Text is a string compared with a number, so VB converts the text to
-                ' a number first. Text that is not numeric throws at this point, and the Catch
-                ' below reports it. The visibility changes above are already applied by then, and
-                ' LabelControl005 keeps its previous caption. Values other than 0 to 3 fall
-                ' through to the "Check Delay Sec." caption. The caption is chosen only when this
-                ' method runs, so later edits to TextEdit006 do not relabel it.
-                If TextEdit006.Text = 0 Then
+                ' TextEdit006.Text is parsed as a number first. Text that is empty or not numeric,
+                ' and values other than 0 to 3, fall through to the "Check Delay Sec." caption. The
+                ' caption is chosen only when this method runs, so later edits to TextEdit006 do
+                ' not relabel it.
+                Dim ctlValue As Double
+                If Double.TryParse(TextEdit006.Text, ctlValue) AndAlso ctlValue = 0 Then
                 LabelControl005.Text = "25% Full ON/OFF"
-                ElseIf TextEdit006.Text = 1 Then
+                ElseIf ctlValue = 1 Then
                 LabelControl005.Text = "50% Full ON/OFF"
-                ElseIf TextEdit006.Text = 2 Then
+                ElseIf ctlValue = 2 Then
                 LabelControl005.Text = "75% Full ON/OFF"
-                ElseIf TextEdit006.Text = 3 Then
+                ElseIf ctlValue = 3 Then
                 LabelControl005.Text = "100% Full ON/OFF"
                 Else
                 LabelControl005.Text = "Check Delay Sec."
