@@ -63,8 +63,7 @@ Public Class FrmTabNames
 
     Private Sub TextEdit1_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextEdit1.EditValueChanged
         ' Setting the text below raises this event again. The flag makes that second call return
-        ' at once, so the shortened text is not written to the database by it and is only saved on
-        ' the next change.
+        ' at once; the shortened text is then saved by the branch that shortened it.
         If DoneToMany1 Then
             DoneToMany1 = False
             Exit Sub
@@ -77,8 +76,9 @@ Public Class FrmTabNames
                                 "Change the name for this Tab to only 50 characters.", _
                                 "To many Characters.", MessageBoxButtons.OK)
             DoneToMany1 = True
-            TextEdit1.Text = Mid(TextEdit1.Text, 1, 49)
+            TextEdit1.Text = Mid(TextEdit1.Text, 1, 50)
             TextEdit1.Refresh()
+            SaveTabName(0, TextEdit1.Text)
         Else
             If TabNamesRC Then
                 'saves tab names to database
@@ -104,8 +104,9 @@ Public Class FrmTabNames
                                 "Change the name for this Tab to only 50 characters.", _
                                 "To many Characters.", MessageBoxButtons.OK)
             DoneToMany2 = True
-            TextEdit2.Text = Mid(TextEdit2.Text, 1, 49)
+            TextEdit2.Text = Mid(TextEdit2.Text, 1, 50)
             TextEdit2.Refresh()
+            SaveTabName(1, TextEdit2.Text)
         Else
             If TabNamesRC Then
                 'saves tab names to database
@@ -129,8 +130,9 @@ Public Class FrmTabNames
                                 "Change the name for this Tab to only 50 characters.", _
                                 "To many Characters.", MessageBoxButtons.OK)
             DoneToMany3 = True
-            TextEdit3.Text = Mid(TextEdit3.Text, 1, 49)
+            TextEdit3.Text = Mid(TextEdit3.Text, 1, 50)
             TextEdit3.Refresh()
+            SaveTabName(2, TextEdit3.Text)
         Else
             If TabNamesRC Then
                 'saves tab names to database
@@ -154,8 +156,9 @@ Public Class FrmTabNames
                                 "Change the name for this Tab to only 50 characters.", _
                                 "To many Characters.", MessageBoxButtons.OK)
             DoneToMany4 = True
-            TextEdit4.Text = Mid(TextEdit4.Text, 1, 49)
+            TextEdit4.Text = Mid(TextEdit4.Text, 1, 50)
             TextEdit4.Refresh()
+            SaveTabName(3, TextEdit4.Text)
         Else
             If TabNamesRC Then
                 'saves tab names to database
@@ -179,8 +182,9 @@ Public Class FrmTabNames
                                 "Change the name for this Tab to only 50 characters.", _
                                 "To many Characters.", MessageBoxButtons.OK)
             DoneToMany5 = True
-            TextEdit5.Text = Mid(TextEdit5.Text, 1, 49)
+            TextEdit5.Text = Mid(TextEdit5.Text, 1, 50)
             TextEdit5.Refresh()
+            SaveTabName(4, TextEdit5.Text)
         Else
             If TabNamesRC Then
                 'saves tab names to database
@@ -191,6 +195,15 @@ Public Class FrmTabNames
                 DaInfoA.Update(DsInfoA, "info")
             End If
         End If
+    End Sub
+
+    Private Sub SaveTabName(ByVal row As Integer, ByVal name As String)
+        If TabNamesRC Then
+            DsInfoA.Tables("info").Rows(row).Item(42) = name
+        Else
+            DsInfoA.Tables("info").Rows(row).Item(52) = name
+        End If
+        DaInfoA.Update(DsInfoA, "info")
     End Sub
 
 End Class
