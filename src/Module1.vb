@@ -226,7 +226,7 @@ Module Module1
     Public Const MOUSEEVENTF_RIGHTUP = &H10
 
     <DllImport("user32", CharSet:=CharSet.Ansi, ExactSpelling:=True, SetLastError:=True)>
-    Public Sub mouse_event(ByVal dwFlags As Long, ByVal dx As Long, ByVal dy As Long, ByVal cButtons As Long, ByVal dwExtraInfo As Long)
+    Public Sub mouse_event(ByVal dwFlags As Integer, ByVal dx As Integer, ByVal dy As Integer, ByVal cButtons As Integer, ByVal dwExtraInfo As Integer)
     End Sub
     ''' <summary>
     ''' FileName and FromFile are bare names, with no folder and no ".csv". File.Copy does not
