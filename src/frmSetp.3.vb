@@ -67,6 +67,7 @@ Partial Public Class FRMsetp
         TextEditA0011.BringToFront()
         TextEditA0012.BringToFront()
         TextEditA0013.BringToFront()
+        TextEditA0014.BringToFront()
         TextEditA0015.BringToFront()
         TextEditA0016.BringToFront()
         TextEditA0017.BringToFront()
