@@ -228,8 +228,8 @@ Partial Public Class FRMHistory
                 Uploading = 7
                 ' ShowDialog is modal, so the lines after it run only once the load dialog has
                 ' closed.
-                FRMload.ShowDialog()
                 FRMload.Text = "UpLoad"
+                FRMload.ShowDialog()
                 doing_uncounted = False
             End If
         Catch ex As Exception
@@ -270,8 +270,8 @@ Partial Public Class FRMHistory
                 Uploading = 0
                 DoingUncounted = False
                 Uploading = 7
-                FRMload.ShowDialog()
                 FRMload.Text = "UpLoad"
+                FRMload.ShowDialog()
                 doing_uncounted = False
             End If
         Catch ex As Exception
@@ -342,9 +342,12 @@ Partial Public Class FRMHistory
             ' The hour is read from characters 12-13 of the built string. This holds only when the
             ' number from characters 7-12 converts to exactly four digits.
             raw_date_time = raw_date_time & Mid(FRMmdi.TextInA.Text, 1, 6) & Convert.ToDouble(Mid(FRMmdi.TextInA.Text, 7, 6)) / 1 & " " & Mid(FRMmdi.TextInA.Text, 13, 5) & ":00"
-            ' Hours 12 and above are reduced by 12 and tagged PM, so 14 becomes 2 PM.
+            ' Hours 13 and above are reduced by 12 and tagged PM, so 14 becomes 2 PM; hour 12 stays
+            ' 12 PM and hour 0 becomes 12 AM.
             If Convert.ToDouble(Mid(raw_date_time, 12, 2)) >= 12 Then
-                raw_date_time = Mid(raw_date_time, 1, 11) & Convert.ToDouble(Mid(raw_date_time, 12, 2)) - 12 & Mid(raw_date_time, 14, 6) & " PM,"
+                raw_date_time = Mid(raw_date_time, 1, 11) & (Convert.ToDouble(Mid(raw_date_time, 12, 2)) + 11) Mod 12 + 1 & Mid(raw_date_time, 14, 6) & " PM,"
+            ElseIf Convert.ToDouble(Mid(raw_date_time, 12, 2)) = 0 Then
+                raw_date_time = Mid(raw_date_time, 1, 11) & "12" & Mid(raw_date_time, 14, 6) & " AM,"
             Else
                 raw_date_time = raw_date_time & " AM,"
             End If
