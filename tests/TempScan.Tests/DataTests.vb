@@ -103,16 +103,25 @@ Public Class DataTests
             End Sub)
     End Sub
 
+    ' A group box (A0041) saves to row 0 at the column its Tag names (68), and opening the
+    ' setpoint page shows it from there.
     <Fact>
     Public Sub ASetpointEditIsSavedToSetp()
+        Dim setp = Part(Of FRMsetp)("FRMsetp")
         program.Ui(
             Sub()
-                Dim setp = Part(Of FRMsetp)("FRMsetp")
                 setp.SpinEditA0001.Text = "12.5"
                 setp.SpinEditUpdate(1, setp.SpinEditA0001)
+                setp.SpinEditA0041.Text = "42"
+                setp.SpinEditUpdate(41, setp.SpinEditA0041)
                 Forms.FRMmdi.LoadTempScanA()
                 Assert.Equal(12.5, DsSetp1A.Tables("setp").Rows(SetpChanSelA)(2))
+                setp.SpinEditA0041.Text = "1"
+                program.Mdi.Page_item_set(1)
             End Sub)
+        Assert.True(program.WaitFor(Function() Not setp.TimerSetpA.Enabled, 10))
+        Assert.Equal("42", program.Ui(Function() setp.SpinEditA0041.Text))
+        program.Ui(Sub() program.Mdi.Page_item_set(0))
     End Sub
 
     <Fact>
