@@ -6,22 +6,22 @@ Imports TempScan.Module1
 ' (FrmStatusCA), driven as FRMmdi drives them. Each test runs on its own STA thread, so it gets
 ' fresh default form instances; the unit's tables are built in memory.
 Public Class StatusTests
-    ' A message box fails the test: it is closed and its text reported.
-    Private Shared Sub RunSta(test As Action)
+    ' A message box is closed and its caption and text kept; any but the expected ones fail the test.
+    Private Shared Sub RunSta(test As Action, ParamArray expected As String())
         Dim failure As Exception = Nothing
         Dim t As New Thread(Sub()
                                 Dim boxes As New List(Of String)
                                 Dim closer As New System.Windows.Forms.Timer With {.Interval = 200}
                                 AddHandler closer.Tick, Sub()
                                                             For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso TypeOf f IsNot TempScan.FrmPanel).ToList()
-                                                                boxes.Add(String.Join(" ", box.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
+                                                                boxes.Add(box.Text & ": " & String.Join(" ", box.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
                                                                 box.Close()
                                                             Next
                                                         End Sub
                                 closer.Start()
                                 Try
                                     test()
-                                    Assert.Empty(boxes)
+                                    Assert.Equal(expected, boxes)
                                 Catch ex As Exception
                                     failure = ex
                                 End Try
@@ -33,11 +33,12 @@ Public Class StatusTests
         If failure IsNot Nothing Then Throw New Exception(failure.ToString())
     End Sub
 
-    Private Shared Function Table(name As String, rows As Integer, cols As Integer, value As Object) As DataTable
+    ' The columns named in flags are Boolean, as the database's BOOLEAN columns come back.
+    Private Shared Function Table(name As String, rows As Integer, cols As Integer, value As Object, ParamArray flags As Integer()) As DataTable
         Dim dt As New DataTable(name)
         dt.Columns.Add("ID", GetType(Integer))
         For c = 1 To cols - 1
-            dt.Columns.Add("C" & c, GetType(Object))
+            dt.Columns.Add("C" & c, If(flags.Contains(c), GetType(Boolean), GetType(Object)))
         Next
         For r = 0 To rows - 1
             Dim row = dt.NewRow()
@@ -60,12 +61,15 @@ Public Class StatusTests
     Private Shared Sub LoadUnit()
         SetTable(DsGenInfoA, Table("GenInfo", 13, 31, 0))
         DsGenInfoA.Tables(0).Rows(10)(30) = False
-        Dim info = Table("info", 321, 67, 0)
+        Dim info = Table("info", 321, 67, 0, 7)
         For r = 0 To 320
             info.Rows(r)(7) = (r < 2)
             info.Rows(r)(52) = "Tab " & (r + 1)
         Next
         SetTable(DsInfoA, info)
+        ' Saves reach no database: the adapter has no commands and skips every row.
+        DaInfoA = Activator.CreateInstance(DaHistory.GetType())
+        DaInfoA.ContinueUpdateOnError = True
         Dim setp1 = Table("setp", 258, 75, 215)
         For r = 0 To 257
             setp1.Rows(r)(24) = Convert.ToString(r + 1)
@@ -102,6 +106,10 @@ Public Class StatusTests
     Public Sub StatusReplyFillsTheRoomPanelsAndTheirDiagramShapes()
         RunSta(Sub()
                    LoadUnit()
+                   ' Channels 3 to 20 are shown too: the room page is full.
+                   For r = 2 To 19
+                       DsInfoA.Tables(0).Rows(r)(7) = True
+                   Next
                    Dim ra = TempScan.My.MyProject.Forms.FrmStatusRA
                    ra.Show()
                    ra.Timer1.Enabled = False
@@ -116,8 +124,13 @@ Public Class StatusTests
                    Assert.Equal(Cwhite, ra.LabelControl19.BackColor)
                    Assert.Contains("CTL 21.5", shape.Content)
                    Assert.EndsWith("ALARM", shape.Content)
+
+                   ' A tick for a 21st channel in the channel grid is refused and not kept.
+                   Dim grid = ra.GridSelectRA.Controls.OfType(Of DataGridView)().Single()
+                   GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(7, 20)})
+                   Assert.Equal(False, DsInfoA.Tables(0).Rows(20)(7))
                    ra.Dispose()
-               End Sub)
+               End Sub, "Channels Displayed Full: OK")
     End Sub
 
     <Fact>
