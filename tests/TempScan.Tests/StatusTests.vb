@@ -134,6 +134,23 @@ Public Class StatusTests
     End Sub
 
     <Fact>
+    Public Sub ATabNameOverFiftyCharactersIsCutToFiftySavedAndGivenToItsTab()
+        RunSta(Sub()
+                   LoadUnit()
+                   Dim forms = TempScan.My.MyProject.Forms
+                   ' A145 opens FrmTabNames for the Room Status tabs; a long name is pasted into box 1.
+                   TabNamesRC = True
+                   forms.FrmTabNames.Show()
+                   Dim name = "Cold store 1, north wing, ground floor, loading bay side"
+                   forms.FrmTabNames.TextEdit1.Text = name
+                   forms.FrmTabNames.SimpleButton1.PerformClick()
+                   Assert.Equal(name.Substring(0, 50), DsInfoA.Tables(0).Rows(0)(42))
+                   Assert.Equal(name.Substring(0, 50), forms.FrmStatusRA.XtraTabControl1.TabPages(0).Text)
+                   forms.FrmStatusRA.Dispose()
+               End Sub, "To many Characters.: OK")
+    End Sub
+
+    <Fact>
     Public Sub PanelPlacedThroughFrmPanelIsSavedAndLoadedAgain()
         RunSta(Sub()
                    LoadUnit()
