@@ -71,6 +71,18 @@ Public Class GridTests
                 Assert.Equal(False, info.Rows(5)(28))
                 Assert.Equal("50", form.TextNumberSelectedA.Text)
                 Assert.Equal({"To Many Channels Selected"}, captions)
+                ' The refused tick is not left in the saved table; closing the form saves nothing more.
+                Dim saved As New DataSet
+                Fill(saved, "info")
+                Assert.Equal(False, saved.Tables("info").Rows(5)(28))
+
+                ' None of the unit's channels is connected: selecting all connected ticks none and
+                ' the count follows, and Close then shows that none is selected.
+                form.SelectAllConnected.PerformClick()
+                Assert.Equal("0", form.TextNumberSelectedA.Text)
+                form.CloseSelect.PerformClick()
+                Assert.Equal("0", form.TextNumberSelectedA.Text)
+                Assert.Equal({"To Many Channels Selected", "None Selected"}, captions)
             Finally
                 form.Close()
             End Try
