@@ -85,6 +85,11 @@ Public Class HistoryPowerTests
                 colours.Clear()
                 shown = Enumerable.Range(0, 2).Select(Function(r) cells.Rows(r).Cells(3).FormattedValue).ToList()
                 Assert.Equal({True, True}, colours.Select(Function(c) c = high))
+
+                ' From the second record the one pressure reading is 300: the top limit (A076) and the
+                ' bottom limit (A077) are both 300.
+                history.LPTSelect(86)
+                Assert.Equal({300.0, 300.0}, {CDbl(window.Mdi.BarButtonItemA076.EditValue), CDbl(window.Mdi.BarButtonItemA077.EditValue)})
             End Sub)
         Assert.Empty(window.Boxes)
     End Sub
