@@ -51,9 +51,9 @@ Public Class SerialTests
         Return window.Part(Of TempScan.FRMConnect)("FRMConnect")
     End Function
 
-    ' A socat line, with the unit on its far end when an ID is given, and the program's selected
-    ' unit set to use its near end.
-    Private Sub StartLine(unitId As Integer?, Optional logSeconds As Integer = 3600)
+    ' A socat line, with the unit on its far end when an ID is given (its clock in the given time
+    ' zone, if any), and the program's selected unit set to use its near end.
+    Private Sub StartLine(unitId As Integer?, Optional logSeconds As Integer = 3600, Optional zone As String = "")
         Dim link = Path.Combine(Path.GetTempPath(), "ts-" & Guid.NewGuid().ToString("N"))
         started.Add(Process.Start(New ProcessStartInfo("socat", "pty,raw,echo=0,link=" & link & "-pc pty,raw,echo=0,link=" & link & "-unit") With {.UseShellExecute = False}))
         Dim until = Now.AddSeconds(10)
@@ -63,7 +63,9 @@ Public Class SerialTests
         If unitId.HasValue Then
             Dim build = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory.TrimEnd(Path.DirectorySeparatorChar)).Parent
             Dim unit = Path.Combine(build.Parent.Parent.Parent.Parent.FullName, "stubs", "TempScanUnit", "bin", build.Name, "net48", "TempScanUnit.exe")
-            Dim p = Process.Start(New ProcessStartInfo("mono", """" & unit & """ " & link & "-unit " & unitId & " " & logSeconds) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim start = New ProcessStartInfo("mono", """" & unit & """ " & link & "-unit " & unitId & " " & logSeconds) With {.UseShellExecute = False, .RedirectStandardOutput = True}
+            If zone <> "" Then start.Environment("TZ") = zone
+            Dim p = Process.Start(start)
             started.Add(p)
             Assert.StartsWith("TempScan unit", p.StandardOutput.ReadLine())
             Threading.Tasks.Task.Run(Function() p.StandardOutput.ReadToEnd())
@@ -81,8 +83,8 @@ Public Class SerialTests
            End Sub)
     End Sub
 
-    Private Sub Connected()
-        StartLine(1)
+    Private Sub Connected(Optional zone As String = "")
+        StartLine(1, zone:=zone)
         ClickConnect()
         Soon(Function() TempScan.Module1.TempScanConA AndAlso Connect().ConnectStatusA.Text = "CONNECTED", 10)
     End Sub
@@ -223,10 +225,14 @@ Public Class SerialTests
     End Function
 
     ' The unit logs one history and one power record as it starts, and an alarm for each room
-    ' that starts out of its limits.
+    ' that starts out of its limits. Its clock reads noon (its zone chosen so), and hour 12 is
+    ' written as 12 PM.
     <Fact>
     Public Sub HistoryPowerAndAlarmLogsUploadIntoTheirFilesAndClearInTheUnit()
-        Connected()
+        Do While Date.UtcNow.Minute = 59 AndAlso Date.UtcNow.Second >= 58
+            Threading.Thread.Sleep(500)
+        Loop
+        Connected("Etc/GMT" & (Date.UtcNow.Hour - 12).ToString("+0;-0;+0"))
         Dim history = TempScan.Module1.HisFileFolder & "Current History.csv", power = TempScan.Module1.PowFileFolder & "Current Power.csv", alarms = TempScan.Module1.AlmFileFolder & "Current Alarm.csv"
         Dim before = {DataLines(history), DataLines(power), DataLines(alarms)}
         Ui(Sub() window.Mdi.Page_item_set(3))
@@ -234,11 +240,12 @@ Public Class SerialTests
         window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(14))
         Soon(Function() DataLines(history) = before(0) + 1 AndAlso window.Mdi.BarButtonItemA14.Enabled, 10)
         Settled()
-        Assert.Matches(" \d{1,2}:\d\d:00 [AP]M,1,", File.ReadAllLines(history).Last())
+        Assert.Matches(" 12:\d\d:00 PM,1,", File.ReadAllLines(history).Last())
         Ui(Sub() window.Mdi.Page_item_set(4))
         window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(54))
         Soon(Function() DataLines(power) = before(1) + 1 AndAlso window.Mdi.BarButtonItemA054.Enabled, 10)
         Settled()
+        Assert.Matches(" 12:\d\d:00 PM,1,", File.ReadAllLines(power).Last())
         Ui(Sub() window.Mdi.Page_item_set(5))
         window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(90))
         Soon(Function() DataLines(alarms) > before(2) AndAlso window.Mdi.BarButtonItemA090.Enabled, 10)
