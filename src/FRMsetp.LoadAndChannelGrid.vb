@@ -17,7 +17,7 @@ Partial Public Class FRMsetp
     Inherits DevExpress.XtraEditors.XtraForm
 
 
-    Private Sub Form1_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+    Private Sub FRMsetp_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
 
     End Sub
 
