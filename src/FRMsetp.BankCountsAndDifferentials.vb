@@ -219,55 +219,55 @@ Partial Public Class FRMsetp
         ' Follows the same range rules as NumBanksChan, but with a fixed total of 27 and no
         ' show-or-hide step. A failed conversion is reported in a message box naming this method
         ' instead of being swallowed.
-        Dim Allrong1 As Integer = 1, Allrong2 As Integer = 1, Allrong3 As Integer = 1, Allrong4 As Integer = 1, Allrong5 As Integer = 1
+        Dim Banksn1 As Integer = 1, Banksn2 As Integer = 1, Banksn3 As Integer = 1, Banksn4 As Integer = 1, Banksn5 As Integer = 1
         Try
             '取值
-            Allrong1 = Convert.ToInt16(SpinEditA0085.Text)
-            Allrong2 = Convert.ToInt16(SpinEditA0086.Text)
-            Allrong3 = Convert.ToInt16(SpinEditA0087.Text)
-            Allrong4 = Convert.ToInt16(SpinEditA0088.Text)
-            Allrong5 = Convert.ToInt16(SpinEditA0089.Text)
+            Banksn1 = Convert.ToInt16(SpinEditA0085.Text)
+            Banksn2 = Convert.ToInt16(SpinEditA0086.Text)
+            Banksn3 = Convert.ToInt16(SpinEditA0087.Text)
+            Banksn4 = Convert.ToInt16(SpinEditA0088.Text)
+            Banksn5 = Convert.ToInt16(SpinEditA0089.Text)
 
 
             '第1个
-            If Allrong1 = 0 Then
+            If Banksn1 = 0 Then
                 LabelControlA06.Text = "None"
             Else
-                LabelControlA06.Text = "1 To " & Allrong1
+                LabelControlA06.Text = "1 To " & Banksn1
             End If
             '第2个
-            If Allrong1 + Allrong2 + Allrong3 + Allrong4 + Allrong5 > 27 Then Allrong5 = 0 : SpinEditA0089.Value = 0
-            If Allrong1 + Allrong2 + Allrong3 + Allrong4 + Allrong5 > 27 Then Allrong4 = 0 : SpinEditA0088.Value = 0
-            If Allrong1 + Allrong2 + Allrong3 + Allrong4 + Allrong5 > 27 Then Allrong3 = 0 : SpinEditA0087.Value = 0
-            If Allrong1 + Allrong2 + Allrong3 + Allrong4 + Allrong5 > 27 Then Allrong2 = 0 : SpinEditA0086.Value = 0
-            If Allrong2 = 0 Then
+            If Banksn1 + Banksn2 + Banksn3 + Banksn4 + Banksn5 > 27 Then Banksn5 = 0 : SpinEditA0089.Value = 0
+            If Banksn1 + Banksn2 + Banksn3 + Banksn4 + Banksn5 > 27 Then Banksn4 = 0 : SpinEditA0088.Value = 0
+            If Banksn1 + Banksn2 + Banksn3 + Banksn4 + Banksn5 > 27 Then Banksn3 = 0 : SpinEditA0087.Value = 0
+            If Banksn1 + Banksn2 + Banksn3 + Banksn4 + Banksn5 > 27 Then Banksn2 = 0 : SpinEditA0086.Value = 0
+            If Banksn2 = 0 Then
                 LabelControlA07.Text = "None"
             Else
-                LabelControlA07.Text = Allrong1 + 1 & " To " & Allrong1 + Allrong2
+                LabelControlA07.Text = Banksn1 + 1 & " To " & Banksn1 + Banksn2
             End If
             '第3个
-            If Allrong1 + Allrong2 + Allrong3 + Allrong4 + Allrong5 > 27 Then Allrong5 = 0 : SpinEditA0089.Value = 0
-            If Allrong1 + Allrong2 + Allrong3 + Allrong4 + Allrong5 > 27 Then Allrong4 = 0 : SpinEditA0088.Value = 0
-            If Allrong1 + Allrong2 + Allrong3 + Allrong4 + Allrong5 > 27 Then Allrong3 = 0 : SpinEditA0087.Value = 0
-            If Allrong3 = 0 Then
+            If Banksn1 + Banksn2 + Banksn3 + Banksn4 + Banksn5 > 27 Then Banksn5 = 0 : SpinEditA0089.Value = 0
+            If Banksn1 + Banksn2 + Banksn3 + Banksn4 + Banksn5 > 27 Then Banksn4 = 0 : SpinEditA0088.Value = 0
+            If Banksn1 + Banksn2 + Banksn3 + Banksn4 + Banksn5 > 27 Then Banksn3 = 0 : SpinEditA0087.Value = 0
+            If Banksn3 = 0 Then
                 LabelControlA08.Text = "None"
             Else
-                LabelControlA08.Text = Allrong1 + Allrong2 + 1 & " To " & Allrong1 + Allrong2 + Allrong3
+                LabelControlA08.Text = Banksn1 + Banksn2 + 1 & " To " & Banksn1 + Banksn2 + Banksn3
             End If
             '第4个
-            If Allrong1 + Allrong2 + Allrong3 + Allrong4 + Allrong5 > 27 Then Allrong5 = 0 : SpinEditA0087.Value = 0
-            If Allrong1 + Allrong2 + Allrong3 + Allrong4 + Allrong5 > 27 Then Allrong4 = 0 : SpinEditA0088.Value = 0
-            If Allrong4 = 0 Then
+            If Banksn1 + Banksn2 + Banksn3 + Banksn4 + Banksn5 > 27 Then Banksn5 = 0 : SpinEditA0087.Value = 0
+            If Banksn1 + Banksn2 + Banksn3 + Banksn4 + Banksn5 > 27 Then Banksn4 = 0 : SpinEditA0088.Value = 0
+            If Banksn4 = 0 Then
                 LabelControlA09.Text = "None"
             Else
-                LabelControlA09.Text = Allrong1 + Allrong2 + Allrong3 + 1 & " To " & Allrong1 + Allrong2 + Allrong3 + Allrong4
+                LabelControlA09.Text = Banksn1 + Banksn2 + Banksn3 + 1 & " To " & Banksn1 + Banksn2 + Banksn3 + Banksn4
             End If
             '第5个
-            If Allrong1 + Allrong2 + Allrong3 + Allrong4 + Allrong5 > 27 Then Allrong5 = 0 : SpinEditA0089.Value = 0
-            If Allrong5 = 0 Then
+            If Banksn1 + Banksn2 + Banksn3 + Banksn4 + Banksn5 > 27 Then Banksn5 = 0 : SpinEditA0089.Value = 0
+            If Banksn5 = 0 Then
                 LabelControlA10.Text = "None"
             Else
-                LabelControlA10.Text = Allrong1 + Allrong2 + Allrong3 + Allrong4 + 1 & " To " & Allrong1 + Allrong2 + Allrong3 + Allrong4 + Allrong5
+                LabelControlA10.Text = Banksn1 + Banksn2 + Banksn3 + Banksn4 + 1 & " To " & Banksn1 + Banksn2 + Banksn3 + Banksn4 + Banksn5
             End If
 
 
@@ -283,55 +283,55 @@ Partial Public Class FRMsetp
         ' Follows the same range rules with a fixed total of 12. It reads SpinEditA0120 to A0124
         ' and writes LabelControlA11 to A15. Errors are reported in a message box naming this
         ' method.
-        Dim Allrong1 As Integer = 1, Allrong2 As Integer = 1, Allrong3 As Integer = 1, Allrong4 As Integer = 1, Allrong5 As Integer = 1
+        Dim Banksn1 As Integer = 1, Banksn2 As Integer = 1, Banksn3 As Integer = 1, Banksn4 As Integer = 1, Banksn5 As Integer = 1
         Try
             '取值
-            Allrong1 = Convert.ToInt16(SpinEditA0120.Text)
-            Allrong2 = Convert.ToInt16(SpinEditA0121.Text)
-            Allrong3 = Convert.ToInt16(SpinEditA0122.Text)
-            Allrong4 = Convert.ToInt16(SpinEditA0123.Text)
-            Allrong5 = Convert.ToInt16(SpinEditA0124.Text)
+            Banksn1 = Convert.ToInt16(SpinEditA0120.Text)
+            Banksn2 = Convert.ToInt16(SpinEditA0121.Text)
+            Banksn3 = Convert.ToInt16(SpinEditA0122.Text)
+            Banksn4 = Convert.ToInt16(SpinEditA0123.Text)
+            Banksn5 = Convert.ToInt16(SpinEditA0124.Text)
 
 
             '第1个
-            If Allrong1 = 0 Then
+            If Banksn1 = 0 Then
                 LabelControlA11.Text = "None"
             Else
-                LabelControlA11.Text = "1 To " & Allrong1
+                LabelControlA11.Text = "1 To " & Banksn1
             End If
             '第2个
-            If Allrong1 + Allrong2 + Allrong3 + Allrong4 + Allrong5 > 12 Then Allrong5 = 0 : SpinEditA0124.Value = 0
-            If Allrong1 + Allrong2 + Allrong3 + Allrong4 + Allrong5 > 12 Then Allrong4 = 0 : SpinEditA0123.Value = 0
-            If Allrong1 + Allrong2 + Allrong3 + Allrong4 + Allrong5 > 12 Then Allrong3 = 0 : SpinEditA0122.Value = 0
-            If Allrong1 + Allrong2 + Allrong3 + Allrong4 + Allrong5 > 12 Then Allrong2 = 0 : SpinEditA0121.Value = 0
-            If Allrong2 = 0 Then
+            If Banksn1 + Banksn2 + Banksn3 + Banksn4 + Banksn5 > 12 Then Banksn5 = 0 : SpinEditA0124.Value = 0
+            If Banksn1 + Banksn2 + Banksn3 + Banksn4 + Banksn5 > 12 Then Banksn4 = 0 : SpinEditA0123.Value = 0
+            If Banksn1 + Banksn2 + Banksn3 + Banksn4 + Banksn5 > 12 Then Banksn3 = 0 : SpinEditA0122.Value = 0
+            If Banksn1 + Banksn2 + Banksn3 + Banksn4 + Banksn5 > 12 Then Banksn2 = 0 : SpinEditA0121.Value = 0
+            If Banksn2 = 0 Then
                 LabelControlA12.Text = "None"
             Else
-                LabelControlA12.Text = Allrong1 + 1 & " To " & Allrong1 + Allrong2
+                LabelControlA12.Text = Banksn1 + 1 & " To " & Banksn1 + Banksn2
             End If
             '第3个
-            If Allrong1 + Allrong2 + Allrong3 + Allrong4 + Allrong5 > 12 Then Allrong5 = 0 : SpinEditA0124.Value = 0
-            If Allrong1 + Allrong2 + Allrong3 + Allrong4 + Allrong5 > 12 Then Allrong4 = 0 : SpinEditA0123.Value = 0
-            If Allrong1 + Allrong2 + Allrong3 + Allrong4 + Allrong5 > 12 Then Allrong3 = 0 : SpinEditA0122.Value = 0
-            If Allrong3 = 0 Then
+            If Banksn1 + Banksn2 + Banksn3 + Banksn4 + Banksn5 > 12 Then Banksn5 = 0 : SpinEditA0124.Value = 0
+            If Banksn1 + Banksn2 + Banksn3 + Banksn4 + Banksn5 > 12 Then Banksn4 = 0 : SpinEditA0123.Value = 0
+            If Banksn1 + Banksn2 + Banksn3 + Banksn4 + Banksn5 > 12 Then Banksn3 = 0 : SpinEditA0122.Value = 0
+            If Banksn3 = 0 Then
                 LabelControlA13.Text = "None"
             Else
-                LabelControlA13.Text = Allrong1 + Allrong2 + 1 & " To " & Allrong1 + Allrong2 + Allrong3
+                LabelControlA13.Text = Banksn1 + Banksn2 + 1 & " To " & Banksn1 + Banksn2 + Banksn3
             End If
             '第4个
-            If Allrong1 + Allrong2 + Allrong3 + Allrong4 + Allrong5 > 12 Then Allrong5 = 0 : SpinEditA0124.Value = 0
-            If Allrong1 + Allrong2 + Allrong3 + Allrong4 + Allrong5 > 12 Then Allrong4 = 0 : SpinEditA0123.Value = 0
-            If Allrong4 = 0 Then
+            If Banksn1 + Banksn2 + Banksn3 + Banksn4 + Banksn5 > 12 Then Banksn5 = 0 : SpinEditA0124.Value = 0
+            If Banksn1 + Banksn2 + Banksn3 + Banksn4 + Banksn5 > 12 Then Banksn4 = 0 : SpinEditA0123.Value = 0
+            If Banksn4 = 0 Then
                 LabelControlA14.Text = "None"
             Else
-                LabelControlA14.Text = Allrong1 + Allrong2 + Allrong3 + 1 & " To " & Allrong1 + Allrong2 + Allrong3 + Allrong4
+                LabelControlA14.Text = Banksn1 + Banksn2 + Banksn3 + 1 & " To " & Banksn1 + Banksn2 + Banksn3 + Banksn4
             End If
             '第5个
-            If Allrong1 + Allrong2 + Allrong3 + Allrong4 + Allrong5 > 12 Then Allrong5 = 0 : SpinEditA0124.Value = 0
-            If Allrong5 = 0 Then
+            If Banksn1 + Banksn2 + Banksn3 + Banksn4 + Banksn5 > 12 Then Banksn5 = 0 : SpinEditA0124.Value = 0
+            If Banksn5 = 0 Then
                 LabelControlA15.Text = "None"
             Else
-                LabelControlA15.Text = Allrong1 + Allrong2 + Allrong3 + Allrong4 + 1 & " To " & Allrong1 + Allrong2 + Allrong3 + Allrong4 + Allrong5
+                LabelControlA15.Text = Banksn1 + Banksn2 + Banksn3 + Banksn4 + 1 & " To " & Banksn1 + Banksn2 + Banksn3 + Banksn4 + Banksn5
             End If
         Catch ex As Exception
             XtraMessageBox.Show("NumBanksCond" + vbCrLf + ex.Message)
