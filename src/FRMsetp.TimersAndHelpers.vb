@@ -6,34 +6,34 @@ Partial Public Class FRMsetp
     Private Delegate Sub mydel(ByVal i As Integer)
     ''' <summary>
     ''' Checks a numeric entry against the channel's low limit (column 3) and high limit (column 4)
-    ''' in the info table. Out of range, a takes column 1 and b is set to 1.
+    ''' in the info table. Out of range, fieldValue takes column 1 and invalid is set to 1.
     ''' </summary>
-    Private Sub check_upload(a As String, c As Integer, b As Long)
+    Private Sub check_upload(fieldValue As String, fieldNo As Integer, invalid As Long)
         ' Any failing conversion or missing row skips that statement and runs on, so no error
         ' reaches the caller.
         On Error Resume Next
         Dim low_limit As Long = Convert.ToInt16(DsInfoA.Tables("info").Rows(chan).Item(3))
         Dim high_limit As Long = Convert.ToInt16(DsInfoA.Tables("info").Rows(chan).Item(4))
-        b = 0
-        If IsNumeric(a) Then
-            Dim entered As Integer = Convert.ToInt32(a)
+        invalid = 0
+        If IsNumeric(fieldValue) Then
+            Dim entered As Integer = Convert.ToInt32(fieldValue)
             If entered < low_limit Or entered > high_limit Then
-                a = Convert.ToString(DsInfoA.Tables("info").Rows(chan).Item(1))
-                b = 1
+                fieldValue = Convert.ToString(DsInfoA.Tables("info").Rows(chan).Item(1))
+                invalid = 1
             Else
-                a = Convert.ToString(entered)
+                fieldValue = Convert.ToString(entered)
             End If
         Else
-            ' c picks the setp table. Below 75 goes to the first at column c. 75 to 148 goes to
-            ' the second at c-74, so 75 gives column 1. Above 148 goes to the third at c-148, so
-            ' 149 gives column 1.
-            Select Case c
+            ' fieldNo picks the setp table. Below 75 goes to the first at column fieldNo. 75 to
+            ' 148 goes to the second at fieldNo-74, so 75 gives column 1. Above 148 goes to the
+            ' third at fieldNo-148, so 149 gives column 1.
+            Select Case fieldNo
                 Case Is < 75
-                    DsSetp1A.Tables("setp").Rows(chan).Item(c) = a
+                    DsSetp1A.Tables("setp").Rows(chan).Item(fieldNo) = fieldValue
                 Case 75 To 148
-                    DsSetp2A.Tables("setp").Rows(chan).Item(c - 74) = a
+                    DsSetp2A.Tables("setp").Rows(chan).Item(fieldNo - 74) = fieldValue
                 Case Is > 148
-                    DsSetp3A.Tables("setp").Rows(chan).Item(c - 148) = a
+                    DsSetp3A.Tables("setp").Rows(chan).Item(fieldNo - 148) = fieldValue
             End Select
         End If
     End Sub
