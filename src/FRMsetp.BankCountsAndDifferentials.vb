@@ -344,8 +344,6 @@ Partial Public Class FRMsetp
     ''' 设置液体状态
     ''' </summary>
     Public Sub SetLiquDiff()
-        Dim Targetgj As Double() = New Double(4) {}
-        Dim Targetgj1 As Double() = New Double(4) {}
         Try
 
             ' The tolerance is the full band width and is split evenly around the set point, so
@@ -366,8 +364,6 @@ Partial Public Class FRMsetp
     ''' 设置液体状态
     ''' </summary>
     Public Sub SetCondDiff()
-        Dim Targetgj As Double() = New Double(4) {}
-        Dim Targetgj1 As Double() = New Double(4) {}
         Try
             ' Each group has its own set point (SpinEditA0100 to A0104) and tolerance
             ' (SpinEditA0105 to A0109), paired by position. The upper limit is the set point plus

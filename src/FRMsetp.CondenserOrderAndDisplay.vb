@@ -167,7 +167,7 @@ Partial Public Class FRMsetp
 
     Private Sub CondenserOrderUpdate_Click(sender As Object, e As EventArgs) Handles SimpleButton7.Click
         'allow user to change the order that the condenser relays are energised.
-        Dim StrLine1A, StrLine2 As String
+        Dim StrLine1A As String
         Dim i As Integer
         Try
             ' The saved order is only written and sent when CondSelected is 0. Otherwise the
@@ -311,7 +311,6 @@ Partial Public Class FRMsetp
     Private Sub CheckAllowA_CheckedChanged(sender As Object, e As EventArgs) Handles CheckAllowA.CheckedChanged
 
         'allow editing and save to geninfo
-        Dim Allow2A As Integer
         Try
             ' Stores CheckState rather than a Boolean. AllowEditA reads it back through
             ' Convert.ToBoolean.
@@ -349,7 +348,6 @@ Partial Public Class FRMsetp
 
     Private Sub CheckSetpSearchA_CheckedChanged(sender As Object, e As EventArgs) Handles CheckSetpSearchA.CheckedChanged
         'allow edit and save to geninfo
-        Dim Search2A As Integer
         Try
             DsGenInfoA.Tables("Geninfo").Rows(0)(30) = CheckSetpSearchA.CheckState
             DaGenInfoA.Update(DsGenInfoA, "Geninfo")

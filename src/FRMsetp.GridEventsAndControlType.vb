@@ -13,7 +13,6 @@ Partial Public Class FRMsetp
     ''' unpicked row marks it with "--------", saves at once and records its channel.
     ''' </summary>
     Private Sub GridView1_RowCellClick(sender As Object, e As RowCellClickEventArgs) Handles GridView1.RowCellClick
-        Dim tempstring As String = ""
         Dim tempnum As Decimal
         Dim tempdec(4) As Decimal
 

@@ -15,13 +15,8 @@ Partial Public Class FRMsetp
     ''' must already hold the new value before this runs.
     ''' </summary>
     Sub TimeEditUpdate(ByVal CtlIndex As Decimal, CtlSpin As Control)
-        Dim Spin As Decimal
         Dim tm As String = "0"
         Dim SetPointTime(7) As String
-        Dim ptr As Decimal
-        Dim p As Integer
-        Dim setp As Integer
-        Dim decp As Integer
         Dim a0 As Double = 0
         Dim f0 As Double = 0
         Dim w6 As Integer
@@ -115,10 +110,6 @@ Partial Public Class FRMsetp
         Dim w10 As Decimal
         Dim TimeSend As String = "0"
         Dim p As Decimal
-        Dim decp As Integer
-        Dim ptr2 As Decimal
-        Dim w6 As Decimal
-        Dim chanselb10 As Integer
 
         Try
             CtlNameCombo = sender
@@ -224,14 +215,6 @@ Partial Public Class FRMsetp
         Dim dp As Decimal
         Dim TimeA As String = "0"
         Dim p As Integer = 0
-        Dim Ptr As Integer = 0
-        Dim w1 As Integer
-        Dim dp2 As Decimal
-        Dim CtlSpin As Control
-        Dim Spin As Decimal
-        Dim SetPointTime(7) As String
-        Dim ptr1 As Decimal
-        Dim decp As Integer
 
         Try
 
