@@ -38,7 +38,7 @@ Partial Public Class FRMsetp
             If IsNumeric(chan) = False Then
                 GoTo nchan
             End If
-            chan = Convert.ToInt16(chan / CDbl(1))
+            chan = Convert.ToInt16(chan / 1)
             ' Valid indexes are 0 to 215, giving 216 channels; messages and the progress label
             ' show chan + 1.
             If chan > 215 Then
@@ -70,7 +70,7 @@ Partial Public Class FRMsetp
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
             ' Field 85 lives in DsSetp2A at column 85 - 74 = 11, stored as a whole number.
-            DsSetp2A.Tables("setp").Rows(chan).Item(f - 74) = Format(CDbl(cvm1 / CDbl(1)), "####0")
+            DsSetp2A.Tables("setp").Rows(chan).Item(f - 74) = Format(cvm1 / 1, "####0")
             '******Print 1   *********************
             cvm1 = hhmm(CLng(Mid(StrAA, 9, 6)))
             f = 86
@@ -122,7 +122,7 @@ Partial Public Class FRMsetp
             f = 90
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp2A.Tables("setp").Rows(chan).Item(f - 74) = Format(CDbl(cvm1 / CDbl(1)), "####0")
+            DsSetp2A.Tables("setp").Rows(chan).Item(f - 74) = Format(cvm1 / 1, "####0")
             '******Data Log  1 *********************
             cvm1 = hhmm(CLng(Mid(StrAA, 40, 6)))
             f = 91
@@ -176,62 +176,62 @@ Partial Public Class FRMsetp
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
             ' Offsets arrive in tenths: raw "000125" is stored as "12.5".
-            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(CDbl((cvm1 / 10)), "##0.0")
+            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(cvm1 / 10, "##0.0")
             '******RH Offset**************************
             cvm1 = Mid(StrAA, 70, 6)
             f = 15
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(CDbl((cvm1 / 10)), "##0.0")
+            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(cvm1 / 10, "##0.0")
             '******CS Offset**************************
             cvm1 = Mid(StrAA, 76, 6)
             f = 16
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(CDbl((cvm1 / 10)), "##0.0")
+            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(cvm1 / 10, "##0.0")
             '******DS Offset**************************
             cvm1 = Mid(StrAA, 82, 6)
             f = 17
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(CDbl((cvm1 / 10)), "##0.0")
+            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(cvm1 / 10, "##0.0")
             '******HS Offset*************************
             cvm1 = Mid(StrAA, 88, 6)
             f = 18
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
             ' The HS offset is a whole number, unlike the other offsets, which are in tenths.
-            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(cvm1 / 1, "####0")
             '******Tlow alarm**************************
             cvm1 = Mid(StrAA, 94, 6)
             f = 19
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(CDbl((cvm1 / 10)), "##0.0")
+            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(cvm1 / 10, "##0.0")
             '******Thigh alarm**************************
             cvm1 = Mid(StrAA, 100, 6)
             f = 20
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(CDbl((cvm1 / 10)), "##0.0")
+            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(cvm1 / 10, "##0.0")
             '******RHlow alarm*************************
             cvm1 = Mid(StrAA, 106, 6)
             f = 21
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(CDbl((cvm1 / 10)), "##0.0")
+            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(cvm1 / 10, "##0.0")
             '******RHhigh alarm*************************
             cvm1 = Mid(StrAA, 112, 6)
             f = 22
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(CDbl((cvm1 / 10)), "##0.0")
+            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(cvm1 / 10, "##0.0")
             '******HShigh alarm*************************
             cvm1 = Mid(StrAA, 118, 6)
             f = 23
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(cvm1 / 1, "####0")
             '******Defrost1   *********************
             cvm1 = hhmm(CLng(Mid(StrAA, 124, 6)))
             f = 6
@@ -279,43 +279,43 @@ Partial Public Class FRMsetp
             f = 54
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(cvm1 / 1, "####0")
             '*******RH2************************
             cvm1 = Mid(StrAA, 154, 6)
             f = 55
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(cvm1 / 1, "####0")
             '*******RH3************************
             cvm1 = Mid(StrAA, 160, 6)
             f = 56
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(cvm1 / 1, "####0")
             '*******RH4************************
             cvm1 = Mid(StrAA, 166, 6)
             f = 57
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(cvm1 / 1, "####0")
             '*******RH5************************
             cvm1 = Mid(StrAA, 172, 6)
             f = 58
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(cvm1 / 1, "####0")
             '*******RH6************************
             cvm1 = Mid(StrAA, 178, 6)
             f = 59
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(cvm1 / 1, "####0")
             '*******RH7************************
             cvm1 = Mid(StrAA, 184, 6)
             f = 60
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(cvm1 / 1, "####0")
             ' Records for channels 100 and above end after RH7.
             If chan > 99 Then GoTo save_setp
             '*******Custom 1************************
@@ -383,38 +383,38 @@ Partial Public Class FRMsetp
             f = 53
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(cvm1 / 1, "####0")
             '*******DProbe 1************************
             cvm1 = Mid(StrAA, 202, 6)
             f = 2
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
             ' DProbe values arrive in tenths: raw "000085" is stored as "8.5".
-            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(CDbl((cvm1 / CDbl(10))), "##0.0")
+            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(cvm1 / 10, "##0.0")
             '*******DProbe 2************************
             cvm1 = Mid(StrAA, 208, 6)
             f = 3
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(CDbl((cvm1 / CDbl(10))), "##0.0")
+            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(cvm1 / 10, "##0.0")
             '*******DProbe 3************************
             cvm1 = Mid(StrAA, 214, 6)
             f = 4
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(CDbl((cvm1 / CDbl(10))), "##0.0")
+            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(cvm1 / 10, "##0.0")
             '*******DProbe 4************************
             cvm1 = Mid(StrAA, 220, 6)
             f = 5
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(CDbl((cvm1 / CDbl(10))), "##0.0")
+            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(cvm1 / 10, "##0.0")
             '*******Audible ALarm************************
             cvm1 = Mid(StrAA, 226, 6)
             f = 29
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(cvm1 / 1, "####0")
             '*******Test Led************************
             cvm1 = Mid(StrAA, 232, 6)
             f = 30
@@ -430,25 +430,25 @@ Partial Public Class FRMsetp
             f = 31
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(cvm1 / 1, "####0")
             '*******Calibrate Counter************************
             cvm1 = Mid(StrAA, 244, 6)
             f = 32
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(cvm1 / 1, "####0")
             '*******high temp hour************************
             cvm1 = Mid(StrAA, 250, 6)
             f = 33
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(cvm1 / 1, "####0")
             '*******high temp day************************
             cvm1 = Mid(StrAA, 256, 6)
             f = 34
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(cvm1 / 1, "####0")
             '*******Lights Off************************
             cvm1 = hhmm(CLng(Mid(StrAA, 262, 6)))
             f = 35
@@ -544,44 +544,44 @@ Partial Public Class FRMsetp
             f = 51
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(cvm1 / 1, "####0")
             '*******DHumidity From************************
             cvm1 = Mid(StrAA, 311, 1)
             f = 209
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
             ' Field 209 is stored in DsSetp3A at column 209 - 148 = 61.
-            DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+            DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(cvm1 / 1, "####0")
             '*******Response Time************************
             cvm1 = Mid(StrAA, 312, 6)
             f = 26
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(cvm1 / 1, "####0")
             '*******Control After 1************************
             cvm1 = Mid(StrAA, 318, 6)
             f = 27
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(cvm1 / 1, "####0")
             '*******Control After 2************************
             cvm1 = Mid(StrAA, 324, 6)
             f = 28
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(cvm1 / 1, "####0")
             '*******CH Offset 1************************
             cvm1 = Mid(StrAA, 330, 6)
             f = 10
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(CDbl((cvm1 / 10)), "##0.0")
+            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(cvm1 / 10, "##0.0")
             '*******DataLog Interval************************
             cvm1 = Mid(StrAA, 336, 1)
             f = 11
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(cvm1 / 1, "####0")
             '*******Safe Battery************************
             cvm1 = Mid(StrAA, 337, 1)
             f = 45
@@ -597,7 +597,7 @@ Partial Public Class FRMsetp
             f = 95
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp2A.Tables("setp").Rows(chan)(f - 74) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+            DsSetp2A.Tables("setp").Rows(chan)(f - 74) = Format(cvm1 / 1, "####0")
             '*******Compressor LED************************
             cvm1 = Mid(StrAA, 344, 1)
             f = 46
@@ -624,13 +624,13 @@ Partial Public Class FRMsetp
             f = 13
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(cvm1 / 1, "####0")
             '*******DHumidity to************************
             cvm1 = Mid(StrAA, 352, 6)
             f = 210
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+            DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(cvm1 / 1, "####0")
             '*******CH SP 1************************
             cvm1 = Mid(StrAA, 358, 6)
             f = 12
@@ -640,53 +640,53 @@ Partial Public Class FRMsetp
                 ' With version 14 or later, records for channels above 65 end after CH SP 1.
                 If chan > 65 Then GoTo save_setp
                 '*****CS Set Point define 1  96*******
-                cvm1 = CStr(CDbl(Mid(StrAA, 364, 6) / CDbl(1)))
+                cvm1 = CStr(Mid(StrAA, 364, 6) / 1)
                 f = 223
                 ' The raw CS set point must be 0 to 100; these fields are range-checked here, not
                 ' by check_upload. Outside that range 2.0 is stored and the record is abandoned
                 ' through ncom. In range the value is in tenths: raw 55 is stored as "5.5".
-                If CDbl(cvm1) < CDbl(0) Or CDbl(cvm1) > CDbl(100) Then
+                If CDbl(cvm1) < 0 Or CDbl(cvm1) > 100 Then
                     DsSetp3A.Tables("setp").Rows(chan).Item(f - 148) = Format(CDbl(2), "##0.0")
                     GoTo ncom
                 Else
-                    DsSetp3A.Tables("setp").Rows(chan).Item(f - 148) = Format(CDbl(cvm1 / CDbl(10)), "##0.0")
+                    DsSetp3A.Tables("setp").Rows(chan).Item(f - 148) = Format(cvm1 / 10, "##0.0")
                 End If
                 '*****CS Set Point define 2*******  97
-                cvm1 = CStr(CDbl(Mid(StrAA, 370, 6) / CDbl(1)))
+                cvm1 = CStr(Mid(StrAA, 370, 6) / 1)
                 f = 224
-                If CDbl(cvm1) < CDbl(0) Or CDbl(cvm1) > CDbl(100) Then
+                If CDbl(cvm1) < 0 Or CDbl(cvm1) > 100 Then
                     DsSetp3A.Tables("setp").Rows(chan).Item(f - 148) = Format(CDbl(2), "##0.0")
                     GoTo ncom
                 Else
-                    DsSetp3A.Tables("setp").Rows(chan).Item(f - 148) = Format(CDbl(cvm1 / CDbl(10)), "##0.0")
+                    DsSetp3A.Tables("setp").Rows(chan).Item(f - 148) = Format(cvm1 / 10, "##0.0")
                 End If
                 '*****CS Set Point define 3*******98
                 If chan > 31 Then GoTo save_setp
-                cvm1 = CStr(CDbl(Mid(StrAA, 376, 6) / CDbl(1)))
+                cvm1 = CStr(Mid(StrAA, 376, 6) / 1)
                 f = 225
-                If CDbl(cvm1) < CDbl(0) Or CDbl(cvm1) > CDbl(100) Then
+                If CDbl(cvm1) < 0 Or CDbl(cvm1) > 100 Then
                     DsSetp3A.Tables("setp").Rows(chan).Item(f - 148) = Format(CDbl(2), "##0.0")
                     GoTo ncom
                 Else
-                    DsSetp3A.Tables("setp").Rows(chan).Item(f - 148) = Format(CDbl(cvm1 / CDbl(10)), "##0.0")
+                    DsSetp3A.Tables("setp").Rows(chan).Item(f - 148) = Format(cvm1 / 10, "##0.0")
                 End If
                 '*****CS Set Point define 4*******99
-                cvm1 = CStr(CDbl(Mid(StrAA, 382, 6) / CDbl(1)))
+                cvm1 = CStr(Mid(StrAA, 382, 6) / 1)
                 f = 226
-                If CDbl(cvm1) < CDbl(0) Or CDbl(cvm1) > CDbl(100) Then
+                If CDbl(cvm1) < 0 Or CDbl(cvm1) > 100 Then
                     DsSetp3A.Tables("setp").Rows(chan).Item(f - 148) = Format(CDbl(2), "##0.0")
                     GoTo ncom
                 Else
-                    DsSetp3A.Tables("setp").Rows(chan).Item(f - 148) = Format(CDbl(cvm1 / CDbl(10)), "##0.0")
+                    DsSetp3A.Tables("setp").Rows(chan).Item(f - 148) = Format(cvm1 / 10, "##0.0")
                 End If
                 '*****CS Set Point define 5*******100
-                cvm1 = CStr(CDbl(Mid(StrAA, 388, 6) / CDbl(1)))
+                cvm1 = CStr(Mid(StrAA, 388, 6) / 1)
                 f = 227
-                If CDbl(cvm1) < CDbl(0) Or CDbl(cvm1) > CDbl(100) Then
+                If CDbl(cvm1) < 0 Or CDbl(cvm1) > 100 Then
                     DsSetp3A.Tables("setp").Rows(chan).Item(f - 148) = Format(CDbl(2), "##0.0")
                     GoTo ncom
                 Else
-                    DsSetp3A.Tables("setp").Rows(chan).Item(f - 148) = Format(CDbl(cvm1 / CDbl(10)), "##0.0")
+                    DsSetp3A.Tables("setp").Rows(chan).Item(f - 148) = Format(cvm1 / 10, "##0.0")
                 End If
                 s = 18
             Else
@@ -703,7 +703,7 @@ Partial Public Class FRMsetp
             f = 168
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+            DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(cvm1 / 1, "####0")
             ' Version 8 and later, or exactly 6.5, send DProbe 3 as six characters; other versions
             ' send one. The width difference of 5 is carried in a and added to every later
             ' position.
@@ -713,7 +713,7 @@ Partial Public Class FRMsetp
                 f = 165
                 check_upload(cvm1, f, gg)
                 If gg = 1 Then GoTo ncom
-                DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+                DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(cvm1 / 1, "####0")
                 a = 5
             Else
                 '*******DProbe 3************************
@@ -721,7 +721,7 @@ Partial Public Class FRMsetp
                 f = 165
                 check_upload(cvm1, f, gg)
                 If gg = 1 Then GoTo ncom
-                DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+                DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(cvm1 / 1, "####0")
                 a = 0
             End If
             '*******Probe Digit1************************
@@ -730,63 +730,63 @@ Partial Public Class FRMsetp
             f = 166
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+            DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(cvm1 / 1, "####0")
             '*******Probe Digit2************************
             cvm1 = Mid(StrAA, 389 + a + s, 6)
             f = 207
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+            DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(cvm1 / 1, "####0")
             '*******Probe Digit3************************
             cvm1 = Mid(StrAA, 395 + a + s, 6)
             f = 167
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+            DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(cvm1 / 1, "####0")
             '*******Probe Digit4************************
             If chan > 14 Then GoTo save_setp
             cvm1 = Mid(StrAA, 401 + a + s, 6)
             f = 202
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+            DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(cvm1 / 1, "####0")
             '*******Probe Digit5************************
             cvm1 = Mid(StrAA, 407 + a + s, 6)
             f = 203
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+            DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(cvm1 / 1, "####0")
             '*******Probe Digit6************************
             cvm1 = Mid(StrAA, 413 + a + s, 6)
             f = 204
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+            DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(cvm1 / 1, "####0")
             '*******Probe Digit7************************
             cvm1 = Mid(StrAA, 419 + a + s, 6)
             f = 205
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+            DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(cvm1 / 1, "####0")
             '*******Probe Customer1************************
             If chan > 11 Then GoTo save_setp
             cvm1 = Mid(StrAA, 425 + a + s, 6)
             f = 170
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+            DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(cvm1 / 1, "####0")
             '*******Probe Customer2************************
             cvm1 = Mid(StrAA, 431 + a + s, 6)
             f = 206
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+            DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(cvm1 / 1, "####0")
             '*******Defrosts Done************************
             cvm1 = Mid(StrAA, 437 + a + s, 1)
             f = 169
             check_upload(cvm1, f, gg)
             If gg = 1 Then GoTo ncom
-            DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+            DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(cvm1 / 1, "####0")
             '*******Probe & Cal Counts**************************
             If chan < 1 Then
                 ' Only channel index 0 carries this block. Each xx entry is the start of a
@@ -807,11 +807,11 @@ Partial Public Class FRMsetp
                     ' field 76 becomes DsSetp2A column 2, and field 155 becomes DsSetp3A column 7.
                     Select Case f
                         Case Is < 75
-                            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+                            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(cvm1 / 1, "####0")
                         Case 75 To 147
-                            DsSetp2A.Tables("setp").Rows(chan).Item(f - 74) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+                            DsSetp2A.Tables("setp").Rows(chan).Item(f - 74) = Format(cvm1 / 1, "####0")
                         Case Is > 147
-                            DsSetp3A.Tables("setp").Rows(chan).Item(f - 148) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+                            DsSetp3A.Tables("setp").Rows(chan).Item(f - 148) = Format(cvm1 / 1, "####0")
                     End Select
                 Next
                 ' These are fifty 4-character fields at positions 636 to 832 in steps of 4. xxx
@@ -825,11 +825,11 @@ Partial Public Class FRMsetp
                     If gg = 1 Then GoTo ncom
                     Select Case f
                         Case Is < 75
-                            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+                            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(cvm1 / 1, "####0")
                         Case 75 To 148
-                            DsSetp2A.Tables("setp").Rows(chan)(f - 74) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+                            DsSetp2A.Tables("setp").Rows(chan)(f - 74) = Format(cvm1 / 1, "####0")
                         Case Is > 148
-                            DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+                            DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(cvm1 / 1, "####0")
                     End Select
                 Next
                 ' These are sixteen 1-character fields. Position 876 falls between the 6-character
@@ -844,11 +844,11 @@ Partial Public Class FRMsetp
                     If gg = 1 Then GoTo ncom
                     Select Case f
                         Case Is < 75
-                            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+                            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(cvm1 / 1, "####0")
                         Case 75 To 148
-                            DsSetp2A.Tables("setp").Rows(chan)(f - 74) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+                            DsSetp2A.Tables("setp").Rows(chan)(f - 74) = Format(cvm1 / 1, "####0")
                         Case Is > 148
-                            DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+                            DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(cvm1 / 1, "####0")
                     End Select
                 Next
                 ' These are twenty-four 6-character fields. The steps jump from 870 to 877 and
@@ -864,11 +864,11 @@ Partial Public Class FRMsetp
                     ' stored as DsSetp2A column 74.
                     Select Case f
                         Case Is < 75
-                            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+                            DsSetp1A.Tables("setp").Rows(chan)(f) = Format(cvm1 / 1, "####0")
                         Case 75 To 148
-                            DsSetp2A.Tables("setp").Rows(chan)(f - 74) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+                            DsSetp2A.Tables("setp").Rows(chan)(f - 74) = Format(cvm1 / 1, "####0")
                         Case Is > 148
-                            DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+                            DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(cvm1 / 1, "####0")
                     End Select
                 Next
 
@@ -891,74 +891,74 @@ Partial Public Class FRMsetp
                     f = 211
                     check_upload(cvm1, f, gg)
                     If gg = 1 Then GoTo ncom
-                    DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+                    DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(cvm1 / 1, "####0")
                     '******Min Rh alarm*************************
                     cvm1 = Mid(StrAA, 1003 + a + s, 6)
                     f = 212
                     check_upload(cvm1, f, gg)
                     If gg = 1 Then GoTo ncom
-                    DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+                    DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(cvm1 / 1, "####0")
                     If CDbl(TempScanVersion) >= 8.7 Then
                         '******sht 1 alarm*************************
                         cvm1 = Mid(StrAA, 1009 + a + s, 1)
                         f = 213
                         check_upload(cvm1, f, gg)
                         If gg = 1 Then GoTo ncom
-                        DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+                        DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(cvm1 / 1, "####0")
                         '******sht 2 alarm*************************
                         cvm1 = Mid(StrAA, 1010 + a + s, 1)
                         f = 214
                         check_upload(cvm1, f, gg)
                         If gg = 1 Then GoTo ncom
-                        DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+                        DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(cvm1 / 1, "####0")
                         '******sht 3 alarm*************************
                         cvm1 = Mid(StrAA, 1011 + a + s, 1)
                         f = 215
                         check_upload(cvm1, f, gg)
                         If gg = 1 Then GoTo ncom
-                        DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+                        DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(cvm1 / 1, "####0")
                         '******sht 4 alarm*************************
                         cvm1 = Mid(StrAA, 1012 + a + s, 1)
                         f = 216
                         check_upload(cvm1, f, gg)
                         If gg = 1 Then GoTo ncom
-                        DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+                        DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(cvm1 / 1, "####0")
                         '******sht 5 alarm*************************
                         cvm1 = Mid(StrAA, 1013 + a + s, 1)
                         f = 217
                         check_upload(cvm1, f, gg)
                         If gg = 1 Then GoTo ncom
-                        DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+                        DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(cvm1 / 1, "####0")
                         '******sht 6 alarm*************************
                         cvm1 = Mid(StrAA, 1014 + a + s, 1)
                         f = 218
                         check_upload(cvm1, f, gg)
                         If gg = 1 Then GoTo ncom
-                        DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+                        DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(cvm1 / 1, "####0")
                         '******sht 7 alarm*************************
                         cvm1 = Mid(StrAA, 1015 + a + s, 1)
                         f = 219
                         check_upload(cvm1, f, gg)
                         If gg = 1 Then GoTo ncom
-                        DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+                        DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(cvm1 / 1, "####0")
                         '******sht 8 alarm*************************
                         cvm1 = Mid(StrAA, 1016 + a + s, 1)
                         f = 220
                         check_upload(cvm1, f, gg)
                         If gg = 1 Then GoTo ncom
-                        DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+                        DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(cvm1 / 1, "####0")
                         '******Element 1  alarm*************************
                         cvm1 = Mid(StrAA, 1017 + a + s, 1)
                         f = 221
                         check_upload(cvm1, f, gg)
                         If gg = 1 Then GoTo ncom
-                        DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+                        DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(cvm1 / 1, "####0")
                         '******Element 2  alarm*************************
                         cvm1 = Mid(StrAA, 1018 + a + s, 1)
                         f = 222
                         check_upload(cvm1, f, gg)
                         If gg = 1 Then GoTo ncom
-                        DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(CDbl((cvm1 / CDbl(1))), "####0")
+                        DsSetp3A.Tables("setp").Rows(chan)(f - 148) = Format(cvm1 / 1, "####0")
 
                     End If
                 End If
