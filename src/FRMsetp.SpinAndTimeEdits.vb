@@ -258,7 +258,7 @@ Partial Public Class FRMsetp
 
             sent_to_tempscan = t1 & "," & ChanGroup & "," & t2 & "," & t3 & "," & NewValue & "," & t5 & ",sret"
 
-            SPA.Write(CType(SerialPortTxA, Char()), 0, SerialPortTxA.Length)
+            SPA.Write(SerialPortTxA, 0, SerialPortTxA.Length)
 
             ' Only reached when connected. These rows affect bank counts, so the counts are redone
             ' after the send.

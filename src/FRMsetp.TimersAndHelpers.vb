@@ -166,7 +166,7 @@ Partial Public Class FRMsetp
     End Sub
 
     Private Sub CheckEditA0004_MouseEnter(sender As Object, e As EventArgs) Handles CheckEditA0039.MouseEnter, CheckEditA0007.MouseEnter, CheckEditA0002.MouseEnter, CheckEditA0003.MouseEnter, CheckEditA0004.MouseEnter, CheckEditA0001.MouseEnter, CheckEditA0010.MouseEnter, CheckEditA0005.MouseEnter, CheckEditA0006.MouseEnter, CheckEditA0041.MouseEnter, CheckEditA0009.MouseEnter, CheckEditA0008.MouseEnter
-        CtlNameCheck = CType(sender, DevExpress.XtraEditors.CheckEdit)
+        CtlNameCheck = sender
         CtlNameCheck.Focus()
     End Sub
 

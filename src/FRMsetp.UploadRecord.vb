@@ -1001,7 +1001,7 @@ save_setp:
                 ' upload_count is reset before each request.
                 upload_count = 0
                 SerialPortTxA = zz + "c" + ee
-                SPA.Write(CType(SerialPortTxA, Char()), 0, SerialPortTxA.Length)
+                SPA.Write(SerialPortTxA, 0, SerialPortTxA.Length)
                 FRMload.ProgressLoadA.EditValue = chan
                 ' The label counts the channel just saved: after index 0 it reads "Up Loading 1 of
                 ' 216".
