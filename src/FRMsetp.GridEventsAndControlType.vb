@@ -68,7 +68,7 @@ Partial Public Class FRMsetp
                     CompCondChannelaArray(CompCondChanStart) = DsSetp1A.Tables("setp").Rows(tempnum + 216).Item(26)
                     CompCondChanStart += 1
                 Else
-                    XtraMessageBox.Show("This compressor has been selected." + Chr(13) + Chr(10) + "Select another channel that has ""Click to Select"" in the left column." + Chr(13) + Chr(10) + "Once all channels have been selected Press the" + Chr(13) + Chr(10) + """Update Order to TempScan"" Button", "Confirmation", MessageBoxButtons.OK)
+                    XtraMessageBox.Show("This compressor has been selected." + vbCrLf + "Select another channel that has ""Click to Select"" in the left column." + vbCrLf + "Once all channels have been selected Press the" + vbCrLf + """Update Order to TempScan"" Button", "Confirmation", MessageBoxButtons.OK)
                 End If
 
             ElseIf SettingCondOrder Then
@@ -105,13 +105,13 @@ Partial Public Class FRMsetp
                     CompCondChannelaArray(CompCondChanStart) = DsSetp1A.Tables("setp").Rows(tempnum + 243).Item(26)
                     CompCondChanStart += 1
                 Else
-                    XtraMessageBox.Show("This condenser has been selected." + Chr(13) + Chr(10) + "Select another channel that has ""Click to Select"" in the left column." + Chr(13) + Chr(10) + "Once all channels have been selected Press the" + Chr(13) + Chr(10) + """Update Order to TempScan"" Button", "Confirmation", MessageBoxButtons.OK)
+                    XtraMessageBox.Show("This condenser has been selected." + vbCrLf + "Select another channel that has ""Click to Select"" in the left column." + vbCrLf + "Once all channels have been selected Press the" + vbCrLf + """Update Order to TempScan"" Button", "Confirmation", MessageBoxButtons.OK)
                 End If
 
             End If
 
         Catch ex As Exception
-            XtraMessageBox.Show("GridView1_Click" + Chr(13) + Chr(10) + ex.Message)
+            XtraMessageBox.Show("GridView1_Click" + vbCrLf + ex.Message)
         End Try
     End Sub
 
@@ -177,7 +177,7 @@ Partial Public Class FRMsetp
                 DoingChangeChannels = False
             End If
         Catch ex As Exception
-            XtraMessageBox.Show("GridView1_FocusedRowChanged" + Chr(13) + Chr(10) + ex.Message)
+            XtraMessageBox.Show("GridView1_FocusedRowChanged" + vbCrLf + ex.Message)
         End Try
     End Sub
 
@@ -207,7 +207,7 @@ Partial Public Class FRMsetp
                 ' Names are kept at exactly 6 characters: longer text is cut to 6 and shorter text
                 ' is padded with spaces, so "AB" becomes "AB" plus four spaces.
                 If GridVal1.Length > 6 Then
-                    XtraMessageBox.Show("The maximum number of charactures" + Chr(13) + Chr(10) + "that can be placed in each row is 6." + Chr(13) + Chr(10) + "All charactures after 6 will be deleted", "Confirmation", MessageBoxButtons.OK)
+                    XtraMessageBox.Show("The maximum number of charactures" + vbCrLf + "that can be placed in each row is 6." + vbCrLf + "All charactures after 6 will be deleted", "Confirmation", MessageBoxButtons.OK)
                     GridVal1 = Mid(GridVal1, 1, 6)
                     GridView1.SetRowCellValue(Grid1Row, "chandis", GridVal1)
                     Exit Sub
@@ -252,7 +252,7 @@ Partial Public Class FRMsetp
                 End If
             End If
         Catch ex As Exception
-            XtraMessageBox.Show("GridView1_CellValueChanged" + Chr(13) + Chr(10) + ex.Message)
+            XtraMessageBox.Show("GridView1_CellValueChanged" + vbCrLf + ex.Message)
         End Try
     End Sub
 
@@ -304,7 +304,7 @@ Partial Public Class FRMsetp
             ' Both tables must keep their rows in the same order.
             If Grid1Col = 25 Then
                 If GridVal1.Length > 6 Then
-                    XtraMessageBox.Show("The maximum number of charactures" + Chr(13) + Chr(10) + "that can be placed in each row is 6." + Chr(13) + Chr(10) + "All charactures after 6 will be deleted", "Confirmation", MessageBoxButtons.OK)
+                    XtraMessageBox.Show("The maximum number of charactures" + vbCrLf + "that can be placed in each row is 6." + vbCrLf + "All charactures after 6 will be deleted", "Confirmation", MessageBoxButtons.OK)
                     GridVal1 = Mid(GridVal1, 1, 6)
                     GridView1.SetRowCellValue(Grid1Row, "chandis", GridVal1)
                 End If
@@ -334,7 +334,7 @@ Partial Public Class FRMsetp
             End If
 
         Catch ex As Exception
-            XtraMessageBox.Show("GridView1_CellValueChanging" + Chr(13) + Chr(10) + ex.Message)
+            XtraMessageBox.Show("GridView1_CellValueChanging" + vbCrLf + ex.Message)
         End Try
 
     End Sub
@@ -560,7 +560,7 @@ Partial Public Class FRMsetp
             End Select
 
         Catch ex As Exception
-            XtraMessageBox.Show("SetupTypeofControl" + Chr(13) + Chr(10) + ex.Message)
+            XtraMessageBox.Show("SetupTypeofControl" + vbCrLf + ex.Message)
         End Try
     End Sub
 

@@ -55,7 +55,7 @@ Partial Public Class FRMsetp
                 Exit Sub
             End If
 
-            If e.KeyChar = Chr(13) Then
+            If e.KeyChar = ControlChars.Cr Then
 
                 ' Rows 85-89 run CompOrder and rows 120-124 run CondOrder before the value is
                 ' saved, the same order as on Leave.
@@ -74,7 +74,7 @@ Partial Public Class FRMsetp
             End If
 
         Catch ex As Exception
-            DevExpress.XtraEditors.XtraMessageBox.Show("SpinEditA0002_KeyPress" & Chr(13) & Chr(10) & ex.Message)
+            DevExpress.XtraEditors.XtraMessageBox.Show("SpinEditA0002_KeyPress" & vbCrLf & ex.Message)
         End Try
     End Sub
 
@@ -87,7 +87,7 @@ Partial Public Class FRMsetp
             ' the box being edited.
             CtlNameSpinMouseEnter.Focus()
         Catch ex As Exception
-            DevExpress.XtraEditors.XtraMessageBox.Show("SpinEditA_MouseEnter" & Chr(13) & Chr(10) & ex.Message)
+            DevExpress.XtraEditors.XtraMessageBox.Show("SpinEditA_MouseEnter" & vbCrLf & ex.Message)
         End Try
 
     End Sub
@@ -136,7 +136,7 @@ Partial Public Class FRMsetp
             SpinEditUpdate(SpinRow, CtlNameSpinLeave)
 
         Catch ex As Exception
-            DevExpress.XtraEditors.XtraMessageBox.Show("SpinEditA_Leave" & Chr(13) & Chr(10) & ex.Message)
+            DevExpress.XtraEditors.XtraMessageBox.Show("SpinEditA_Leave" & vbCrLf & ex.Message)
         End Try
     End Sub
 
@@ -273,7 +273,7 @@ Partial Public Class FRMsetp
         Catch ex As Exception
             ' The exception is shown and swallowed. Steps already done stay done, so the database
             ' can hold a value the device never received.
-            DevExpress.XtraEditors.XtraMessageBox.Show("SpinEditUpdate" & Chr(13) & Chr(10) & ex.Message)
+            DevExpress.XtraEditors.XtraMessageBox.Show("SpinEditUpdate" & vbCrLf & ex.Message)
         End Try
     End Sub
 
@@ -282,7 +282,7 @@ Partial Public Class FRMsetp
         Try
             sender.focus()
         Catch ex As Exception
-            DevExpress.XtraEditors.XtraMessageBox.Show("TimeEditA_MouseEnter" & Chr(13) & Chr(10) & ex.Message)
+            DevExpress.XtraEditors.XtraMessageBox.Show("TimeEditA_MouseEnter" & vbCrLf & ex.Message)
         End Try
     End Sub
 
@@ -297,7 +297,7 @@ Partial Public Class FRMsetp
             TimeChanged = False
 
         Catch ex As Exception
-            DevExpress.XtraEditors.XtraMessageBox.Show("TimeEditA_Enter" & Chr(13) & Chr(10) & ex.Message)
+            DevExpress.XtraEditors.XtraMessageBox.Show("TimeEditA_Enter" & vbCrLf & ex.Message)
         End Try
     End Sub
 
@@ -325,7 +325,7 @@ Partial Public Class FRMsetp
             End If
 
         Catch ex As Exception
-            DevExpress.XtraEditors.XtraMessageBox.Show("TimeEditA_Leave" & Chr(13) & Chr(10) & ex.Message)
+            DevExpress.XtraEditors.XtraMessageBox.Show("TimeEditA_Leave" & vbCrLf & ex.Message)
         End Try
     End Sub
 
@@ -337,7 +337,7 @@ Partial Public Class FRMsetp
 
             If Not TempScanConA Then Exit Sub
 
-            If e.KeyChar = Chr(13) Then
+            If e.KeyChar = ControlChars.Cr Then
 
                 CtlNameTimeLeave = sender
 
@@ -349,7 +349,7 @@ Partial Public Class FRMsetp
                 End If
             End If
         Catch ex As Exception
-            DevExpress.XtraEditors.XtraMessageBox.Show("TimeEditA_KeyPress" & Chr(13) & Chr(10) & ex.Message)
+            DevExpress.XtraEditors.XtraMessageBox.Show("TimeEditA_KeyPress" & vbCrLf & ex.Message)
         End Try
 
     End Sub
@@ -485,7 +485,7 @@ Partial Public Class FRMsetp
             End Select
             SetUpDailyTimes()
         Catch ex As Exception
-            DevExpress.XtraEditors.XtraMessageBox.Show("TimeEditA0001_EditValueChanged" & Chr(13) & Chr(10) & ex.Message)
+            DevExpress.XtraEditors.XtraMessageBox.Show("TimeEditA0001_EditValueChanged" & vbCrLf & ex.Message)
         End Try
     End Sub
 
