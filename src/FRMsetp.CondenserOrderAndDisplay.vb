@@ -15,7 +15,6 @@ Partial Public Class FRMsetp
     Private Sub CondenserOrder_Click(sender As Object, e As EventArgs) Handles SimpleButton8.Click, SimpleButton9.Click, SimpleButton10.Click, SimpleButton11.Click, SimpleButton12.Click
         'allow user to change the order that the condenser relays are energised.
         'first check there are condensers in the bank selected
-        Dim ChanWhere As String
         Dim i As Integer
         Dim ChanWhere1 As String = ""
         Try
@@ -45,8 +44,7 @@ Partial Public Class FRMsetp
                         End If
                         ChanStartSetp = ChanStartSetp + 1
                     Next
-                    ChanWhere = ChanWhere1
-                    GridView1.ActiveFilterString = ChanWhere
+                    GridView1.ActiveFilterString = ChanWhere1
                     GridView1.RefreshData()
                     Me.GridView1.FocusedRowHandle = 0
                 Case 1
@@ -65,8 +63,7 @@ Partial Public Class FRMsetp
                         End If
                         ChanStartSetp = ChanStartSetp + 1
                     Next
-                    ChanWhere = ChanWhere1
-                    GridView1.ActiveFilterString = ChanWhere
+                    GridView1.ActiveFilterString = ChanWhere1
                     GridView1.RefreshData()
                     Me.GridView1.FocusedRowHandle = 0
                 Case 2
@@ -85,8 +82,7 @@ Partial Public Class FRMsetp
                         End If
                         ChanStartSetp = ChanStartSetp + 1
                     Next
-                    ChanWhere = ChanWhere1
-                    GridView1.ActiveFilterString = ChanWhere
+                    GridView1.ActiveFilterString = ChanWhere1
                     GridView1.RefreshData()
                     Me.GridView1.FocusedRowHandle = 0
                 Case 3
@@ -105,8 +101,7 @@ Partial Public Class FRMsetp
                         End If
                         ChanStartSetp = ChanStartSetp + 1
                     Next
-                    ChanWhere = ChanWhere1
-                    GridView1.ActiveFilterString = ChanWhere
+                    GridView1.ActiveFilterString = ChanWhere1
                     GridView1.RefreshData()
                     Me.GridView1.FocusedRowHandle = 0
                 Case 4
@@ -125,8 +120,7 @@ Partial Public Class FRMsetp
                         End If
                         ChanStartSetp = ChanStartSetp + 1
                     Next
-                    ChanWhere = ChanWhere1
-                    GridView1.ActiveFilterString = ChanWhere
+                    GridView1.ActiveFilterString = ChanWhere1
                     GridView1.RefreshData()
                     Me.GridView1.FocusedRowHandle = 0
             End Select
