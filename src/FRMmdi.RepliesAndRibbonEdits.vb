@@ -527,7 +527,7 @@ Partial Public Class FRMmdi
         End Try
     End Sub
 
-    Private Sub paragraphRibbonPageGroup1_CaptionButtonClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.Ribbon.RibbonPageGroupEventArgs) Handles settings1.CaptionButtonClick
+    Private Sub settings1_CaptionButtonClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.Ribbon.RibbonPageGroupEventArgs) Handles settings1.CaptionButtonClick
         PopupMenu4.ShowPopup(MousePosition)
     End Sub
 
