@@ -707,11 +707,11 @@ Partial Public Class FRMmdi
             ' boxes on FRMsetp are recoloured here, and the others are stored for later use.
             SpinEditBackColour = TextEditColourTest.BackColor
             CheckEditBackColour = TextEditColourTest.BackColor
-            ComboBoxEditBacxkcolour = TextEditColourTest.BackColor
+            ComboBoxEditBackColour = TextEditColourTest.BackColor
             TimeEditBackcolour = TextEditColourTest.BackColor
             TextEditBackcolour = TextEditColourTest.BackColor
-            FRMsetp.ComboBoxEditA0001.BackColor = ComboBoxEditBacxkcolour
-            FRMsetp.ComboBoxEditA0002.BackColor = ComboBoxEditBacxkcolour
+            FRMsetp.ComboBoxEditA0001.BackColor = ComboBoxEditBackColour
+            FRMsetp.ComboBoxEditA0002.BackColor = ComboBoxEditBackColour
             FRMsetp.Refresh()
 
         Catch ex As Exception

@@ -370,7 +370,7 @@ Partial Public Class FRMmdi
 
             SpinEditBackColour = FRMsetp.SpinEditA0001.BackColor
             CheckEditBackColour = FRMsetp.CheckEditDailyA0001.BackColor
-            ComboBoxEditBacxkcolour = FRMsetp.ComboBoxEditA0001.BackColor
+            ComboBoxEditBackColour = FRMsetp.ComboBoxEditA0001.BackColor
             HistoryChannelHeading = 0
             StatusRAChannelHeading = 0
             StatusGAChannelHeading = 0

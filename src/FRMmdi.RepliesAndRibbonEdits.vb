@@ -106,7 +106,7 @@ Partial Public Class FRMmdi
                         ChangingChanConName = 0
 
                     ElseIf ChangingChanConName = 3 Then
-                        CtlNameCombo.BackColor = ComboBoxEditBacxkcolour
+                        CtlNameCombo.BackColor = ComboBoxEditBackColour
                         StopBackColour = False
                         FRMsetp.StopBackColourTimer.Enabled = False
                         ChangingChanConName = 0

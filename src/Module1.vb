@@ -324,7 +324,7 @@ Module Module1
     Public CtlNameTextEdit As TextEdit
     Public SpinEditBackColour As Color
     Public CheckEditBackColour As Color
-    Public ComboBoxEditBacxkcolour As Color
+    Public ComboBoxEditBackColour As Color
     Public TimeEditBackcolour As Color
     Public TextEditBackcolour As Color
     Public t1 As Integer
