@@ -42,10 +42,8 @@ Partial Public Class FRMConnect
         End Try
     End Sub
     Private Sub CheckAutoConnectA_CheckedChanged(sender As Object, e As EventArgs) Handles CheckAutoConnectA.CheckedChanged
-        Dim chk As Integer
         ' CheckState is stored as 0 (unchecked), 1 (checked) or 2 (indeterminate).
-        chk = CInt(CheckAutoConnectA.CheckState)
-        DsGenInfoA.Tables("GenInfo").Rows(0).Item(7) = chk
+        DsGenInfoA.Tables("GenInfo").Rows(0).Item(7) = CInt(CheckAutoConnectA.CheckState)
         DaGenInfoA.Update(DsGenInfoA, "GenInfo")
     End Sub
 

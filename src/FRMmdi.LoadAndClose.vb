@@ -220,7 +220,7 @@ Partial Public Class FRMmdi
                     RecordDateTime = RecordDateTime.AddMinutes(15)
                     bf = bf & RecordDateTime & ","
                     bf = bf & (d + 1) & "," & "900" & ","
-                    bf = bf & Format((GenRandomInt(gh, ik) / 1), "########0") & vbCrLf
+                    bf = bf & Format(GenRandomInt(gh, ik), "########0") & vbCrLf
                     File.AppendAllText(PowFileFolder & "Current Power.csv", bf)
                 Next
 

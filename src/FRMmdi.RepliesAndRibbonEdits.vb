@@ -11,7 +11,6 @@ Partial Public Class FRMmdi
 
     Public Sub SearchTextA()
         Try
-            Dim StrB As String = ""
             StrA = TextInA.Text
 
             ' Replies are told apart by substring, tested in this order, so a reply holding two
@@ -30,7 +29,6 @@ Partial Public Class FRMmdi
                     Dim TempScanIDA As Double
                     If IsNumeric(Mid(StrA, 8, 5)) Then
                         TempScanIDA = CDbl(Mid(StrA, 8, 5))
-                        TempScanIDA = TempScanIDA / 1
                     Else
                         XtraMessageBox.Show("The Tempscan ID number Is invalid," & vbCrLf & _
                                             "The Program will disconnect, try again.", _

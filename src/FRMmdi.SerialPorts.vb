@@ -134,7 +134,7 @@ Partial Public Class FRMmdi
             ' default index 2 maps to Parity.None, matching its stored text "None".
             TempMax = Convert.ToDouble(DsTempScanNamesA.Tables("TempScanNames").Rows(TempscanDoing).Item(7))
 
-            Select Case CType(TempMax, Double)
+            Select Case TempMax
                 Case 0 : SPA.Parity = Parity.Even
                 Case 1 : SPA.Parity = Parity.Mark
                 Case 2 : SPA.Parity = Parity.None
@@ -146,7 +146,7 @@ Partial Public Class FRMmdi
 
             TempMax = Convert.ToDouble(DsTempScanNamesA.Tables("TempScanNames").Rows(TempscanDoing).Item(8))
             ' Unknown indexes fall back to Handshake.None, the same as the default index 0.
-            Select Case CType(TempMax, Double)
+            Select Case TempMax
                 Case 0 : SPA.Handshake = Handshake.None
                 Case 1 : SPA.Handshake = Handshake.XOnXOff
                 Case 2 : SPA.Handshake = Handshake.RequestToSend
