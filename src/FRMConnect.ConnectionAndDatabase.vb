@@ -136,7 +136,7 @@ Partial Public Class FRMConnect
                 Me.DisConnectTempScanA.PerformClick()
             Else
                 FRMmdi.TextInA.Text = String.Empty ''clear the raw data box
-                SerialPortTxA = "ZZZZZZZZZZZZZZZZZZZZZZZZZZZZZZCONNECTK" & Chr(4)
+                SerialPortTxA = "ZZZZZZZZZZZZZZZZZZZZZZZZZZZZZZCONNECTK" & ee
                 SPA.Write(SerialPortTxA, 0, SerialPortTxA.Length) ''send trigger signal
                 SerialConnectTOutA = SerialConnectTOutA + 1
                 ' Only the first tick uses the interval set elsewhere. Every retry after it waits

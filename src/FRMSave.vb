@@ -27,14 +27,14 @@ Public Class FRMSave
                     ' when the name is then rejected.
                     DaInfoA.Update(DsInfoA, "info")
                     If SaveTextA.Text = "" Then
-                        XtraMessageBox.Show("You must enter a name for this file to save." + Chr(13) + "Type in a name for the File", "Not Allowed", MessageBoxButtons.OK)
+                        XtraMessageBox.Show("You must enter a name for this file to save." + vbCr + "Type in a name for the File", "Not Allowed", MessageBoxButtons.OK)
                         Exit Sub
                     End If
 
                     ' Only the operating table can be saved, and only when it is the one selected
                     ' in the main window.
                     If Convert.ToString(FRMmdi.BarButtonItemA23.EditValue) <> "Current History" Then
-                        XtraMessageBox.Show("You cannot save this file." + Chr(13) + "You can only save the file called" + Chr(13) + """Current History"" which is the operating file.", "Not Allowed", MessageBoxButtons.OK)
+                        XtraMessageBox.Show("You cannot save this file." + vbCr + "You can only save the file called" + vbCr + """Current History"" which is the operating file.", "Not Allowed", MessageBoxButtons.OK)
                         Exit Sub
                     End If
 
@@ -42,7 +42,7 @@ Public Class FRMSave
                     ' "-" is the empty-slot marker and "Current History" is the operating table,
                     ' so neither may be used as a saved name.
                     If SaveTextA.Text = "-" Or SaveTextA.Text.ToUpper = "CURRENT HISTORY" Then
-                        XtraMessageBox.Show("You cannot call the file bye this name." + Chr(13) + "Select another name for the file", "Not Allowed", MessageBoxButtons.OK)
+                        XtraMessageBox.Show("You cannot call the file bye this name." + vbCr + "Select another name for the file", "Not Allowed", MessageBoxButtons.OK)
                         SaveTextA.Text = ""
                         Exit Sub
                     End If
@@ -53,7 +53,7 @@ Public Class FRMSave
                     For test = 1 To 200
                         Name = Convert.ToString(DsInfoA.Tables("info").Rows(test)(26))
                         If SaveTextA.Text.ToUpper = Name.ToUpper Then
-                            XtraMessageBox.Show("You cannot call the file by this name." + Chr(13) + "There is already a file with that name", "Not Allowed", MessageBoxButtons.OK)
+                            XtraMessageBox.Show("You cannot call the file by this name." + vbCr + "There is already a file with that name", "Not Allowed", MessageBoxButtons.OK)
                             SaveTextA.Text = ""
                             Exit Sub
                         End If
@@ -63,7 +63,7 @@ Public Class FRMSave
                         ' The check for 200 runs before that row is examined, so only rows 1 to
                         ' 199 can receive a name.
                         If test = 200 Then
-                            XtraMessageBox.Show("There is no more room to save this file." + Chr(13) + "Delete a previously saved file and try again.", "No Room", MessageBoxButtons.OK)
+                            XtraMessageBox.Show("There is no more room to save this file." + vbCr + "Delete a previously saved file and try again.", "No Room", MessageBoxButtons.OK)
                             Exit For
                         End If
                         If DsInfoA.Tables("info").Rows(test)(26) = "-" Then
@@ -90,18 +90,18 @@ Public Class FRMSave
                     Next
                     DaInfoA.Update(DsInfoA, "info")
                     If SaveTextA.Text = "" Then
-                        XtraMessageBox.Show("You must enter a name for this file to save." + Chr(13) + "Type in a name for the File", "Not Allowed", MessageBoxButtons.OK)
+                        XtraMessageBox.Show("You must enter a name for this file to save." + vbCr + "Type in a name for the File", "Not Allowed", MessageBoxButtons.OK)
                         Exit Sub
                     End If
 
                     If Convert.ToString(FRMmdi.BarButtonItemA066.EditValue) <> "Current Power" Then
-                        XtraMessageBox.Show("You cannot save this file." + Chr(13) + "You can only save the file called" + Chr(13) + """Current Power"" which is the operating file.", "Not Allowed", MessageBoxButtons.OK)
+                        XtraMessageBox.Show("You cannot save this file." + vbCr + "You can only save the file called" + vbCr + """Current Power"" which is the operating file.", "Not Allowed", MessageBoxButtons.OK)
                         Exit Sub
                     End If
 
 
                     If SaveTextA.Text = "-" Or SaveTextA.Text.ToUpper = "CURRENT POWER" Then
-                        XtraMessageBox.Show("You cannot call the file bye this name." + Chr(13) + "Select another name for the file", "Not Allowed", MessageBoxButtons.OK)
+                        XtraMessageBox.Show("You cannot call the file bye this name." + vbCr + "Select another name for the file", "Not Allowed", MessageBoxButtons.OK)
                         SaveTextA.Text = ""
                         Exit Sub
                     End If
@@ -109,7 +109,7 @@ Public Class FRMSave
                     For test = 1 To 200
                         Name = Convert.ToString(DsInfoA.Tables("info").Rows(test)(27))
                         If SaveTextA.Text.ToUpper = Name.ToUpper Then
-                            XtraMessageBox.Show("You cannot call the file by this name." + Chr(13) + "There is already a file with that name", "Not Allowed", MessageBoxButtons.OK)
+                            XtraMessageBox.Show("You cannot call the file by this name." + vbCr + "There is already a file with that name", "Not Allowed", MessageBoxButtons.OK)
                             SaveTextA.Text = ""
                             Exit Sub
                         End If
@@ -117,7 +117,7 @@ Public Class FRMSave
 
                     For test = 1 To 201
                         If test = 200 Then
-                            XtraMessageBox.Show("There is no more room to save this file." + Chr(13) + "Delete a previously saved file and try again.", "No Room", MessageBoxButtons.OK)
+                            XtraMessageBox.Show("There is no more room to save this file." + vbCr + "Delete a previously saved file and try again.", "No Room", MessageBoxButtons.OK)
                             Exit For
                         End If
                         If DsInfoA.Tables("info").Rows(test)(27) = "-" Then
@@ -134,13 +134,13 @@ Public Class FRMSave
                 Case 2
                     ' SaveCsv still holds the previous name, so an unchanged entry is refused.
                     If SaveCsv = SaveTextA.Text Then
-                        XtraMessageBox.Show("The file name hasn't changed." + Chr(13) + "Change the name of the file.", "Same Name", MessageBoxButtons.OK)
+                        XtraMessageBox.Show("The file name hasn't changed." + vbCr + "Change the name of the file.", "Same Name", MessageBoxButtons.OK)
                         Exit Sub
                     End If
 
                     ' Any dot is refused, not just a trailing extension.
                     If SaveTextA.Text.Contains(".") Then
-                        XtraMessageBox.Show("You cannot put the Extension in the file name." + Chr(13) + "Only place the required file name without the .csv etc." + Chr(13) + "The extension is automaticly placed at the end of the file name", "No Extnesion", MessageBoxButtons.OK)
+                        XtraMessageBox.Show("You cannot put the Extension in the file name." + vbCr + "Only place the required file name without the .csv etc." + vbCr + "The extension is automaticly placed at the end of the file name", "No Extnesion", MessageBoxButtons.OK)
                         Exit Sub
                     End If
 
@@ -152,12 +152,12 @@ Public Class FRMSave
 
                 Case 3
                     If SaveCsv = SaveTextA.Text Then
-                        XtraMessageBox.Show("The file name hasn't changed." + Chr(13) + "Change the name of the file.", "Same Name", MessageBoxButtons.OK)
+                        XtraMessageBox.Show("The file name hasn't changed." + vbCr + "Change the name of the file.", "Same Name", MessageBoxButtons.OK)
                         Exit Sub
                     End If
 
                     If SaveTextA.Text.Contains(".") Then
-                        XtraMessageBox.Show("You cannot put the Extension in the file name." + Chr(13) + "Only place the required file name without the .csv etc." + Chr(13) + "The extension is automaticly placed at the end of the file name", "No Extnesion", MessageBoxButtons.OK)
+                        XtraMessageBox.Show("You cannot put the Extension in the file name." + vbCr + "Only place the required file name without the .csv etc." + vbCr + "The extension is automaticly placed at the end of the file name", "No Extnesion", MessageBoxButtons.OK)
                         Exit Sub
                     End If
 
@@ -170,7 +170,7 @@ Public Class FRMSave
 
         Catch ex As Exception
             ' Errors are shown with the method name, and the dialog stays open.
-            XtraMessageBox.Show("SaveOKA_Click" + Chr(13) + ex.Message)
+            XtraMessageBox.Show("SaveOKA_Click" + vbCr + ex.Message)
         End Try
     End Sub
 End Class

@@ -261,7 +261,7 @@ Partial Public Class FRMmdi
                     FRMHistory.ShowHideGraph()
                 Case 18
                     If Not BarButtonItemA17.Checked Then
-                        XtraMessageBox.Show("You cannot display the chart Ribbon when the chart is not displayed." & Chr(13) & Chr(10) & "Click the ""Show/Hide"" chart to display trhe Chart first.", "Not Allowed", MessageBoxButtons.OK)
+                        XtraMessageBox.Show("You cannot display the chart Ribbon when the chart is not displayed." & vbCrLf & "Click the ""Show/Hide"" chart to display trhe Chart first.", "Not Allowed", MessageBoxButtons.OK)
                         BarButtonItemA18.Checked = True
                         ' Leaving here also skips the speed readout update at the end of the
                         ' method.
@@ -364,7 +364,7 @@ Partial Public Class FRMmdi
                 Case 58
 
                     If Not BarButtonItemA057.Checked Then
-                        XtraMessageBox.Show("You cannot display the chart Ribbon when the chart is not displayed." & Chr(13) & Chr(10) & "Click the ""Show/Hide"" chart to display the Chart first.", "Not Allowed", MessageBoxButtons.OK)
+                        XtraMessageBox.Show("You cannot display the chart Ribbon when the chart is not displayed." & vbCrLf & "Click the ""Show/Hide"" chart to display the Chart first.", "Not Allowed", MessageBoxButtons.OK)
                         BarButtonItemA058.Checked = True
 
                         Exit Sub
@@ -671,7 +671,7 @@ Partial Public Class FRMmdi
         Catch ex As Exception
             ' Every failure in the dispatcher ends here. The message names the method, and no flag
             ' set earlier in the case is reset.
-            XtraMessageBox.Show("Bar_item_setA" & Chr(13) & Chr(10) & ex.Message)
+            XtraMessageBox.Show("Bar_item_setA" & vbCrLf & ex.Message)
         End Try
     End Sub
 
@@ -715,7 +715,7 @@ Partial Public Class FRMmdi
             FRMsetp.Refresh()
 
         Catch ex As Exception
-            XtraMessageBox.Show("mdi.timer3" & Chr(13) & Chr(10) & ex.Message)
+            XtraMessageBox.Show("mdi.timer3" & vbCrLf & ex.Message)
         End Try
 
 

@@ -44,9 +44,8 @@ Partial Public Class FRMmdi
             Gvar.ComputerDisplayWidth = Screen.PrimaryScreen.Bounds.Width
             Gvar.ComputerDisplayHeight = Screen.PrimaryScreen.Bounds.Height
 
-            ' These match OrigWidth and OrigHeight.
-            Me.Width = 1366
-            Me.Height = 730
+            Me.Width = OrigWidth
+            Me.Height = OrigHeight
 
             FRMConnect.MdiParent = Me
             FRMConnect.Dock = DockStyle.Fill
