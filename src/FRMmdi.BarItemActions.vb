@@ -12,7 +12,7 @@ Imports DevExpress.XtraPrintingLinks
 Partial Public Class FRMmdi
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
-    Sub Bar_item_setA(ByVal a1 As Integer)
+    Sub Bar_item_setA(ByVal ItemNumber As Integer)
         Try
             ' The builder attaches to DaGenInfoA, so the Update calls below can generate their
             ' commands from the adapter's select command. It has to exist before any of those
@@ -26,7 +26,7 @@ Partial Public Class FRMmdi
                 CancelLoadShedPressed = False
             End If
 
-            Select Case a1
+            Select Case ItemNumber
 
                 Case 1
                     Me.FRMsetp.GridView1.OptionsBehavior.EditorShowMode = DevExpress.Utils.EditorShowMode.Default
@@ -425,7 +425,7 @@ Partial Public Class FRMmdi
                 Case 85, 86, 87
                     ' Codes 85 to 87 pass the button number itself to LPTSelect, so these three
                     ' numbers carry meaning and must not be renumbered.
-                    FRMHistory.LPTSelect(a1)
+                    FRMHistory.LPTSelect(ItemNumber)
 
 
                 Case 88

@@ -179,10 +179,10 @@ Partial Public Class FRMmdi
     End Sub
 
     ''' <summary>
-    ''' Opens the view for ribbon page a1 (0 to 8). For the three status pages it also restarts the
-    ''' status countdown. Other values do nothing.
+    ''' Opens the view for ribbon page PageIndex (0 to 8). For the three status pages it also
+    ''' restarts the status countdown. Other values do nothing.
     ''' </summary>
-    Sub Page_item_set(ByVal a1 As Integer)
+    Sub Page_item_set(ByVal PageIndex As Integer)
         Try
 
 
@@ -209,7 +209,7 @@ Partial Public Class FRMmdi
 
             Else
 
-                Select Case a1
+                Select Case PageIndex
                     Case 0
                         ' Pages 0 to 5 set StatusToGetA to 0, so the next status view counts down
                         ' from 30 with no extra wait.
@@ -220,7 +220,7 @@ Partial Public Class FRMmdi
                         FRMConnect.BringToFront()
                         ' Only pages 0 and 1 store the page index, in column 3 of the first
                         ' GenInfo row. If the GenInfo table is empty, this line throws.
-                        DsGenInfoA.Tables("GenInfo").Rows(0).Item(3) = a1
+                        DsGenInfoA.Tables("GenInfo").Rows(0).Item(3) = PageIndex
                         DaGenInfoA.Update(DsGenInfoA, "GenInfo")
 
                         FRMsetp.SendToBack()
@@ -233,7 +233,7 @@ Partial Public Class FRMmdi
                         ' again before showing it.
                         FrmStatusCA.Close()
 
-                        DsGenInfoA.Tables("GenInfo").Rows(0).Item(3) = a1
+                        DsGenInfoA.Tables("GenInfo").Rows(0).Item(3) = PageIndex
                         DaGenInfoA.Update(DsGenInfoA, "GenInfo")
 
                         FRMsetp.BringToFront()
@@ -456,14 +456,14 @@ Partial Public Class FRMmdi
     ''' Shows either the A or the P connect panel. The choice is stored in column 2 of the first
     ''' GenInfo row.
     ''' </summary>
-    Sub Bar_item_setP(ByVal a1 As Integer)
+    Sub Bar_item_setP(ByVal PanelNumber As Integer)
         Try
 
 
             Dim cb_GenInfo As OleDbCommandBuilder = New OleDbCommandBuilder(DaGenInfoA)
 
 
-            Select Case a1
+            Select Case PanelNumber
 
                 Case 1
                     ' A_32_BarOpen and P_32_BarOpen are set as a pair, one to 1 and the other to
@@ -478,7 +478,7 @@ Partial Public Class FRMmdi
                     FRMConnect.PanelConnectP32.Visible = False
 
 
-                    DsGenInfoA.Tables("GenInfo").Rows(0).Item(2) = a1
+                    DsGenInfoA.Tables("GenInfo").Rows(0).Item(2) = PanelNumber
                     DaGenInfoA.Update(DsGenInfoA, "GenInfo")
 
                 Case 2
@@ -492,7 +492,7 @@ Partial Public Class FRMmdi
                     FRMConnect.PanelConnectA32.Visible = False
 
 
-                    DsGenInfoA.Tables("GenInfo").Rows(0).Item(2) = a1
+                    DsGenInfoA.Tables("GenInfo").Rows(0).Item(2) = PanelNumber
                     DaGenInfoA.Update(DsGenInfoA, "GenInfo")
 
                 Case 3
