@@ -22,7 +22,7 @@ Partial Public Class FRMmdi
     ''' stored settings be applied.
     ''' </summary>
     Public Sub SetSerialPortA()
-        Dim TempMax As Double
+        Dim ColumnValue As Double
 
         Try
             ' PortName cannot be changed on an open SerialPort, so the port is closed before it is
@@ -46,7 +46,7 @@ Partial Public Class FRMmdi
             ' the changed row back.
             Dim CmdBuilder As New OleDbCommandBuilder(DaTempScanNamesA)
 
-            If IsDBNull(DsTempScanNamesA.Tables("TempScanNames").Rows(TempscanDoing).Item(3)) = False Then TempMax = Convert.ToDouble(DsTempScanNamesA.Tables("TempScanNames").Rows(TempscanDoing).Item(3))
+            If IsDBNull(DsTempScanNamesA.Tables("TempScanNames").Rows(TempscanDoing).Item(3)) = False Then ColumnValue = Convert.ToDouble(DsTempScanNamesA.Tables("TempScanNames").Rows(TempscanDoing).Item(3))
 
 
             ' Columns 3 to 8 hold combo indexes and columns 9 to 14 hold the matching values. A
@@ -56,11 +56,11 @@ Partial Public Class FRMmdi
                 DsTempScanNamesA.Tables("TempScanNames").Rows(TempscanDoing).Item(3) = 0
                 DsTempScanNamesA.Tables("TempScanNames").Rows(TempscanDoing).Item(9) = "Com1"
                 DaTempScanNamesA.Update(DsTempScanNamesA, "TempScanNames")
-                TempMax = Convert.ToDouble(DsTempScanNamesA.Tables("TempScanNames").Rows(TempscanDoing).Item(3))
+                ColumnValue = Convert.ToDouble(DsTempScanNamesA.Tables("TempScanNames").Rows(TempscanDoing).Item(3))
             Else
                 ' Port indexes outside 0 to 10 are treated like a missing value and reset to index
                 ' 0 with "Com1".
-                If TempMax < 0 Or TempMax > 10 Then
+                If ColumnValue < 0 Or ColumnValue > 10 Then
                     DsTempScanNamesA.Tables("TempScanNames").Rows(TempscanDoing).Item(3) = 0
                     DsTempScanNamesA.Tables("TempScanNames").Rows(TempscanDoing).Item(9) = "Com1"
                     DaTempScanNamesA.Update(DsTempScanNamesA, "TempScanNames")
@@ -126,15 +126,15 @@ Partial Public Class FRMmdi
 
             ' The number is used as the StopBits enum value, so the default 2 becomes
             ' StopBits.Two.
-            TempMax = Convert.ToDouble(DsTempScanNamesA.Tables("TempScanNames").Rows(TempscanDoing).Item(12))
+            ColumnValue = Convert.ToDouble(DsTempScanNamesA.Tables("TempScanNames").Rows(TempscanDoing).Item(12))
 
-            SPA.StopBits = TempMax
+            SPA.StopBits = ColumnValue
 
             ' Parity is taken from the index in column 7, not from the text in column 13. The
             ' default index 2 maps to Parity.None, matching its stored text "None".
-            TempMax = Convert.ToDouble(DsTempScanNamesA.Tables("TempScanNames").Rows(TempscanDoing).Item(7))
+            ColumnValue = Convert.ToDouble(DsTempScanNamesA.Tables("TempScanNames").Rows(TempscanDoing).Item(7))
 
-            Select Case TempMax
+            Select Case ColumnValue
                 Case 0 : SPA.Parity = Parity.Even
                 Case 1 : SPA.Parity = Parity.Mark
                 Case 2 : SPA.Parity = Parity.None
@@ -144,9 +144,9 @@ Partial Public Class FRMmdi
                     SPA.Parity = Parity.None
             End Select
 
-            TempMax = Convert.ToDouble(DsTempScanNamesA.Tables("TempScanNames").Rows(TempscanDoing).Item(8))
+            ColumnValue = Convert.ToDouble(DsTempScanNamesA.Tables("TempScanNames").Rows(TempscanDoing).Item(8))
             ' Unknown indexes fall back to Handshake.None, the same as the default index 0.
-            Select Case TempMax
+            Select Case ColumnValue
                 Case 0 : SPA.Handshake = Handshake.None
                 Case 1 : SPA.Handshake = Handshake.XOnXOff
                 Case 2 : SPA.Handshake = Handshake.RequestToSend
