@@ -394,7 +394,7 @@ Partial Public Class FRMConnect
 
     Private Sub SerialPortCombo1P_SelectedIndexChanged_1(sender As Object, e As EventArgs) Handles SerialPortCombo1P.SelectedIndexChanged, SerialPortCombo2P.SelectedIndexChanged, SerialPortCombo3P.SelectedIndexChanged, SerialPortCombo4P.SelectedIndexChanged, SerialPortCombo5P.SelectedIndexChanged, SerialPortCombo6P.SelectedIndexChanged
         Dim Which As Integer
-        Dim Msg As String = "Not Found"
+        Dim ComboText As String = "Not Found"
         Dim Value As Integer
         Try
             If DoingLoad Then Exit Sub
@@ -408,29 +408,29 @@ Partial Public Class FRMConnect
 
             Select Case Which
                 Case 1
-                    Msg = Me.SerialPortCombo1P.Text
+                    ComboText = Me.SerialPortCombo1P.Text
                     Value = Me.SerialPortCombo1P.SelectedIndex
                 Case 2
-                    Msg = Me.SerialPortCombo2P.Text
+                    ComboText = Me.SerialPortCombo2P.Text
                     Value = Me.SerialPortCombo2P.SelectedIndex
                 Case 3
-                    Msg = Me.SerialPortCombo3P.Text
+                    ComboText = Me.SerialPortCombo3P.Text
                     Value = Me.SerialPortCombo3P.SelectedIndex
                 Case 4
-                    Msg = Me.SerialPortCombo4P.Text
+                    ComboText = Me.SerialPortCombo4P.Text
                     Value = Me.SerialPortCombo4P.SelectedIndex
                 Case 5
-                    Msg = Me.SerialPortCombo5P.Text
+                    ComboText = Me.SerialPortCombo5P.Text
                     Value = Me.SerialPortCombo5P.SelectedIndex
                 Case 6
-                    Msg = Me.SerialPortCombo6P.Text
+                    ComboText = Me.SerialPortCombo6P.Text
                     Value = Me.SerialPortCombo6P.SelectedIndex
             End Select
 
             ' GenInfo row 1 stores the selected index in column Which and the shown text in column
             ' Which + 10, so combo 3 writes columns 3 and 13.
             DsGenInfoA.Tables("GenInfo").Rows(1).Item(Which) = Value
-            DsGenInfoA.Tables("GenInfo").Rows(1).Item(Which + 10) = Msg
+            DsGenInfoA.Tables("GenInfo").Rows(1).Item(Which + 10) = ComboText
             DaGenInfoA.Update(DsGenInfoA, "GenInfo")
             FRMmdi.SetSerialPortP()
         Catch ex As Exception
