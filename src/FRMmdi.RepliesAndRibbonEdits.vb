@@ -411,32 +411,32 @@ Partial Public Class FRMmdi
         ' The new value is stored on the item before the pair is read. The first argument always
         ' comes from A077 and the second from A076, whichever of the two closed.
         BarButtonItemA076.EditValue = e.Value
-        Dim NewVal2 As Decimal = BarButtonItemA077.EditValue
-        Dim NewVal As Decimal = Convert.ToInt32(e.Value)
-        FRMHistory.UpdateAboveBelow(NewVal2, NewVal)
+        Dim Below As Decimal = BarButtonItemA077.EditValue
+        Dim Above As Decimal = Convert.ToInt32(e.Value)
+        FRMHistory.UpdateAboveBelow(Below, Above)
     End Sub
 
     Private Sub BarButtonItemA077Edit_CloseUp(sender As Object, e As DevExpress.XtraEditors.Controls.CloseUpEventArgs) Handles BarButtonItemA077Edit.CloseUp
         BarButtonItemA077.EditValue = e.Value
-        Dim NewVal2 As Decimal = Convert.ToInt32(e.Value)
-        Dim NewVal As Decimal = BarButtonItemA076.EditValue
-        FRMHistory.UpdateAboveBelow(NewVal2, NewVal)
+        Dim Below As Decimal = Convert.ToInt32(e.Value)
+        Dim Above As Decimal = BarButtonItemA076.EditValue
+        FRMHistory.UpdateAboveBelow(Below, Above)
     End Sub
 
     Private Sub BarButtonItemA072Edit_CloseUp(sender As Object, e As DevExpress.XtraEditors.Controls.CloseUpEventArgs) Handles BarButtonItemA072Edit.CloseUp
         ' Same order for power: the first argument always comes from A073 and the second from
         ' A072.
         BarButtonItemA072.EditValue = e.Value
-        Dim NewVal2 As Decimal = BarButtonItemA073.EditValue
-        Dim NewVal As Decimal = Convert.ToInt32(e.Value)
-        FrmPower.UpdateAboveBelow(NewVal2, NewVal)
+        Dim Below As Decimal = BarButtonItemA073.EditValue
+        Dim Above As Decimal = Convert.ToInt32(e.Value)
+        FrmPower.UpdateAboveBelow(Below, Above)
     End Sub
 
     Private Sub BarButtonItemA073Edit_CloseUp(sender As Object, e As DevExpress.XtraEditors.Controls.CloseUpEventArgs) Handles BarButtonItemA073Edit.CloseUp
         BarButtonItemA073.EditValue = e.Value
-        Dim NewVal2 As Decimal = Convert.ToInt32(e.Value)
-        Dim NewVal As Decimal = Convert.ToDecimal(BarButtonItemA072.EditValue)
-        FrmPower.UpdateAboveBelow(NewVal2, NewVal)
+        Dim Below As Decimal = Convert.ToInt32(e.Value)
+        Dim Above As Decimal = Convert.ToDecimal(BarButtonItemA072.EditValue)
+        FrmPower.UpdateAboveBelow(Below, Above)
     End Sub
 
     Private Sub StatusTimerA_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatusTimerA.Tick
