@@ -8,7 +8,7 @@ Public Class FRMSave
 
     Private Sub SaveOKA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveOKA.Click
         Try
-            Dim test As Integer = 1
+            Dim row As Integer = 1
             Dim Name As String
             SaveCanel = False
 
@@ -18,9 +18,9 @@ Public Class FRMSave
                 Case 0
                     ' Empty slots are marked with "-". Null cells in rows 1 to 201 become "-" so
                     ' every slot row holds either a name or the marker.
-                    For test = 1 To 201
-                        If IsDBNull(DsInfoA.Tables("info").Rows(test)(26)) Then
-                            DsInfoA.Tables("info").Rows(test)(26) = "-"
+                    For row = 1 To 201
+                        If IsDBNull(DsInfoA.Tables("info").Rows(row)(26)) Then
+                            DsInfoA.Tables("info").Rows(row)(26) = "-"
                         End If
                     Next
                     ' The fill is written back before the name is checked, so it is stored even
@@ -50,8 +50,8 @@ Public Class FRMSave
 
                     ' Names are compared without regard to case, so "Run1" and "RUN1" count as
                     ' duplicates.
-                    For test = 1 To 200
-                        Name = Convert.ToString(DsInfoA.Tables("info").Rows(test)(26))
+                    For row = 1 To 200
+                        Name = Convert.ToString(DsInfoA.Tables("info").Rows(row)(26))
                         If SaveTextA.Text.ToUpper = Name.ToUpper Then
                             XtraMessageBox.Show("You cannot call the file by this name." + vbCr + "There is already a file with that name", "Not Allowed", MessageBoxButtons.OK)
                             SaveTextA.Text = ""
@@ -59,17 +59,17 @@ Public Class FRMSave
                         End If
                     Next
 
-                    For test = 1 To 201
+                    For row = 1 To 201
                         ' The check for 200 runs before that row is examined, so only rows 1 to
                         ' 199 can receive a name.
-                        If test = 200 Then
+                        If row = 200 Then
                             XtraMessageBox.Show("There is no more room to save this file." + vbCr + "Delete a previously saved file and try again.", "No Room", MessageBoxButtons.OK)
                             Exit For
                         End If
-                        If DsInfoA.Tables("info").Rows(test)(26) = "-" Then
+                        If DsInfoA.Tables("info").Rows(row)(26) = "-" Then
                             ' The slot name is stored and written back before the table contents
                             ' are copied under that name.
-                            DsInfoA.Tables("info").Rows(test)(26) = SaveTextA.Text
+                            DsInfoA.Tables("info").Rows(row)(26) = SaveTextA.Text
                             DaInfoA.Update(DsInfoA, "info")
                             SaveTableA(SaveTextA.Text, "Current History")
                             SaveTextA.Text = ""
@@ -83,9 +83,9 @@ Public Class FRMSave
 
                 ' This is the same flow as the history case, using column 27 and "Current Power".
                 Case 1
-                    For test = 1 To 201
-                        If IsDBNull(DsInfoA.Tables("info").Rows(test)(27)) Then
-                            DsInfoA.Tables("info").Rows(test)(27) = "-"
+                    For row = 1 To 201
+                        If IsDBNull(DsInfoA.Tables("info").Rows(row)(27)) Then
+                            DsInfoA.Tables("info").Rows(row)(27) = "-"
                         End If
                     Next
                     DaInfoA.Update(DsInfoA, "info")
@@ -106,8 +106,8 @@ Public Class FRMSave
                         Exit Sub
                     End If
 
-                    For test = 1 To 200
-                        Name = Convert.ToString(DsInfoA.Tables("info").Rows(test)(27))
+                    For row = 1 To 200
+                        Name = Convert.ToString(DsInfoA.Tables("info").Rows(row)(27))
                         If SaveTextA.Text.ToUpper = Name.ToUpper Then
                             XtraMessageBox.Show("You cannot call the file by this name." + vbCr + "There is already a file with that name", "Not Allowed", MessageBoxButtons.OK)
                             SaveTextA.Text = ""
@@ -115,13 +115,13 @@ Public Class FRMSave
                         End If
                     Next
 
-                    For test = 1 To 201
-                        If test = 200 Then
+                    For row = 1 To 201
+                        If row = 200 Then
                             XtraMessageBox.Show("There is no more room to save this file." + vbCr + "Delete a previously saved file and try again.", "No Room", MessageBoxButtons.OK)
                             Exit For
                         End If
-                        If DsInfoA.Tables("info").Rows(test)(27) = "-" Then
-                            DsInfoA.Tables("info").Rows(test)(27) = SaveTextA.Text
+                        If DsInfoA.Tables("info").Rows(row)(27) = "-" Then
+                            DsInfoA.Tables("info").Rows(row)(27) = SaveTextA.Text
                             DaInfoA.Update(DsInfoA, "info")
                             SaveTableAP(SaveTextA.Text, "Current Power")
                             SaveTextA.Text = ""
