@@ -165,7 +165,7 @@ Partial Public Class FRMmdi
        
     End Sub
     ''' <summary>
-    ''' Same as SetSerialPortP's scanner counterpart, but for SPP from the GenInfo table. Settings
+    ''' Same as SetSerialPortA, but for SPP from the GenInfo table. Settings
     ''' live in Rows(1), so the table needs at least two rows. Otherwise the error is shown by the
     ''' second Catch.
     ''' </summary>
