@@ -115,7 +115,7 @@ Public Class FRMselectChannelsA
     End Sub
 
 #Disable Warning IDE1006 ' Naming Styles
-    Private Sub DeSelDeSelectAll_ClickectAll(sender As Object, e As EventArgs) Handles DeSelectAll.Click
+    Private Sub DeSelectAll_Click(sender As Object, e As EventArgs) Handles DeSelectAll.Click
 #Enable Warning IDE1006 ' Naming Styles
         Try
             If SelectingPointer Then Exit Sub ' do nothing if we are selecting a pointer channel
