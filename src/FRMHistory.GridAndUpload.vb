@@ -22,7 +22,7 @@ Partial Public Class FRMHistory
 
     Private Sub GridColourSet(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs) Handles GridView1.RowCellStyle
         Try
-            Dim ColumnCounter As Integer = 0
+            Dim RowCounter As Integer = 0
             Dim i, j, k As Integer
             i = 0
             Dim fore_color As Drawing.Color = Color.Red
@@ -48,12 +48,12 @@ Partial Public Class FRMHistory
                     For i = 0 To 15
                         If GridColAp(i) <> 0 Then j = j + 1
                     Next
-                    For ColumnCounter = 0 To GridView1.RowCount - 1
+                    For RowCounter = 0 To GridView1.RowCount - 1
                         ' Cells holding NotLogged are never coloured, whatever the limits are.
-                        If dt.Rows(GridView1.GetDataSourceRowIndex(ColumnCounter)).Item(GridColAl) <> NotLogged Then
+                        If dt.Rows(GridView1.GetDataSourceRowIndex(RowCounter)).Item(GridColAl) <> NotLogged Then
                             ' A value above the A076 limit gets the high colour in italic.
-                            If dt.Rows(GridView1.GetDataSourceRowIndex(ColumnCounter)).Item(GridColAl) > FRMmdi.BarButtonItemA076.EditValue Then
-                                If e.Column.AbsoluteIndex = 3 + k + j AndAlso e.RowHandle = ColumnCounter Then
+                            If dt.Rows(GridView1.GetDataSourceRowIndex(RowCounter)).Item(GridColAl) > FRMmdi.BarButtonItemA076.EditValue Then
+                                If e.Column.AbsoluteIndex = 3 + k + j AndAlso e.RowHandle = RowCounter Then
                                     e.Appearance.ForeColor = fore_color
                                     e.Appearance.FontStyleDelta = FontStyle.Italic
                                 End If
@@ -61,8 +61,8 @@ Partial Public Class FRMHistory
                             ' A value below the A077 limit gets the low colour. If the cell
                             ' already carries the high colour, it is underlined instead, marking
                             ' that both limits were crossed.
-                            If dt.Rows(GridView1.GetDataSourceRowIndex(ColumnCounter)).Item(GridColAl) < FRMmdi.BarButtonItemA077.EditValue Then
-                                If e.Column.AbsoluteIndex = 3 + k + j AndAlso e.RowHandle = ColumnCounter Then
+                            If dt.Rows(GridView1.GetDataSourceRowIndex(RowCounter)).Item(GridColAl) < FRMmdi.BarButtonItemA077.EditValue Then
+                                If e.Column.AbsoluteIndex = 3 + k + j AndAlso e.RowHandle = RowCounter Then
                                     If e.Appearance.ForeColor = fore_color Then
                                         e.Appearance.FontStyleDelta = FontStyle.Italic Or FontStyle.Underline
                                     Else
@@ -81,19 +81,19 @@ Partial Public Class FRMHistory
                     Next
                     For i = 0 To 15
                         If GridColAp(i) <> 0 Then
-                            For ColumnCounter = 0 To GridView1.RowCount - 1
-                                If dt.Rows(GridView1.GetDataSourceRowIndex(ColumnCounter)).Item(GridColAp(i)) <> NotLogged Then
-                                    If dt.Rows(GridView1.GetDataSourceRowIndex(ColumnCounter)).Item(GridColAp(i)) > FRMmdi.BarButtonItemA076.EditValue Then
+                            For RowCounter = 0 To GridView1.RowCount - 1
+                                If dt.Rows(GridView1.GetDataSourceRowIndex(RowCounter)).Item(GridColAp(i)) <> NotLogged Then
+                                    If dt.Rows(GridView1.GetDataSourceRowIndex(RowCounter)).Item(GridColAp(i)) > FRMmdi.BarButtonItemA076.EditValue Then
                                         ' The P column position uses the slot number i, not a
                                         ' count of enabled P slots. P slot 2 with k = 10 maps to
                                         ' column 15.
-                                        If e.Column.AbsoluteIndex = i + 3 + k AndAlso e.RowHandle = ColumnCounter Then
+                                        If e.Column.AbsoluteIndex = i + 3 + k AndAlso e.RowHandle = RowCounter Then
                                             e.Appearance.ForeColor = fore_color
                                             e.Appearance.FontStyleDelta = FontStyle.Italic
                                         End If
                                     End If
-                                    If dt.Rows(GridView1.GetDataSourceRowIndex(ColumnCounter)).Item(GridColAp(i)) < FRMmdi.BarButtonItemA077.EditValue Then
-                                        If e.Column.AbsoluteIndex = i + 3 + k AndAlso e.RowHandle = ColumnCounter Then
+                                    If dt.Rows(GridView1.GetDataSourceRowIndex(RowCounter)).Item(GridColAp(i)) < FRMmdi.BarButtonItemA077.EditValue Then
+                                        If e.Column.AbsoluteIndex = i + 3 + k AndAlso e.RowHandle = RowCounter Then
                                             If e.Appearance.ForeColor = fore_color Then
                                                 e.Appearance.FontStyleDelta = FontStyle.Italic Or FontStyle.Underline
                                             Else
@@ -109,18 +109,18 @@ Partial Public Class FRMHistory
                 Case 2  'T channels
                     For i = 0 To 55
                         If GridColAt(i) <> 0 Then
-                            For ColumnCounter = 0 To GridView1.RowCount - 1
-                                If dt.Rows(GridView1.GetDataSourceRowIndex(ColumnCounter)).Item(GridColAt(i)) <> NotLogged Then
-                                    If dt.Rows(GridView1.GetDataSourceRowIndex(ColumnCounter)).Item(GridColAt(i)) > FRMmdi.BarButtonItemA076.EditValue Then
+                            For RowCounter = 0 To GridView1.RowCount - 1
+                                If dt.Rows(GridView1.GetDataSourceRowIndex(RowCounter)).Item(GridColAt(i)) <> NotLogged Then
+                                    If dt.Rows(GridView1.GetDataSourceRowIndex(RowCounter)).Item(GridColAt(i)) > FRMmdi.BarButtonItemA076.EditValue Then
                                         ' The T column position is simply slot i + 3, so T slot 0
                                         ' is column 3.
-                                        If e.Column.AbsoluteIndex = (i + 3) AndAlso e.RowHandle = ColumnCounter Then
+                                        If e.Column.AbsoluteIndex = (i + 3) AndAlso e.RowHandle = RowCounter Then
                                             e.Appearance.ForeColor = fore_color
                                             e.Appearance.FontStyleDelta = FontStyle.Italic
                                         End If
                                     End If
-                                    If dt.Rows(GridView1.GetDataSourceRowIndex(ColumnCounter)).Item(GridColAt(i)) < FRMmdi.BarButtonItemA077.EditValue Then
-                                        If e.Column.AbsoluteIndex = (i + 3) AndAlso e.RowHandle = ColumnCounter Then
+                                    If dt.Rows(GridView1.GetDataSourceRowIndex(RowCounter)).Item(GridColAt(i)) < FRMmdi.BarButtonItemA077.EditValue Then
+                                        If e.Column.AbsoluteIndex = (i + 3) AndAlso e.RowHandle = RowCounter Then
                                             If e.Appearance.ForeColor = fore_color Then
                                                 e.Appearance.FontStyleDelta = FontStyle.Italic Or FontStyle.Underline
                                             Else
