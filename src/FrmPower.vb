@@ -204,16 +204,16 @@ Partial Public Class FrmPower
         Try
             Dim i As Integer
             Dim ii As Integer = 0
-            Dim iii(55) As String
-            Dim iv(55) As String
-            Dim v As Double = 0
-            Dim vi As Double = 0
-            Dim vii As String = ""
-            Dim viii As Double = 0
+            Dim column(55) As String
+            Dim columncaption(55) As String
+            Dim wattsMax As Double = 0
+            Dim wattsMin As Double = 0
+            Dim seriesName As String = ""
+            Dim rangeValue As Double = 0
             Dim ix(2) As String
-            Dim x As Integer = 0
-            Dim xi As Double = 0
-            Dim xii As Double = 0
+            Dim interval As Integer = 0
+            Dim listTop As Double = 0
+            Dim listBottom As Double = 0
 
             ' Load runs GridSetup while DoingLoad is True, so this returns there. The chart is
             ' first built by a later call such as GridChange.
@@ -224,73 +224,73 @@ Partial Public Class FrmPower
             ii = 1
 
 
-            iii(0) = GridView1.Columns(4).FieldName
-            iv(0) = GridView1.Columns(4).Caption
-            iii(1) = "0"
-            iv(1) = "0"
+            column(0) = GridView1.Columns(4).FieldName
+            columncaption(0) = GridView1.Columns(4).Caption
+            column(1) = "0"
+            columncaption(1) = "0"
 
             ' These seeds bound the result. The max never drops below -500 and the min never rises
             ' above 5000. With no numeric readings, the max stays -500 and the min 5000, so the
             ' list below gets only 5000.
-            v = -500
-            vi = 5000
+            wattsMax = -500
+            wattsMin = 5000
 
             For i = 0 To GridView1.RowCount - 1
-                If Not IsDBNull(GridView1.GetRowCellValue(i, iii(0))) Then
-                    If IsNumeric(GridView1.GetRowCellValue(i, iii(0))) Then
-                        If CType(GridView1.GetRowCellValue(i, iii(0)), Decimal) <> -1000 Then
-                            If v < CType(GridView1.GetRowCellValue(i, iii(0)), Double) Then
-                                v = CType(GridView1.GetRowCellValue(i, iii(0)), Double)
+                If Not IsDBNull(GridView1.GetRowCellValue(i, column(0))) Then
+                    If IsNumeric(GridView1.GetRowCellValue(i, column(0))) Then
+                        If CType(GridView1.GetRowCellValue(i, column(0)), Decimal) <> -1000 Then
+                            If wattsMax < CType(GridView1.GetRowCellValue(i, column(0)), Double) Then
+                                wattsMax = CType(GridView1.GetRowCellValue(i, column(0)), Double)
                             End If
 
-                            If vi > CType(GridView1.GetRowCellValue(i, iii(0)), Double) Then
-                                vi = CType(GridView1.GetRowCellValue(i, iii(0)), Double)
+                            If wattsMin > CType(GridView1.GetRowCellValue(i, column(0)), Double) Then
+                                wattsMin = CType(GridView1.GetRowCellValue(i, column(0)), Double)
                             End If
                         End If
                     End If
                 End If
             Next
 
-            FRMmdi.BarButtonItemA074.EditValue = v
-            FRMmdi.BarButtonItemA075.EditValue = vi
+            FRMmdi.BarButtonItemA074.EditValue = wattsMax
+            FRMmdi.BarButtonItemA075.EditValue = wattsMin
 
 
-            viii = v - vi
+            rangeValue = wattsMax - wattsMin
 
             ' Step size for the limit lists, from the span of readings. A span of 350 gives a step
             ' of 5. The 5000 overlap goes to the earlier case, so a span of 5000 gives 50.
-            Select Case viii
+            Select Case rangeValue
 
                 Case Is < 101
-                    x = 1
+                    interval = 1
 
                 Case 101 To 500
-                    x = 5
+                    interval = 5
 
                 Case 501 To 1000
-                    x = 10
+                    interval = 10
 
                 Case 1001 To 2000
-                    x = 20
+                    interval = 20
 
                 Case 2001 To 5000
-                    x = 50
+                    interval = 50
 
                 Case 5000 To 10000
-                    x = 100
+                    interval = 100
 
                 Case 10001 To 20000
-                    x = 200
+                    interval = 200
 
                 Case Else
-                    x = 500
+                    interval = 500
 
             End Select
 
 
-            viii = vi
+            rangeValue = wattsMin
 
-            xii = viii
+            listBottom = rangeValue
             FRMmdi.BarButtonItemA072Edit.Items.Clear()
             FRMmdi.BarButtonItemA073Edit.Items.Clear()
 
@@ -298,19 +298,19 @@ Partial Public Class FrmPower
             ' loop is the first one at or past the max. With min 100, max 112 and step 1, the list
             ' is 100..112. The upper limit defaults to that last value and the lower limit to the
             ' min.
-            While viii < v
-                viii = Convert.ToDouble(Format(viii, "#######0"))
-                FRMmdi.BarButtonItemA072Edit.Items.Add(viii)
-                FRMmdi.BarButtonItemA073Edit.Items.Add(viii)
-                viii = viii + x
-                xi = viii
+            While rangeValue < wattsMax
+                rangeValue = Convert.ToDouble(Format(rangeValue, "#######0"))
+                FRMmdi.BarButtonItemA072Edit.Items.Add(rangeValue)
+                FRMmdi.BarButtonItemA073Edit.Items.Add(rangeValue)
+                rangeValue = rangeValue + interval
+                listTop = rangeValue
             End While
 
-            viii = Convert.ToDouble(Format(viii, "#######0"))
-            FRMmdi.BarButtonItemA072Edit.Items.Add(viii)
-            FRMmdi.BarButtonItemA073Edit.Items.Add(viii)
-            FRMmdi.BarButtonItemA072.EditValue = xi
-            FRMmdi.BarButtonItemA073.EditValue = xii
+            rangeValue = Convert.ToDouble(Format(rangeValue, "#######0"))
+            FRMmdi.BarButtonItemA072Edit.Items.Add(rangeValue)
+            FRMmdi.BarButtonItemA073Edit.Items.Add(rangeValue)
+            FRMmdi.BarButtonItemA072.EditValue = listTop
+            FRMmdi.BarButtonItemA073.EditValue = listBottom
 
 
             Dim diagram As XYDiagram = DirectCast(ChartPowerA.Diagram, XYDiagram)
@@ -341,12 +341,12 @@ Partial Public Class FrmPower
 
             ' The Y axis spans exactly the min and max found above, so no reading is drawn off the
             ' chart.
-            diagram.AxisY.WholeRange.MinValue = vi
-            diagram.AxisY.WholeRange.MaxValue = v
+            diagram.AxisY.WholeRange.MinValue = wattsMin
+            diagram.AxisY.WholeRange.MaxValue = wattsMax
             diagram.AxisY.Title.Text = "Watts"
-            vii = GridView1.Columns(4).Caption.ToString
-            Dim ss As Series = New Series(vii, ViewType.Line)
-            ss.Name = vii
+            seriesName = GridView1.Columns(4).Caption.ToString
+            Dim ss As Series = New Series(seriesName, ViewType.Line)
+            ss.Name = seriesName
             ss.DataSource = newTable
             ss.ArgumentDataMember = "Argument"
             ss.ValueDataMembers.AddRange(New String() {"Watts"})
