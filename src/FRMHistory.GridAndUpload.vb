@@ -140,13 +140,13 @@ Partial Public Class FRMHistory
         End Try
     End Sub
 
-    Public Sub LPTSelect(ByVal a1 As Integer)
+    Public Sub LPTSelect(ByVal buttonNumber As Integer)
         Try
 
 
             ' Button ids 85/86/87 select the A/P/T view (0/1/2) and act as a radio group. Any
             ' other id leaves the selection unchanged, but the chart is still redrawn.
-            Select Case a1
+            Select Case buttonNumber
                 Case 85
                     FRMmdi.BarButtonItemA085.Checked = True
                     FRMmdi.BarButtonItemA086.Checked = False
@@ -169,13 +169,13 @@ Partial Public Class FRMHistory
         End Try
     End Sub
 
-    Public Sub GridChange(ByVal i As Integer, ByVal ii As Integer)
+    Public Sub GridChange(ByVal position As Integer, ByVal itemNumber As Integer)
         Try
-            ' An ii of 42 sets the start of the range; any other value sets the finish.
-            If ii = 42 Then
-                GridHistoryStart = i
+            ' An itemNumber of 42 sets the start of the range; any other value sets the finish.
+            If itemNumber = 42 Then
+                GridHistoryStart = position
             Else
-                GridHistoryFinish = i
+                GridHistoryFinish = position
             End If
 
             ' A44 shows how many positions are in the range. Start 5 and finish 9 gives 5, equal

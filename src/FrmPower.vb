@@ -461,14 +461,14 @@ Partial Public Class FrmPower
     End Sub
 
 
-    Public Sub GridChange(ByVal i As Integer, ByVal ii As Integer)
+    Public Sub GridChange(ByVal position As Integer, ByVal itemNumber As Integer)
         Try
 
             ' 69 sets the start, matching BarButtonItemA069. Any other value sets the finish.
-            If ii = 69 Then
-                GridPowerStart = i
+            If itemNumber = 69 Then
+                GridPowerStart = position
             Else
-                GridPowerFinish = i
+                GridPowerFinish = position
             End If
 
             ' Selected row count for A065. A start of 5 and finish of 9 gives 5. A start past the
