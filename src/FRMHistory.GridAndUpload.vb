@@ -313,7 +313,7 @@ Partial Public Class FRMHistory
                     File.AppendAllText(HisFileFolder & "Current History.csv", cr_str_temp)
                 End If
 
-                FRMload.ProgressLoadA.Text = Convert.ToString(1)
+                FRMload.ProgressLoadA.Text = "1"
                 FRMload.ProgressLoadA.Refresh()
                 FRMload.LabelLoadA.Refresh()
 
@@ -362,7 +362,7 @@ Partial Public Class FRMHistory
             While (ByteIn <= 224)
                 ' A channel whose flag is not 1 consumes no reading characters and is written as
                 ' -1000.
-                iten = Convert.ToInt32(Mid(str_temp, Convert.ToInt32(ByteIn), 1))
+                iten = Convert.ToInt32(Mid(str_temp, ByteIn, 1))
                 If iten = 1 Then
                     Fvalue = Decimal.Divide(Convert.ToDecimal(Mid(inp_str, Y_pos, 6)), 1)
                     ' Assigning the Decimal to an Integer rounds it, so the code check below

@@ -12,7 +12,7 @@ Partial Public Class FRMHistory
             ' Assigning the diagram throws if the chart uses a non-XY diagram, and the catch
             ' reports it.
             mydiagram = ChartHistoryA.Diagram
-            CType(mydiagram, DevExpress.XtraCharts.XYDiagram2D).DefaultPane.ResetZoom()
+            mydiagram.DefaultPane.ResetZoom()
 
         Catch ex As Exception
             XtraMessageBox.Show("HistoryZoomResetA" & vbNewLine & ex.Message)

@@ -143,7 +143,7 @@ Partial Public Class FRMHistory
             dt.Columns.Add("TimeandDate", GetType(DateTime))
             dt.Columns.Add("Xposition", GetType(Integer))
 
-            Dim strArrays() As String = HisFieldsToDis.Split(Convert.ToChar(","))
+            Dim strArrays() As String = HisFieldsToDis.Split(","c)
             ' Reading columns are typed String so they can hold NotLogged and the ".0" text.
             ' strArrays must have at least HisFieldsNumber + 1 entries.
             For ai = 3 To HisFieldsNumber Step +1
@@ -198,7 +198,7 @@ Partial Public Class FRMHistory
             GridView1.Columns(1).DisplayFormat.FormatString = "dd/MM/yyyy     hh:mm tt"
             GridView1.Columns(2).DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
 
-            strArrays = HisFieldsToDis.Split(Convert.ToChar(","))
+            strArrays = HisFieldsToDis.Split(","c)
 
             For ai = 3 To HisFieldsNumber Step +1
                 a0 = Mid(strArrays(ai), 3, 3)

@@ -141,7 +141,7 @@ Public Class FRMselectChannelsA
             DsInfoA.Tables("info").Rows(220).Item(34) = 2
             DsInfoA.Tables("info").Rows(221).Item(34) = 0
             DaInfoA.Update(DsInfoA, "info")
-            TextNumberSelectedA.Text = Convert.ToString(0)
+            TextNumberSelectedA.Text = "0"
 
         Catch ex As Exception
             XtraMessageBox.Show("DeSelDeSelectAll_ClickectAll" & vbCrLf & ex.Message)

@@ -259,7 +259,7 @@ Public Class FrmAlarm
                     File.Delete(AlmFileFolder & "Current Alarm.csv")
                     File.AppendAllText(AlmFileFolder & "Current Alarm.csv", "Number,TimeandDate,ChannelNumber,ChannelName,TypeofAlarm,ValueofAlarm" & vbCrLf)
                 End If
-                FRMload.ProgressLoadA.Text = Convert.ToString(1)
+                FRMload.ProgressLoadA.Text = "1"
                 FRMload.ProgressLoadA.Refresh()
                 FRMload.LabelLoadA.Refresh()
                 If LogCount > 32767 Then

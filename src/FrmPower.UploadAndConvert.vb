@@ -80,7 +80,7 @@ Partial Public Class FrmPower
                     File.Delete(PowFileFolder + "Current Power.csv")
                     File.AppendAllText(PowFileFolder + "Current Power.csv", PowFieldsToDis + vbCrLf)
                 End If
-                FRMload.ProgressLoadA.Text = Convert.ToString(1)
+                FRMload.ProgressLoadA.Text = "1"
                 FRMload.ProgressLoadA.Refresh()
                 FRMload.LabelLoadA.Refresh()
                 ' The progress bar maximum is capped at 32767. A zero count would leave the bar

@@ -89,7 +89,7 @@ Partial Public Class FrmPower
             GridPowerA.DataSource = Nothing
             GridPowerA.DataSource = DBNull.Value
 
-            LinecountPower = CType(File.ReadAllLines(PowFileFolder & PowFileName).Length, Integer)
+            LinecountPower = File.ReadAllLines(PowFileFolder & PowFileName).Length
             ' A065 starts at one less than the file's line count. GridChange later rewrites it as
             ' the selected row count.
             FRMmdi.BarButtonItemA065.EditValue = LinecountPower - 1
@@ -519,7 +519,7 @@ Partial Public Class FrmPower
             ' length.
             strinfo = zz & "u" & ee
             SerialPortTxA = strinfo
-            SPA.Write(CType(SerialPortTxA, Char()), 0, strinfo.Length)
+            SPA.Write(SerialPortTxA, 0, strinfo.Length)
             AllNew = True
             ' These three buttons stay disabled while the upload runs.
             FRMmdi.BarButtonItemA054.Enabled = False
