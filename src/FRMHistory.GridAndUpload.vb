@@ -341,7 +341,7 @@ Partial Public Class FRMHistory
 
             ' The hour is read from characters 12-13 of the built string. This holds only when the
             ' number from characters 7-12 converts to exactly four digits.
-            raw_date_time = raw_date_time & Mid(FRMmdi.TextInA.Text, 1, 6) & Convert.ToDouble(Mid(FRMmdi.TextInA.Text, 7, 6)) / 1 & " " & Mid(FRMmdi.TextInA.Text, 13, 5) & ":00"
+            raw_date_time = raw_date_time & Mid(FRMmdi.TextInA.Text, 1, 6) & Convert.ToDouble(Mid(FRMmdi.TextInA.Text, 7, 6)) & " " & Mid(FRMmdi.TextInA.Text, 13, 5) & ":00"
             ' Hours 13 and above are reduced by 12 and tagged PM, so 14 becomes 2 PM; hour 12 stays
             ' 12 PM and hour 0 becomes 12 AM.
             If Convert.ToDouble(Mid(raw_date_time, 12, 2)) >= 12 Then
@@ -418,7 +418,7 @@ Partial Public Class FRMHistory
             ' readings. With 300 characters, that is characters 290-295. A value above 32767 fails
             ' Convert.ToInt16 and ends in the error box.
             ByteIn = Len(inp_str) - 10
-            log_count = Convert.ToInt16(Convert.ToDouble(Mid(inp_str, ByteIn, 6)) / 1)
+            log_count = Convert.ToInt16(Convert.ToDouble(Mid(inp_str, ByteIn, 6)))
             FRMmdi.TextInA.Text = ""
 
             ' A zero sends ee alone and restarts the 5-second timer to wait for the next record.

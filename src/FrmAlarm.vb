@@ -244,7 +244,7 @@ Public Class FrmAlarm
 
                 ' Runs on the first record only. Characters 13-18 give the number of logs to
                 ' expect, which sizes the progress bar and the "x of y" label.
-                LogCount = Convert.ToInt32(Convert.ToDouble(Mid(showstr, 13, 6)) / 1)
+                LogCount = Convert.ToInt32(Convert.ToDouble(Mid(showstr, 13, 6)))
                 FRMload.ProgressLoadA.Properties.Maximum = LogCount
                 If AllNew = True Then
                     FRMload.LabelLoadA.Text = "Uploading Only New Alarms Logged " & vbCrLf & "Loading   " & Uploaded & " of " & LogCount
@@ -284,7 +284,7 @@ Public Class FrmAlarm
             tt(0) = "1,"
 
 
-            monthint = CDbl(Mid(showstr, 31, 6)) / 1
+            monthint = CDbl(Mid(showstr, 31, 6))
             Select Case monthint
                 Case 1
                     tt(1) = "January"
@@ -314,15 +314,15 @@ Public Class FrmAlarm
                     tt(1) = "Not Valid"
             End Select
             ' CDbl turns each field into a plain number, so a field "000007" prints as 7.
-            endcontent = "  " & CDbl(Mid(showstr, 25, 6)) / 1 & "     " & CDbl(Mid(showstr, 37, 6)) / 1 & ":" & CDbl(Mid(showstr, 43, 6)) / 1
+            endcontent = "  " & CDbl(Mid(showstr, 25, 6)) & "     " & CDbl(Mid(showstr, 37, 6)) & ":" & CDbl(Mid(showstr, 43, 6))
             tt(1) = tt(1) & endcontent & ","
 
 
-            tt(2) = "Ch " & CDbl(Mid(showstr, 1, 6)) / 1 & ","
+            tt(2) = "Ch " & CDbl(Mid(showstr, 1, 6)) & ","
             tt(3) = Mid(showstr, 7, 6) & ","
 
             ' this code replaced with select case due to string comparisn never matching from between statement 23/02/2016 - Note inconsistent documentation on unit code is source of issue
-            monthint = CDbl(Mid(showstr, 1, 6)) / 1
+            monthint = CDbl(Mid(showstr, 1, 6))
             ' monthint now holds the channel number, not a month. The ranges decide the alarm type
             ' here and, below, whether the value is scaled. Channels outside 1-264 give "Not
             ' Valid".
@@ -339,7 +339,7 @@ Public Class FrmAlarm
                     tt(4) = "Not Valid,"
             End Select
 
-            endcontent = CDbl(Mid(showstr, 49, 6)) / 1
+            endcontent = CDbl(Mid(showstr, 49, 6))
 
             If IsNumeric(endcontent) = True Then
                 ' The two sentinels are checked before scaling, so they are never divided by 10.
@@ -378,7 +378,7 @@ Public Class FrmAlarm
             FRMload.ProgressLoadA.EditValue = Uploaded
 
             ' The flag must be read before TextInA is cleared on the next line.
-            endchar_u = Convert.ToInt16(Convert.ToDouble(Mid(FRMmdi.TextInA.Text, 55, 1)) / 1)
+            endchar_u = Convert.ToInt16(Convert.ToDouble(Mid(FRMmdi.TextInA.Text, 55, 1)))
             FRMmdi.TextInA.Text = ""
 
             '****************************************************************************************************

@@ -103,7 +103,7 @@ Partial Public Class FrmPower
 
             ' Builds the date-time field from positions 1-6 as they stand, the number at 7-12
             ' without leading zeros, a space, the time at 13-17, and ":00" for seconds.
-            temp_string = temp_string + Mid(FRMmdi.TextInA.Text, 1, 6) + CStr(Convert.ToDouble(Mid(FRMmdi.TextInA.Text, 7, 6)) / 1) + " " + Mid(FRMmdi.TextInA.Text, 13, 5) + ":00"
+            temp_string = temp_string + Mid(FRMmdi.TextInA.Text, 1, 6) + CStr(Convert.ToDouble(Mid(FRMmdi.TextInA.Text, 7, 6))) + " " + Mid(FRMmdi.TextInA.Text, 13, 5) + ":00"
             ' Changes the 24-hour time to 12-hour with AM or PM. With the hour at positions 12-13,
             ' "13:45:00" becomes "1:45:00 PM" because the minutes and seconds from position 14 are
             ' kept.
@@ -117,11 +117,10 @@ Partial Public Class FrmPower
             command3 = command3 + temp_string
 
             command3 = command3 + "1,"
-            ' Positions 24-29 and 30-38 are read as numbers. Dividing by 1 only turns them into
-            ' numbers and does not scale them. A finished row is "1,<date time>
-            ' AM,1,<value>,<value>".
-            command3 = command3 + Convert.ToString((Convert.ToDouble(Mid(FRMmdi.TextInA.Text, 24, 6)) / 1)) + ","
-            command3 = command3 + Convert.ToString(Convert.ToDouble(Mid(FRMmdi.TextInA.Text, 30, 9)) / 1) + vbCrLf
+            ' Positions 24-29 and 30-38 are read as numbers and written unscaled. A finished row
+            ' is "1,<date time> AM,1,<value>,<value>".
+            command3 = command3 + Convert.ToString(Convert.ToDouble(Mid(FRMmdi.TextInA.Text, 24, 6))) + ","
+            command3 = command3 + Convert.ToString(Convert.ToDouble(Mid(FRMmdi.TextInA.Text, 30, 9))) + vbCrLf
 
             File.AppendAllText(PowFileFolder + "Current Power.csv", command3)
             ' Records are counted against the progress maximum. Once it is reached, the count
@@ -155,7 +154,7 @@ Partial Public Class FrmPower
             ' follow, so the next one is requested and the timer restarted. Any other value means
             ' this was the last record: the buttons come back, the loading form closes and the
             ' grid reloads.
-            power_uncounted = Convert.ToInt16(Convert.ToDouble(Mid(FRMmdi.TextInA.Text, 39, 1)) / 1)
+            power_uncounted = Convert.ToInt16(Convert.ToDouble(Mid(FRMmdi.TextInA.Text, 39, 1)))
 
             ' The input is emptied so the next reply starts at position 1, which the Mid offsets
             ' above depend on.
