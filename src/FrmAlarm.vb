@@ -382,7 +382,6 @@ Public Class FrmAlarm
             FRMmdi.TextInA.Text = ""
 
             '****************************************************************************************************
-            endcontent = Chr(4)
 
             ' Flag 1 means more records follow. The next one is requested and the 5-second
             ' watchdog restarted, because disabling and re-enabling Timer3 restarts its interval.
@@ -391,7 +390,7 @@ Public Class FrmAlarm
 
                 SerialPortTxA = ee
 
-                SPA.Write(SerialPortTxA, 0, endcontent.Length)    'end of data
+                SPA.Write(SerialPortTxA, 0, ee.Length)    'end of data
                 Timer3.Enabled = False
                 Timer3.Interval = 5000
                 Timer3.Enabled = True
