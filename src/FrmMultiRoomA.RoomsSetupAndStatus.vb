@@ -225,18 +225,18 @@ Partial Public Class FrmMultiRoomA
             Next
 
             ' Show buttons 
-            fRMmdi.BarButtonItemA131.Visibility = BarItemVisibility.Always
-            fRMmdi.BarEditItem14.Visibility = BarItemVisibility.Always
-            fRMmdi.BarEditItem15.Visibility = BarItemVisibility.Always
-            fRMmdi.BarButtonItemA132.Visibility = BarItemVisibility.Always
-            fRMmdi.BarButtonItemA133.Visibility = BarItemVisibility.Always
+            FRMmdi.BarButtonItemA131.Visibility = BarItemVisibility.Always
+            FRMmdi.BarEditItem14.Visibility = BarItemVisibility.Always
+            FRMmdi.BarEditItem15.Visibility = BarItemVisibility.Always
+            FRMmdi.BarButtonItemA132.Visibility = BarItemVisibility.Always
+            FRMmdi.BarButtonItemA133.Visibility = BarItemVisibility.Always
 
-            fRMmdi.BarButtonItemA132.Enabled = False
+            FRMmdi.BarButtonItemA132.Enabled = False
 
-            fRMmdi.RepositoryItemTextEdit2.NullText = ""
-            fRMmdi.RepositoryItemTextEdit3.NullText = ""
+            FRMmdi.RepositoryItemTextEdit2.NullText = ""
+            FRMmdi.RepositoryItemTextEdit3.NullText = ""
 
-            fRMmdi.BarButtonItemA130.Enabled = False
+            FRMmdi.BarButtonItemA130.Enabled = False
 
             XtraMessageBox.Show("Select a Room/Channel number from the grid to the left." & vbCrLf _
                         & "This will be the Group Box or Room number box that will contain" & vbCrLf _
@@ -267,7 +267,7 @@ Partial Public Class FrmMultiRoomA
                     ' Step 1 picks the room. e is its zero-based row, so row 0 shows as Channel
                     ' No. 1.
                     SettingMultiRoomNumber = e
-                    fRMmdi.RepositoryItemTextEdit2.NullText = "Channel No.  " & Convert.ToString(SettingMultiRoomNumber + 1)
+                    FRMmdi.RepositoryItemTextEdit2.NullText = "Channel No.  " & Convert.ToString(SettingMultiRoomNumber + 1)
 
                     XtraMessageBox.Show("The Group Box or Room/Channel number selected is displayed above." & vbCrLf _
                                         & "Now select (by left mouse clicking the correct channel number) in the left grid" & vbCrLf _
@@ -292,15 +292,15 @@ Partial Public Class FrmMultiRoomA
                         MultiChannels(MultiChannelsCount) = e + 1
                         ' The list text is rebuilt from the array each time so it always matches.
                         ' Every number is followed by ", ".
-                        fRMmdi.RepositoryItemTextEdit3.NullText = ""
+                        FRMmdi.RepositoryItemTextEdit3.NullText = ""
                         For i = 0 To 9
-                            If MultiChannels(i) <> 0 Then fRMmdi.RepositoryItemTextEdit3.NullText &= MultiChannels(i) & ", "
+                            If MultiChannels(i) <> 0 Then FRMmdi.RepositoryItemTextEdit3.NullText &= MultiChannels(i) & ", "
                         Next
 
                         MultiChannelsCount = MultiChannelsCount + 1
                         ' A132 is enabled only while at least one channel is selected, and
                         ' DeleteLastSelection disables it again at zero.
-                        fRMmdi.BarButtonItemA132.Enabled = True
+                        FRMmdi.BarButtonItemA132.Enabled = True
 
                     End If
             End Select
@@ -320,12 +320,12 @@ Partial Public Class FrmMultiRoomA
                 ' empty.
                 MultiChannelsCount = MultiChannelsCount - 1
                 MultiChannels(MultiChannelsCount) = 0
-                If MultiChannelsCount = 0 Then fRMmdi.BarButtonItemA132.Enabled = False Else fRMmdi.BarButtonItemA132.Enabled = True
+                If MultiChannelsCount = 0 Then FRMmdi.BarButtonItemA132.Enabled = False Else FRMmdi.BarButtonItemA132.Enabled = True
 
 
-                fRMmdi.RepositoryItemTextEdit3.NullText = ""
+                FRMmdi.RepositoryItemTextEdit3.NullText = ""
                 For i = 0 To 9
-                    If MultiChannels(i) <> 0 Then fRMmdi.RepositoryItemTextEdit3.NullText &= MultiChannels(i) & ", "
+                    If MultiChannels(i) <> 0 Then FRMmdi.RepositoryItemTextEdit3.NullText &= MultiChannels(i) & ", "
                 Next
 
             End If
@@ -342,15 +342,15 @@ Partial Public Class FrmMultiRoomA
             GridView1.ActiveFilterString = "[ID] < 101"
 
             'Hide butttons
-            fRMmdi.BarEditItem14.Visibility = BarItemVisibility.Never
-            fRMmdi.BarEditItem15.Visibility = BarItemVisibility.Never
+            FRMmdi.BarEditItem14.Visibility = BarItemVisibility.Never
+            FRMmdi.BarEditItem15.Visibility = BarItemVisibility.Never
 
-            fRMmdi.BarButtonItemA131.Visibility = BarItemVisibility.Never
-            fRMmdi.BarButtonItemA132.Visibility = BarItemVisibility.Never
-            fRMmdi.BarButtonItemA133.Visibility = BarItemVisibility.Never
+            FRMmdi.BarButtonItemA131.Visibility = BarItemVisibility.Never
+            FRMmdi.BarButtonItemA132.Visibility = BarItemVisibility.Never
+            FRMmdi.BarButtonItemA133.Visibility = BarItemVisibility.Never
 
 
-            fRMmdi.BarButtonItemA130.Enabled = True
+            FRMmdi.BarButtonItemA130.Enabled = True
 
             GridSelectRA.DataSource = DBNull.Value
             GridSelectRA.DataSource = DsInfoA.Tables(0)
@@ -418,14 +418,14 @@ Partial Public Class FrmMultiRoomA
             GridView1.ActiveFilterString = "[ID] < 101"
 
             'Hide butttons
-            fRMmdi.BarEditItem14.Visibility = BarItemVisibility.Never
-            fRMmdi.BarEditItem15.Visibility = BarItemVisibility.Never
+            FRMmdi.BarEditItem14.Visibility = BarItemVisibility.Never
+            FRMmdi.BarEditItem15.Visibility = BarItemVisibility.Never
 
-            fRMmdi.BarButtonItemA131.Visibility = BarItemVisibility.Never
-            fRMmdi.BarButtonItemA132.Visibility = BarItemVisibility.Never
-            fRMmdi.BarButtonItemA133.Visibility = BarItemVisibility.Never
+            FRMmdi.BarButtonItemA131.Visibility = BarItemVisibility.Never
+            FRMmdi.BarButtonItemA132.Visibility = BarItemVisibility.Never
+            FRMmdi.BarButtonItemA133.Visibility = BarItemVisibility.Never
 
-            fRMmdi.BarButtonItemA130.Enabled = True
+            FRMmdi.BarButtonItemA130.Enabled = True
 
             GridSelectRA.DataSource = DBNull.Value
             GridSelectRA.DataSource = DsInfoA.Tables(0)
@@ -515,9 +515,9 @@ Partial Public Class FrmMultiRoomA
         Try
 
 
-            fRMmdi.BarEditItem12Edit.Appearance.BackColor = ColourDaily2
-            fRMmdi.BarEditItem12Edit.Appearance.ForeColor = BlackColor
-            fRMmdi.BarEditItem12.EditValue = "Recieving"
+            FRMmdi.BarEditItem12Edit.Appearance.BackColor = ColourDaily2
+            FRMmdi.BarEditItem12Edit.Appearance.ForeColor = BlackColor
+            FRMmdi.BarEditItem12.EditValue = "Recieving"
 
 
             Status_Stopped.Enabled = False
@@ -526,8 +526,8 @@ Partial Public Class FrmMultiRoomA
             ' gives 20000 ms. A value of 0 makes Interval throw, and the timer is left disabled.
             Status_Stopped.Interval = Convert.ToInt16(FRMConnect.StatusUpdateA.EditValue) * 4000
             Status_Stopped.Enabled = True
-            datain.Text = fRMmdi.TextInA.Text
-            fRMmdi.BarButtonItemA117.EditValue = Mid(datain.Text, 1, 19)
+            datain.Text = FRMmdi.TextInA.Text
+            FRMmdi.BarButtonItemA117.EditValue = Mid(datain.Text, 1, 19)
 
             Dim ii As Integer '' Room Channel array index 300 to 319
             Dim j As Integer
@@ -587,9 +587,9 @@ Partial Public Class FrmMultiRoomA
         ' Status_Do restarts it.
         Status_Stopped.Enabled = False
 
-        fRMmdi.BarEditItem12Edit.Appearance.BackColor = ColourDaily1
-        fRMmdi.BarEditItem12Edit.Appearance.ForeColor = BlackColor
-        fRMmdi.BarEditItem12.EditValue = "Stopped"
+        FRMmdi.BarEditItem12Edit.Appearance.BackColor = ColourDaily1
+        FRMmdi.BarEditItem12Edit.Appearance.ForeColor = BlackColor
+        FRMmdi.BarEditItem12.EditValue = "Stopped"
 
     End Sub
 End Class
