@@ -96,18 +96,18 @@ Partial Public Class FrmMultiRoomA
             Dim c As String
             Dim p As Integer
             Dim n As Integer
-            Dim q As Integer = 100
-            Dim Bank1 As Integer = 0
+            Dim Bank1 As Integer = 100
             Dim Bank2 As Integer = 0
             Dim Bank3 As Integer = 0
             Dim Bank4 As Integer = 0
+            Dim Bank5 As Integer = 0
 
             ' first set all banks = false then show only the Banks entered in Settings 2
-            q = Convert.ToInt16(DsSetp2A.Tables("setp").Rows(0).Item(4))
-            Bank1 = Convert.ToInt16(DsSetp2A.Tables("setp").Rows(0).Item(5))
-            Bank2 = Convert.ToInt16(DsSetp2A.Tables("setp").Rows(0).Item(6))
-            Bank3 = Convert.ToInt16(DsSetp2A.Tables("setp").Rows(0).Item(7))
-            Bank4 = Convert.ToInt16(DsSetp2A.Tables("setp").Rows(0).Item(8))
+            Bank1 = Convert.ToInt16(DsSetp2A.Tables("setp").Rows(0).Item(4))
+            Bank2 = Convert.ToInt16(DsSetp2A.Tables("setp").Rows(0).Item(5))
+            Bank3 = Convert.ToInt16(DsSetp2A.Tables("setp").Rows(0).Item(6))
+            Bank4 = Convert.ToInt16(DsSetp2A.Tables("setp").Rows(0).Item(7))
+            Bank5 = Convert.ToInt16(DsSetp2A.Tables("setp").Rows(0).Item(8))
 
             ' hide all rooms
             For i = 0 To 19
@@ -138,17 +138,17 @@ Partial Public Class FrmMultiRoomA
                     c = Convert.ToString(DsSetp1A.Tables("setp").Rows(i).Item(p)) & "         "
 
                     ' n counts displayed rooms from 1; it is not the room number. Bank sizes are
-                    ' cumulative: with q = 20 and Bank1 = 10, rooms 1 to 20 are Bank 1 and 21 to
-                    ' 30 are Bank 2. Rooms past the sum of all five sizes show No Bank.
-                    If n <= q Then
+                    ' cumulative: with Bank1 = 20 and Bank2 = 10, rooms 1 to 20 are Bank 1 and 21
+                    ' to 30 are Bank 2. Rooms past the sum of all five sizes show No Bank.
+                    If n <= Bank1 Then
                         c = c & "Bank 1"
-                    ElseIf n <= q + Bank1 Then
+                    ElseIf n <= Bank1 + Bank2 Then
                         c = c & "Bank 2"
-                    ElseIf n <= q + Bank1 + Bank2 Then
+                    ElseIf n <= Bank1 + Bank2 + Bank3 Then
                         c = c & "Bank 3"
-                    ElseIf n <= q + Bank1 + Bank2 + Bank3 Then
+                    ElseIf n <= Bank1 + Bank2 + Bank3 + Bank4 Then
                         c = c & "Bank 4"
-                    ElseIf n <= q + Bank1 + Bank2 + Bank3 + Bank4 Then
+                    ElseIf n <= Bank1 + Bank2 + Bank3 + Bank4 + Bank5 Then
                         c = c & "Bank 5"
                     Else
                         c = c & "No Bank"
