@@ -553,7 +553,6 @@ Partial Public Class FrmMultiRoomA
                             ' remaining channel for this update. Parsing follows the current
                             ' culture.
                             tempa = Convert.ToDouble(Mid(datain.Text, ReadIndex, 6)) ' 6 length
-                            tempa = tempa / 1 ' calibration factor
                             ' The codes are matched on the raw value before scaling. Any other
                             ' value is in tenths of a degree, so 235 shows as 23.5.
                             Select Case tempa

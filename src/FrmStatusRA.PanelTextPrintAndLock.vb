@@ -114,7 +114,7 @@ Partial Public Class FrmStatusRA
 
             RetString = RetString & "CTL "
             'Return value as temperture.
-            temp = Convert.ToDouble(Mid(datain.Text, RmNum * 7 + 20, 6)) / 1
+            temp = Convert.ToDouble(Mid(datain.Text, RmNum * 7 + 20, 6))
 
             ' Only -1000, -1001, -1002 and -1004 have labels. Any other value, including other
             ' negatives, is printed as tenths.
@@ -141,7 +141,7 @@ Partial Public Class FrmStatusRA
                     RetString = RetString & "Press" & vbCrLf
                 Else
                     'Return value as temperture.
-                    temp = Convert.ToDouble(Mid(datain.Text, RAChoiceMax * 7 + 20, 6)) / 1
+                    temp = Convert.ToDouble(Mid(datain.Text, RAChoiceMax * 7 + 20, 6))
 
                     Select Case temp
                         Case -1000
@@ -165,7 +165,7 @@ Partial Public Class FrmStatusRA
                     RetString = RetString & "Press" & vbCrLf
                 Else
                     'Return value as temperture.
-                    temp = Convert.ToDouble(Mid(datain.Text, RAChoiceMin * 7 + 20, 6)) / 1
+                    temp = Convert.ToDouble(Mid(datain.Text, RAChoiceMin * 7 + 20, 6))
 
                     Select Case temp
                         Case -1000
@@ -189,7 +189,7 @@ Partial Public Class FrmStatusRA
                     RetString = RetString & "Press" & vbCrLf
                 Else
                     'Return value as temperture.
-                    temp = Convert.ToDouble(Mid(datain.Text, RAChoiceMin2 * 7 + 20, 6)) / 1
+                    temp = Convert.ToDouble(Mid(datain.Text, RAChoiceMin2 * 7 + 20, 6))
 
                     Select Case temp
                         Case -1000

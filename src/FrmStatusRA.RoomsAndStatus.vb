@@ -369,13 +369,13 @@ Partial Public Class FrmStatusRA
                         TbFanRA(iroom).Text = "Fan"
                         ' Each channel has a 6-character field here. For channel 3 it starts at
                         ' 2*6+1916 = 1928.
-                        PV = Convert.ToDouble(Mid(datain.Text, (ChanNumber - 1) * 6 + 1916, 6)) / 1
+                        PV = Convert.ToDouble(Mid(datain.Text, (ChanNumber - 1) * 6 + 1916, 6))
                         TbPidRA(iroom).Text = "PID " & PV & " %"
                     ElseIf PID = 5 OrElse PID = 6 Then
                         'VALVE 1
-                        PV = Convert.ToDouble(Mid(datain.Text, (ChanNumber - 1) * 6 + 2312, 6)) / 1
+                        PV = Convert.ToDouble(Mid(datain.Text, (ChanNumber - 1) * 6 + 2312, 6))
                         TbPidRA(iroom).Text = "PID " & PV & " %"
-                        PV = Convert.ToDouble(Mid(datain.Text, (ChanNumber - 1) * 6 + 2504, 6)) / 1
+                        PV = Convert.ToDouble(Mid(datain.Text, (ChanNumber - 1) * 6 + 2504, 6))
                         TbFanRA(iroom).Text = "Fan " & PV & " %"
                     End If
                 Else
@@ -386,7 +386,7 @@ Partial Public Class FrmStatusRA
                 ' Each channel has a 7-character block from position 20: a 6-character value in
                 ' tenths and then an alarm digit. For channel 3 the value is at 34 and the alarm
                 ' at 40. "000215" shows as 21.5.
-                PV = (Convert.ToDouble(Mid(datain.Text, (ChanNumber - 1) * 7 + 20, 6))) / 1
+                PV = Convert.ToDouble(Mid(datain.Text, (ChanNumber - 1) * 7 + 20, 6))
 
                 ' These codes replace the reading with a fault text. Only real readings reach
                 ' PidSplit.
@@ -422,7 +422,7 @@ Partial Public Class FrmStatusRA
                         TbAs1RA(iroom).Text = "Press"
                         TbAs1RA(iroom).Visible = True
                     Else
-                        PV = (Convert.ToDouble(Mid(datain.Text, ZS * 7 + 20, 6))) / 1
+                        PV = Convert.ToDouble(Mid(datain.Text, ZS * 7 + 20, 6))
                         Select Case PV
                             Case -1000 : TbAs1RA(iroom).Text = "Not Con"
                             Case -1001 : TbAs1RA(iroom).Text = "Ovr Rge"
@@ -441,7 +441,7 @@ Partial Public Class FrmStatusRA
                         TbAs2RA(iroom).Text = "Press"
                         TbAs2RA(iroom).Visible = True
                     Else
-                        PV = (Convert.ToDouble(Mid(datain.Text, SZ * 7 + 20, 6))) / 1
+                        PV = Convert.ToDouble(Mid(datain.Text, SZ * 7 + 20, 6))
                         Select Case PV
                             Case -1000 : TbAs2RA(iroom).Text = "Not Con"
                             Case -1001 : TbAs2RA(iroom).Text = "Ovr Rge"
@@ -460,7 +460,7 @@ Partial Public Class FrmStatusRA
                         TbAs3RA(iroom).Text = "Press"
                         TbAs3RA(iroom).Visible = True
                     Else
-                        PV = (Convert.ToDouble(Mid(datain.Text, DSZ * 7 + 20, 6))) / 1
+                        PV = Convert.ToDouble(Mid(datain.Text, DSZ * 7 + 20, 6))
                         Select Case PV
                             Case -1000 : TbAs3RA(iroom).Text = "Not Con"
                             Case -1001 : TbAs3RA(iroom).Text = "Ovr Rge"
@@ -536,7 +536,7 @@ Partial Public Class FrmStatusRA
             ' Sixteen 6-character fields from 1820 to 1915, shown as whole numbers with no
             ' scaling.
             For iroom = 0 To 15
-                PV = (Convert.ToDouble(Mid(datain.Text, (iroom * 6 + 1820), 6))) / 1
+                PV = Convert.ToDouble(Mid(datain.Text, (iroom * 6 + 1820), 6))
                 Select Case PV
                     Case -1000 : suc(iroom).Text = "N-C"
                     Case -1001 : suc(iroom).Text = "O-R"
@@ -555,7 +555,7 @@ Partial Public Class FrmStatusRA
             ' Five 7-character fields in tenths, from 1385 to 1419. These are the same positions
             ' as channel blocks 196 to 200.
             For i = 0 To 4
-                Select15 = (Convert.ToDouble(Mid(datain.Text, 1385 + (i * 7), 6))) / 1
+                Select15 = Convert.ToDouble(Mid(datain.Text, 1385 + (i * 7), 6))
                 Select Case Select15
                     Case -1000 : tmp(i).Text = "N-C"
                     Case -1001 : tmp(i).Text = "O-R"
