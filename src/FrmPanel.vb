@@ -294,8 +294,6 @@ Public Class FrmPanel
     End Sub
 
     Private Sub CheckEdit1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckEdit1.CheckedChanged
-        Dim Diagramshape1 As DiagramShape = New DiagramShape()
-
         ' The memo is disabled in room, compressor and condenser modes, so bold is set on every
         ' appearance state for the preview to show it.
         If CheckEdit1.CheckState = CheckState.Checked Then
