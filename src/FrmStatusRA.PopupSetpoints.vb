@@ -12,21 +12,21 @@ Partial Public Class FrmStatusRA
 
     ''' <summary>
     ''' Shows the three setpoints that apply to the selected channel at TimeMin. The current day's
-    ''' flag column decides which time boundaries are used. Apart from ab, the method writes only
-    ''' the three text fields.
+    ''' flag column decides which time boundaries are used. Apart from DayMask, the method writes
+    ''' only the three text fields.
     ''' </summary>
     Private Sub temp_alm()
         Try
             ' The flag column for the day is 54 plus TimeDayofWeek, so TimeDayofWeek = 2 reads
             ' column 56. Rows are picked by position, so the row order in "setp" must match the
             ' channel numbering, starting at 0.
-            ab = DsSetp1A.Tables("setp").Rows(CurrentChanNumber)(54 + TimeDayofWeek)
+            DayMask = DsSetp1A.Tables("setp").Rows(CurrentChanNumber)(54 + TimeDayofWeek)
             ' The flag value is a sum of 1, 2, 4 and 8, and each case handles one combination. Bit
             ' 1 pairs TimeTemp1 with columns 2, 14, 19. Bit 2 pairs TimeTemp2 with columns 3, 15,
             ' 20. Bit 4 pairs TimeTemp3 with columns 4, 16, 21. Bit 8 only adds TimeTemp4 as the
             ' point where columns 5, 17, 22 apply again. Any value outside 1 to 15, including 0,
             ' matches no case, so the three fields keep whatever they showed before.
-            Select Case ab
+            Select Case DayMask
                 Case 1
                     ' A boundary equal to TimeMin counts as reached, here and in every case below.
                     ' With a single flag there is no closing boundary. Columns 2, 14, 19 stay in

@@ -213,7 +213,7 @@ Partial Public Class FrmStatusRA
     ''' day_stamp and time_stamp are public and stay 0 until set.
     ''' </summary>
     Public day_stamp As Integer
-    Dim ab As Integer
+    Dim DayMask As Integer
     Public time_stamp As Integer
     Dim cur_time As Integer
     Dim Timehhmm As String
