@@ -333,7 +333,7 @@ Partial Public Class FrmStatusRA
         Dim PID As Int16         'Variable used to read from setpoint table
         Dim PV As Double 'Variable used to read from datain
         Dim temp As Double
-        Dim liquid As Double
+        Dim StateFlag As Double
         Dim Digital As Double
         Dim Select15 As Double
         Dim ZS As Integer
@@ -474,7 +474,7 @@ Partial Public Class FrmStatusRA
                     End If
 
                     'LIQ----------------------------------------------------------------------------------
-                    liquid = Convert.ToDouble(Mid(datain.Text, (ChanNumber - 1) * 4 + 1420, 1))
+                    StateFlag = Convert.ToDouble(Mid(datain.Text, (ChanNumber - 1) * 4 + 1420, 1))
 
                     ' Modes 0 and 7 leave the PID label white. Other modes tint it with the liquid
                     ' state. The flags are four 1-character fields per channel from 1420: liquid,
@@ -482,14 +482,14 @@ Partial Public Class FrmStatusRA
                     temp = Convert.ToInt16(DsSetp3A.Tables("setp").Rows(ChanNumber - 1)(61))
 
                     If temp = 0 Or temp = 7 Then
-                        If liquid = 1 Then
+                        If StateFlag = 1 Then
                             TbLiqRA(iroom).BackColor = ColourDaily1
                         Else
                             TbLiqRA(iroom).BackColor = Cwhite
                         End If
                         TbPidRA(iroom).BackColor = Cwhite
                     Else
-                        If liquid = 1 Then
+                        If StateFlag = 1 Then
                             TbPidRA(iroom).BackColor = ColourDaily1
                             TbLiqRA(iroom).BackColor = ColourDaily1
                         Else
@@ -499,27 +499,27 @@ Partial Public Class FrmStatusRA
                     End If
 
                     'FAN----------------------------------------------------------------------------------
-                    liquid = Convert.ToDouble(Mid(datain.Text, (ChanNumber - 1) * 4 + 1421, 1))
+                    StateFlag = Convert.ToDouble(Mid(datain.Text, (ChanNumber - 1) * 4 + 1421, 1))
                     ' Fan flag, the second of the channel's four characters.
-                    If liquid = 1 Then
+                    If StateFlag = 1 Then
                         TbFanRA(iroom).BackColor = ColourDaily2
                     Else
                         TbFanRA(iroom).BackColor = Cwhite
                     End If
 
                     'DEF----------------------------------------------------------------------------------
-                    liquid = Convert.ToDouble(Mid(datain.Text, (ChanNumber - 1) * 4 + 1422, 1))
+                    StateFlag = Convert.ToDouble(Mid(datain.Text, (ChanNumber - 1) * 4 + 1422, 1))
                     ' Defrost flag, the third character.
-                    If liquid = 1 Then
+                    If StateFlag = 1 Then
                         TbDefRA(iroom).BackColor = DarkYellow
                     Else
                         TbDefRA(iroom).BackColor = Cwhite
                     End If
 
                     'SUC----------------------------------------------------------------------------------
-                    liquid = Convert.ToDouble(Mid(datain.Text, (ChanNumber - 1) * 4 + 1423, 1))
+                    StateFlag = Convert.ToDouble(Mid(datain.Text, (ChanNumber - 1) * 4 + 1423, 1))
                     ' Suction flag, the fourth character.
-                    If liquid = 1 Then
+                    If StateFlag = 1 Then
                         TbSucRA(iroom).BackColor = ColourDaily1
                     Else
                         TbSucRA(iroom).BackColor = Cwhite
