@@ -335,7 +335,7 @@ Partial Public Class FrmStatusRA
         Dim temp As Double
         Dim StateFlag As Double
         Dim Digital As Double
-        Dim Select15 As Double
+        Dim ProbeReading As Double
         Dim ZS As Integer
         Dim SZ As Integer
         Dim DSZ As Integer
@@ -555,11 +555,11 @@ Partial Public Class FrmStatusRA
             ' Five 7-character fields in tenths, from 1385 to 1419. These are the same positions
             ' as channel blocks 196 to 200.
             For i = 0 To 4
-                Select15 = Convert.ToDouble(Mid(datain.Text, 1385 + (i * 7), 6))
-                Select Case Select15
+                ProbeReading = Convert.ToDouble(Mid(datain.Text, 1385 + (i * 7), 6))
+                Select Case ProbeReading
                     Case -1000 : tmp(i).Text = "N-C"
                     Case -1001 : tmp(i).Text = "O-R"
-                    Case Else : tmp(i).Text = Format((Select15 / 10), "#0.0")
+                    Case Else : tmp(i).Text = Format((ProbeReading / 10), "#0.0")
                 End Select
             Next
         Else
