@@ -42,10 +42,8 @@ Partial Public Class FRMConnect
         End Try
     End Sub
     Private Sub CheckAutoConnectA_CheckedChanged(sender As Object, e As EventArgs) Handles CheckAutoConnectA.CheckedChanged
-        Dim chk As Integer
         ' CheckState is stored as 0 (unchecked), 1 (checked) or 2 (indeterminate).
-        chk = CInt(CheckAutoConnectA.CheckState)
-        DsGenInfoA.Tables("GenInfo").Rows(0).Item(7) = chk
+        DsGenInfoA.Tables("GenInfo").Rows(0).Item(7) = CInt(CheckAutoConnectA.CheckState)
         DaGenInfoA.Update(DsGenInfoA, "GenInfo")
     End Sub
 
@@ -138,7 +136,7 @@ Partial Public Class FRMConnect
                 Me.DisConnectTempScanA.PerformClick()
             Else
                 FRMmdi.TextInA.Text = String.Empty ''clear the raw data box
-                SerialPortTxA = "ZZZZZZZZZZZZZZZZZZZZZZZZZZZZZZCONNECTK" & Chr(4)
+                SerialPortTxA = "ZZZZZZZZZZZZZZZZZZZZZZZZZZZZZZCONNECTK" & ee
                 SPA.Write(SerialPortTxA, 0, SerialPortTxA.Length) ''send trigger signal
                 SerialConnectTOutA = SerialConnectTOutA + 1
                 ' Only the first tick uses the interval set elsewhere. Every retry after it waits
@@ -196,7 +194,9 @@ Partial Public Class FRMConnect
             FRMmdi.TextInA.Text += Chr(i)
             FRMmdi.SearchTextA()
         Catch ex As Exception
+            TimerConnectTimeOutA.Enabled = False
             SPA.Close()
+            TempScanConA = False
             ConnectTempScanA.Image = My.Resources.computer_network_red
             DisConnectTempScanA.Image = My.Resources.computer_network_red
             Me.GroupControl80.Enabled = True

@@ -17,7 +17,7 @@ Partial Public Class FRMsetp
     Inherits DevExpress.XtraEditors.XtraForm
 
 
-    Private Sub Form1_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+    Private Sub FRMsetp_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
 
     End Sub
 
@@ -67,6 +67,7 @@ Partial Public Class FRMsetp
         TextEditA0011.BringToFront()
         TextEditA0012.BringToFront()
         TextEditA0013.BringToFront()
+        TextEditA0014.BringToFront()
         TextEditA0015.BringToFront()
         TextEditA0016.BringToFront()
         TextEditA0017.BringToFront()

@@ -12,7 +12,7 @@ Imports DevExpress.XtraPrintingLinks
 Partial Public Class FRMmdi
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
-    Sub Bar_item_setA(ByVal a1 As Integer)
+    Sub Bar_item_setA(ByVal ItemNumber As Integer)
         Try
             ' The builder attaches to DaGenInfoA, so the Update calls below can generate their
             ' commands from the adapter's select command. It has to exist before any of those
@@ -26,7 +26,7 @@ Partial Public Class FRMmdi
                 CancelLoadShedPressed = False
             End If
 
-            Select Case a1
+            Select Case ItemNumber
 
                 Case 1
                     Me.FRMsetp.GridView1.OptionsBehavior.EditorShowMode = DevExpress.Utils.EditorShowMode.Default
@@ -261,7 +261,7 @@ Partial Public Class FRMmdi
                     FRMHistory.ShowHideGraph()
                 Case 18
                     If Not BarButtonItemA17.Checked Then
-                        XtraMessageBox.Show("You cannot display the chart Ribbon when the chart is not displayed." & Chr(13) & Chr(10) & "Click the ""Show/Hide"" chart to display trhe Chart first.", "Not Allowed", MessageBoxButtons.OK)
+                        XtraMessageBox.Show("You cannot display the chart Ribbon when the chart is not displayed." & vbCrLf & "Click the ""Show/Hide"" chart to display trhe Chart first.", "Not Allowed", MessageBoxButtons.OK)
                         BarButtonItemA18.Checked = True
                         ' Leaving here also skips the speed readout update at the end of the
                         ' method.
@@ -364,7 +364,7 @@ Partial Public Class FRMmdi
                 Case 58
 
                     If Not BarButtonItemA057.Checked Then
-                        XtraMessageBox.Show("You cannot display the chart Ribbon when the chart is not displayed." & Chr(13) & Chr(10) & "Click the ""Show/Hide"" chart to display the Chart first.", "Not Allowed", MessageBoxButtons.OK)
+                        XtraMessageBox.Show("You cannot display the chart Ribbon when the chart is not displayed." & vbCrLf & "Click the ""Show/Hide"" chart to display the Chart first.", "Not Allowed", MessageBoxButtons.OK)
                         BarButtonItemA058.Checked = True
 
                         Exit Sub
@@ -425,7 +425,7 @@ Partial Public Class FRMmdi
                 Case 85, 86, 87
                     ' Codes 85 to 87 pass the button number itself to LPTSelect, so these three
                     ' numbers carry meaning and must not be renumbered.
-                    FRMHistory.LPTSelect(a1)
+                    FRMHistory.LPTSelect(ItemNumber)
 
 
                 Case 88
@@ -671,7 +671,7 @@ Partial Public Class FRMmdi
         Catch ex As Exception
             ' Every failure in the dispatcher ends here. The message names the method, and no flag
             ' set earlier in the case is reset.
-            XtraMessageBox.Show("Bar_item_setA" & Chr(13) & Chr(10) & ex.Message)
+            XtraMessageBox.Show("Bar_item_setA" & vbCrLf & ex.Message)
         End Try
     End Sub
 
@@ -707,15 +707,15 @@ Partial Public Class FRMmdi
             ' boxes on FRMsetp are recoloured here, and the others are stored for later use.
             SpinEditBackColour = TextEditColourTest.BackColor
             CheckEditBackColour = TextEditColourTest.BackColor
-            ComboBoxEditBacxkcolour = TextEditColourTest.BackColor
+            ComboBoxEditBackColour = TextEditColourTest.BackColor
             TimeEditBackcolour = TextEditColourTest.BackColor
             TextEditBackcolour = TextEditColourTest.BackColor
-            FRMsetp.ComboBoxEditA0001.BackColor = ComboBoxEditBacxkcolour
-            FRMsetp.ComboBoxEditA0002.BackColor = ComboBoxEditBacxkcolour
+            FRMsetp.ComboBoxEditA0001.BackColor = ComboBoxEditBackColour
+            FRMsetp.ComboBoxEditA0002.BackColor = ComboBoxEditBackColour
             FRMsetp.Refresh()
 
         Catch ex As Exception
-            XtraMessageBox.Show("mdi.timer3" & Chr(13) & Chr(10) & ex.Message)
+            XtraMessageBox.Show("mdi.timer3" & vbCrLf & ex.Message)
         End Try
 
 

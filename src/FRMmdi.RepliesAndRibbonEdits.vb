@@ -11,7 +11,6 @@ Partial Public Class FRMmdi
 
     Public Sub SearchTextA()
         Try
-            Dim StrB As String = ""
             StrA = TextInA.Text
 
             ' Replies are told apart by substring, tested in this order, so a reply holding two
@@ -28,9 +27,8 @@ Partial Public Class FRMmdi
                     FRMConnect.TextTempScanVersionA.Text = Mid(StrA, 1, 8)
 
                     Dim TempScanIDA As Double
-                    TempScanIDA = Convert.ToDouble((Mid(StrA, 8, 5)))
-                    If IsNumeric(TempScanIDA) Then
-                        TempScanIDA = TempScanIDA / 1
+                    If IsNumeric(Mid(StrA, 8, 5)) Then
+                        TempScanIDA = CDbl(Mid(StrA, 8, 5))
                     Else
                         XtraMessageBox.Show("The Tempscan ID number Is invalid," & vbCrLf & _
                                             "The Program will disconnect, try again.", _
@@ -106,7 +104,7 @@ Partial Public Class FRMmdi
                         ChangingChanConName = 0
 
                     ElseIf ChangingChanConName = 3 Then
-                        CtlNameCombo.BackColor = ComboBoxEditBacxkcolour
+                        CtlNameCombo.BackColor = ComboBoxEditBackColour
                         StopBackColour = False
                         FRMsetp.StopBackColourTimer.Enabled = False
                         ChangingChanConName = 0
@@ -413,32 +411,32 @@ Partial Public Class FRMmdi
         ' The new value is stored on the item before the pair is read. The first argument always
         ' comes from A077 and the second from A076, whichever of the two closed.
         BarButtonItemA076.EditValue = e.Value
-        Dim NewVal2 As Decimal = BarButtonItemA077.EditValue
-        Dim NewVal As Decimal = Convert.ToInt32(e.Value)
-        FRMHistory.UpdateAboveBelow(NewVal2, NewVal)
+        Dim Below As Decimal = BarButtonItemA077.EditValue
+        Dim Above As Decimal = Convert.ToInt32(e.Value)
+        FRMHistory.UpdateAboveBelow(Below, Above)
     End Sub
 
     Private Sub BarButtonItemA077Edit_CloseUp(sender As Object, e As DevExpress.XtraEditors.Controls.CloseUpEventArgs) Handles BarButtonItemA077Edit.CloseUp
         BarButtonItemA077.EditValue = e.Value
-        Dim NewVal2 As Decimal = Convert.ToInt32(e.Value)
-        Dim NewVal As Decimal = BarButtonItemA076.EditValue
-        FRMHistory.UpdateAboveBelow(NewVal2, NewVal)
+        Dim Below As Decimal = Convert.ToInt32(e.Value)
+        Dim Above As Decimal = BarButtonItemA076.EditValue
+        FRMHistory.UpdateAboveBelow(Below, Above)
     End Sub
 
     Private Sub BarButtonItemA072Edit_CloseUp(sender As Object, e As DevExpress.XtraEditors.Controls.CloseUpEventArgs) Handles BarButtonItemA072Edit.CloseUp
         ' Same order for power: the first argument always comes from A073 and the second from
         ' A072.
         BarButtonItemA072.EditValue = e.Value
-        Dim NewVal2 As Decimal = BarButtonItemA073.EditValue
-        Dim NewVal As Decimal = Convert.ToInt32(e.Value)
-        FrmPower.UpdateAboveBelow(NewVal2, NewVal)
+        Dim Below As Decimal = BarButtonItemA073.EditValue
+        Dim Above As Decimal = Convert.ToInt32(e.Value)
+        FrmPower.UpdateAboveBelow(Below, Above)
     End Sub
 
     Private Sub BarButtonItemA073Edit_CloseUp(sender As Object, e As DevExpress.XtraEditors.Controls.CloseUpEventArgs) Handles BarButtonItemA073Edit.CloseUp
         BarButtonItemA073.EditValue = e.Value
-        Dim NewVal2 As Decimal = Convert.ToInt32(e.Value)
-        Dim NewVal As Decimal = Convert.ToDecimal(BarButtonItemA072.EditValue)
-        FrmPower.UpdateAboveBelow(NewVal2, NewVal)
+        Dim Below As Decimal = Convert.ToInt32(e.Value)
+        Dim Above As Decimal = Convert.ToDecimal(BarButtonItemA072.EditValue)
+        FrmPower.UpdateAboveBelow(Below, Above)
     End Sub
 
     Private Sub StatusTimerA_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatusTimerA.Tick
@@ -527,7 +525,7 @@ Partial Public Class FRMmdi
         End Try
     End Sub
 
-    Private Sub paragraphRibbonPageGroup1_CaptionButtonClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.Ribbon.RibbonPageGroupEventArgs) Handles settings1.CaptionButtonClick
+    Private Sub settings1_CaptionButtonClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.Ribbon.RibbonPageGroupEventArgs) Handles settings1.CaptionButtonClick
         PopupMenu4.ShowPopup(MousePosition)
     End Sub
 

@@ -22,7 +22,7 @@ Partial Public Class FRMHistory
 
     Private Sub GridColourSet(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs) Handles GridView1.RowCellStyle
         Try
-            Dim ColumnCounter As Integer = 0
+            Dim RowCounter As Integer = 0
             Dim i, j, k As Integer
             i = 0
             Dim fore_color As Drawing.Color = Color.Red
@@ -48,12 +48,12 @@ Partial Public Class FRMHistory
                     For i = 0 To 15
                         If GridColAp(i) <> 0 Then j = j + 1
                     Next
-                    For ColumnCounter = 0 To GridView1.RowCount - 1
+                    For RowCounter = 0 To GridView1.RowCount - 1
                         ' Cells holding NotLogged are never coloured, whatever the limits are.
-                        If dt.Rows(GridView1.GetDataSourceRowIndex(ColumnCounter)).Item(GridColAl) <> NotLogged Then
+                        If dt.Rows(GridView1.GetDataSourceRowIndex(RowCounter)).Item(GridColAl) <> NotLogged Then
                             ' A value above the A076 limit gets the high colour in italic.
-                            If dt.Rows(GridView1.GetDataSourceRowIndex(ColumnCounter)).Item(GridColAl) > FRMmdi.BarButtonItemA076.EditValue Then
-                                If e.Column.AbsoluteIndex = 3 + k + j AndAlso e.RowHandle = ColumnCounter Then
+                            If dt.Rows(GridView1.GetDataSourceRowIndex(RowCounter)).Item(GridColAl) > FRMmdi.BarButtonItemA076.EditValue Then
+                                If e.Column.AbsoluteIndex = 3 + k + j AndAlso e.RowHandle = RowCounter Then
                                     e.Appearance.ForeColor = fore_color
                                     e.Appearance.FontStyleDelta = FontStyle.Italic
                                 End If
@@ -61,8 +61,8 @@ Partial Public Class FRMHistory
                             ' A value below the A077 limit gets the low colour. If the cell
                             ' already carries the high colour, it is underlined instead, marking
                             ' that both limits were crossed.
-                            If dt.Rows(GridView1.GetDataSourceRowIndex(ColumnCounter)).Item(GridColAl) < FRMmdi.BarButtonItemA077.EditValue Then
-                                If e.Column.AbsoluteIndex = 3 + k + j AndAlso e.RowHandle = ColumnCounter Then
+                            If dt.Rows(GridView1.GetDataSourceRowIndex(RowCounter)).Item(GridColAl) < FRMmdi.BarButtonItemA077.EditValue Then
+                                If e.Column.AbsoluteIndex = 3 + k + j AndAlso e.RowHandle = RowCounter Then
                                     If e.Appearance.ForeColor = fore_color Then
                                         e.Appearance.FontStyleDelta = FontStyle.Italic Or FontStyle.Underline
                                     Else
@@ -81,19 +81,19 @@ Partial Public Class FRMHistory
                     Next
                     For i = 0 To 15
                         If GridColAp(i) <> 0 Then
-                            For ColumnCounter = 0 To GridView1.RowCount - 1
-                                If dt.Rows(GridView1.GetDataSourceRowIndex(ColumnCounter)).Item(GridColAp(i)) <> NotLogged Then
-                                    If dt.Rows(GridView1.GetDataSourceRowIndex(ColumnCounter)).Item(GridColAp(i)) > FRMmdi.BarButtonItemA076.EditValue Then
+                            For RowCounter = 0 To GridView1.RowCount - 1
+                                If dt.Rows(GridView1.GetDataSourceRowIndex(RowCounter)).Item(GridColAp(i)) <> NotLogged Then
+                                    If dt.Rows(GridView1.GetDataSourceRowIndex(RowCounter)).Item(GridColAp(i)) > FRMmdi.BarButtonItemA076.EditValue Then
                                         ' The P column position uses the slot number i, not a
                                         ' count of enabled P slots. P slot 2 with k = 10 maps to
                                         ' column 15.
-                                        If e.Column.AbsoluteIndex = i + 3 + k AndAlso e.RowHandle = ColumnCounter Then
+                                        If e.Column.AbsoluteIndex = i + 3 + k AndAlso e.RowHandle = RowCounter Then
                                             e.Appearance.ForeColor = fore_color
                                             e.Appearance.FontStyleDelta = FontStyle.Italic
                                         End If
                                     End If
-                                    If dt.Rows(GridView1.GetDataSourceRowIndex(ColumnCounter)).Item(GridColAp(i)) < FRMmdi.BarButtonItemA077.EditValue Then
-                                        If e.Column.AbsoluteIndex = i + 3 + k AndAlso e.RowHandle = ColumnCounter Then
+                                    If dt.Rows(GridView1.GetDataSourceRowIndex(RowCounter)).Item(GridColAp(i)) < FRMmdi.BarButtonItemA077.EditValue Then
+                                        If e.Column.AbsoluteIndex = i + 3 + k AndAlso e.RowHandle = RowCounter Then
                                             If e.Appearance.ForeColor = fore_color Then
                                                 e.Appearance.FontStyleDelta = FontStyle.Italic Or FontStyle.Underline
                                             Else
@@ -109,18 +109,18 @@ Partial Public Class FRMHistory
                 Case 2  'T channels
                     For i = 0 To 55
                         If GridColAt(i) <> 0 Then
-                            For ColumnCounter = 0 To GridView1.RowCount - 1
-                                If dt.Rows(GridView1.GetDataSourceRowIndex(ColumnCounter)).Item(GridColAt(i)) <> NotLogged Then
-                                    If dt.Rows(GridView1.GetDataSourceRowIndex(ColumnCounter)).Item(GridColAt(i)) > FRMmdi.BarButtonItemA076.EditValue Then
+                            For RowCounter = 0 To GridView1.RowCount - 1
+                                If dt.Rows(GridView1.GetDataSourceRowIndex(RowCounter)).Item(GridColAt(i)) <> NotLogged Then
+                                    If dt.Rows(GridView1.GetDataSourceRowIndex(RowCounter)).Item(GridColAt(i)) > FRMmdi.BarButtonItemA076.EditValue Then
                                         ' The T column position is simply slot i + 3, so T slot 0
                                         ' is column 3.
-                                        If e.Column.AbsoluteIndex = (i + 3) AndAlso e.RowHandle = ColumnCounter Then
+                                        If e.Column.AbsoluteIndex = (i + 3) AndAlso e.RowHandle = RowCounter Then
                                             e.Appearance.ForeColor = fore_color
                                             e.Appearance.FontStyleDelta = FontStyle.Italic
                                         End If
                                     End If
-                                    If dt.Rows(GridView1.GetDataSourceRowIndex(ColumnCounter)).Item(GridColAt(i)) < FRMmdi.BarButtonItemA077.EditValue Then
-                                        If e.Column.AbsoluteIndex = (i + 3) AndAlso e.RowHandle = ColumnCounter Then
+                                    If dt.Rows(GridView1.GetDataSourceRowIndex(RowCounter)).Item(GridColAt(i)) < FRMmdi.BarButtonItemA077.EditValue Then
+                                        If e.Column.AbsoluteIndex = (i + 3) AndAlso e.RowHandle = RowCounter Then
                                             If e.Appearance.ForeColor = fore_color Then
                                                 e.Appearance.FontStyleDelta = FontStyle.Italic Or FontStyle.Underline
                                             Else
@@ -140,13 +140,13 @@ Partial Public Class FRMHistory
         End Try
     End Sub
 
-    Public Sub LPTSelect(ByVal a1 As Integer)
+    Public Sub LPTSelect(ByVal buttonNumber As Integer)
         Try
 
 
             ' Button ids 85/86/87 select the A/P/T view (0/1/2) and act as a radio group. Any
             ' other id leaves the selection unchanged, but the chart is still redrawn.
-            Select Case a1
+            Select Case buttonNumber
                 Case 85
                     FRMmdi.BarButtonItemA085.Checked = True
                     FRMmdi.BarButtonItemA086.Checked = False
@@ -169,13 +169,13 @@ Partial Public Class FRMHistory
         End Try
     End Sub
 
-    Public Sub GridChange(ByVal i As Integer, ByVal ii As Integer)
+    Public Sub GridChange(ByVal position As Integer, ByVal itemNumber As Integer)
         Try
-            ' An ii of 42 sets the start of the range; any other value sets the finish.
-            If ii = 42 Then
-                GridHistoryStart = i
+            ' An itemNumber of 42 sets the start of the range; any other value sets the finish.
+            If itemNumber = 42 Then
+                GridHistoryStart = position
             Else
-                GridHistoryFinish = i
+                GridHistoryFinish = position
             End If
 
             ' A44 shows how many positions are in the range. Start 5 and finish 9 gives 5, equal
@@ -228,8 +228,8 @@ Partial Public Class FRMHistory
                 Uploading = 7
                 ' ShowDialog is modal, so the lines after it run only once the load dialog has
                 ' closed.
-                FRMload.ShowDialog()
                 FRMload.Text = "UpLoad"
+                FRMload.ShowDialog()
                 doing_uncounted = False
             End If
         Catch ex As Exception
@@ -270,8 +270,8 @@ Partial Public Class FRMHistory
                 Uploading = 0
                 DoingUncounted = False
                 Uploading = 7
-                FRMload.ShowDialog()
                 FRMload.Text = "UpLoad"
+                FRMload.ShowDialog()
                 doing_uncounted = False
             End If
         Catch ex As Exception
@@ -313,7 +313,7 @@ Partial Public Class FRMHistory
                     File.AppendAllText(HisFileFolder & "Current History.csv", cr_str_temp)
                 End If
 
-                FRMload.ProgressLoadA.Text = Convert.ToString(1)
+                FRMload.ProgressLoadA.Text = "1"
                 FRMload.ProgressLoadA.Refresh()
                 FRMload.LabelLoadA.Refresh()
 
@@ -341,10 +341,13 @@ Partial Public Class FRMHistory
 
             ' The hour is read from characters 12-13 of the built string. This holds only when the
             ' number from characters 7-12 converts to exactly four digits.
-            raw_date_time = raw_date_time & Mid(FRMmdi.TextInA.Text, 1, 6) & Convert.ToDouble(Mid(FRMmdi.TextInA.Text, 7, 6)) / 1 & " " & Mid(FRMmdi.TextInA.Text, 13, 5) & ":00"
-            ' Hours 12 and above are reduced by 12 and tagged PM, so 14 becomes 2 PM.
+            raw_date_time = raw_date_time & Mid(FRMmdi.TextInA.Text, 1, 6) & Convert.ToDouble(Mid(FRMmdi.TextInA.Text, 7, 6)) & " " & Mid(FRMmdi.TextInA.Text, 13, 5) & ":00"
+            ' Hours 13 and above are reduced by 12 and tagged PM, so 14 becomes 2 PM; hour 12 stays
+            ' 12 PM and hour 0 becomes 12 AM.
             If Convert.ToDouble(Mid(raw_date_time, 12, 2)) >= 12 Then
-                raw_date_time = Mid(raw_date_time, 1, 11) & Convert.ToDouble(Mid(raw_date_time, 12, 2)) - 12 & Mid(raw_date_time, 14, 6) & " PM,"
+                raw_date_time = Mid(raw_date_time, 1, 11) & (Convert.ToDouble(Mid(raw_date_time, 12, 2)) + 11) Mod 12 + 1 & Mid(raw_date_time, 14, 6) & " PM,"
+            ElseIf Convert.ToDouble(Mid(raw_date_time, 12, 2)) = 0 Then
+                raw_date_time = Mid(raw_date_time, 1, 11) & "12" & Mid(raw_date_time, 14, 6) & " AM,"
             Else
                 raw_date_time = raw_date_time & " AM,"
             End If
@@ -359,7 +362,7 @@ Partial Public Class FRMHistory
             While (ByteIn <= 224)
                 ' A channel whose flag is not 1 consumes no reading characters and is written as
                 ' -1000.
-                iten = Convert.ToInt32(Mid(str_temp, Convert.ToInt32(ByteIn), 1))
+                iten = Convert.ToInt32(Mid(str_temp, ByteIn, 1))
                 If iten = 1 Then
                     Fvalue = Decimal.Divide(Convert.ToDecimal(Mid(inp_str, Y_pos, 6)), 1)
                     ' Assigning the Decimal to an Integer rounds it, so the code check below
@@ -415,7 +418,7 @@ Partial Public Class FRMHistory
             ' readings. With 300 characters, that is characters 290-295. A value above 32767 fails
             ' Convert.ToInt16 and ends in the error box.
             ByteIn = Len(inp_str) - 10
-            log_count = Convert.ToInt16(Convert.ToDouble(Mid(inp_str, ByteIn, 6)) / 1)
+            log_count = Convert.ToInt16(Convert.ToDouble(Mid(inp_str, ByteIn, 6)))
             FRMmdi.TextInA.Text = ""
 
             ' A zero sends ee alone and restarts the 5-second timer to wait for the next record.

@@ -31,9 +31,6 @@ Partial Public Class FRMsetp
 
         Dim SpinRow As Decimal
 
-        Dim bla As String
-        bla = "0"
-
         Try
 
             If StopBackColour Then Exit Sub
@@ -58,7 +55,7 @@ Partial Public Class FRMsetp
                 Exit Sub
             End If
 
-            If e.KeyChar = Chr(13) Then
+            If e.KeyChar = ControlChars.Cr Then
 
                 ' Rows 85-89 run CompOrder and rows 120-124 run CondOrder before the value is
                 ' saved, the same order as on Leave.
@@ -77,14 +74,11 @@ Partial Public Class FRMsetp
             End If
 
         Catch ex As Exception
-            DevExpress.XtraEditors.XtraMessageBox.Show("SpinEditA0002_KeyPress" & Chr(13) & Chr(10) & ex.Message)
+            DevExpress.XtraEditors.XtraMessageBox.Show("SpinEditA0002_KeyPress" & vbCrLf & ex.Message)
         End Try
     End Sub
 
     Public Sub SpinEditA_MouseEnter(sender As Object, e As EventArgs) Handles SpinEditA0021.MouseEnter, SpinEditA0020.MouseEnter, SpinEditA0019.MouseEnter, SpinEditA0018.MouseEnter, SpinEditA0017.MouseEnter, SpinEditA0016.MouseEnter, SpinEditA0015.MouseEnter, SpinEditA0014.MouseEnter, SpinEditA0013.MouseEnter, SpinEditA0012.MouseEnter, SpinEditA0011.MouseEnter, SpinEditA0010.MouseEnter, SpinEditA0009.MouseEnter, SpinEditA0008.MouseEnter, SpinEditA0007.MouseEnter, SpinEditA0006.MouseEnter, SpinEditA0005.MouseEnter, SpinEditA0004.MouseEnter, SpinEditA0003.MouseEnter, SpinEditA0002.MouseEnter, SpinEditA0001.MouseEnter, SpinEditA0141.MouseEnter, SpinEditA0140.MouseEnter, SpinEditA0139.MouseEnter, SpinEditA0138.MouseEnter, SpinEditA0137.MouseEnter, SpinEditA0136.MouseEnter, SpinEditA0033.MouseEnter, SpinEditA0032.MouseEnter, SpinEditA0031.MouseEnter, SpinEditA0030.MouseEnter, SpinEditA0029.MouseEnter, SpinEditA0028.MouseEnter, SpinEditA0036.MouseEnter, SpinEditA0035.MouseEnter, SpinEditA0034.MouseEnter, SpinEditA0039.MouseEnter, SpinEditA0038.MouseEnter, SpinEditA0037.MouseEnter, SpinEditA0042.MouseEnter, SpinEditA0041.MouseEnter, SpinEditA0040.MouseEnter, SpinEditA0045.MouseEnter, SpinEditA0044.MouseEnter, SpinEditA0043.MouseEnter, SpinEditA0048.MouseEnter, SpinEditA0047.MouseEnter, SpinEditA0046.MouseEnter, SpinEditA0027.MouseEnter, SpinEditA0049.MouseEnter, SpinEditA0026.MouseEnter, SpinEditA0025.MouseEnter, SpinEditA0024.MouseEnter, SpinEditA0023.MouseEnter, SpinEditA0022.MouseEnter, SpinEditA0134.MouseEnter, SpinEditA0135.MouseEnter, SpinEditA0050.MouseEnter, SpinEditA0055.MouseEnter, SpinEditA0065.MouseEnter, SpinEditA0080.MouseEnter, SpinEditA0060.MouseEnter, SpinEditA0070.MouseEnter, SpinEditA0075.MouseEnter, SpinEditA0095.MouseEnter, SpinEditA0090.MouseEnter, SpinEditA0085.MouseEnter, SpinEditA0056.MouseEnter, SpinEditA0066.MouseEnter, SpinEditA0081.MouseEnter, SpinEditA0061.MouseEnter, SpinEditA0071.MouseEnter, SpinEditA0076.MouseEnter, SpinEditA0051.MouseEnter, SpinEditA0096.MouseEnter, SpinEditA0091.MouseEnter, SpinEditA0086.MouseEnter, SpinEditA0057.MouseEnter, SpinEditA0067.MouseEnter, SpinEditA0082.MouseEnter, SpinEditA0062.MouseEnter, SpinEditA0072.MouseEnter, SpinEditA0077.MouseEnter, SpinEditA0052.MouseEnter, SpinEditA0097.MouseEnter, SpinEditA0092.MouseEnter, SpinEditA0087.MouseEnter, SpinEditA0058.MouseEnter, SpinEditA0068.MouseEnter, SpinEditA0083.MouseEnter, SpinEditA0063.MouseEnter, SpinEditA0073.MouseEnter, SpinEditA0078.MouseEnter, SpinEditA0053.MouseEnter, SpinEditA0098.MouseEnter, SpinEditA0093.MouseEnter, SpinEditA0088.MouseEnter, SpinEditA0059.MouseEnter, SpinEditA0069.MouseEnter, SpinEditA0084.MouseEnter, SpinEditA0064.MouseEnter, SpinEditA0074.MouseEnter, SpinEditA0079.MouseEnter, SpinEditA0054.MouseEnter, SpinEditA0099.MouseEnter, SpinEditA0094.MouseEnter, SpinEditA0089.MouseEnter, SpinEditA0120.MouseEnter, SpinEditA0125.MouseEnter, SpinEditA0105.MouseEnter, SpinEditA0100.MouseEnter, SpinEditA0115.MouseEnter, SpinEditA0110.MouseEnter, SpinEditA0121.MouseEnter, SpinEditA0126.MouseEnter, SpinEditA0106.MouseEnter, SpinEditA0101.MouseEnter, SpinEditA0116.MouseEnter, SpinEditA0111.MouseEnter, SpinEditA0122.MouseEnter, SpinEditA0127.MouseEnter, SpinEditA0107.MouseEnter, SpinEditA0102.MouseEnter, SpinEditA0117.MouseEnter, SpinEditA0112.MouseEnter, SpinEditA0123.MouseEnter, SpinEditA0128.MouseEnter, SpinEditA0108.MouseEnter, SpinEditA0103.MouseEnter, SpinEditA0118.MouseEnter, SpinEditA0113.MouseEnter, SpinEditA0124.MouseEnter, SpinEditA0129.MouseEnter, SpinEditA0109.MouseEnter, SpinEditA0104.MouseEnter, SpinEditA0119.MouseEnter, SpinEditA0114.MouseEnter, SpinEditA0133.MouseEnter, SpinEditA0131.MouseEnter, SpinEditA0132.MouseEnter, SpinEditA0130.MouseEnter
-
-        Dim bla As String
-        bla = "0"
 
         CtlNameSpinMouseEnter = sender
         Try
@@ -93,7 +87,7 @@ Partial Public Class FRMsetp
             ' the box being edited.
             CtlNameSpinMouseEnter.Focus()
         Catch ex As Exception
-            DevExpress.XtraEditors.XtraMessageBox.Show("SpinEditA_MouseEnter" & Chr(13) & Chr(10) & ex.Message)
+            DevExpress.XtraEditors.XtraMessageBox.Show("SpinEditA_MouseEnter" & vbCrLf & ex.Message)
         End Try
 
     End Sub
@@ -112,9 +106,6 @@ Partial Public Class FRMsetp
     Private Sub Control_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles SpinEditA0021.Leave, SpinEditA0020.Leave, SpinEditA0019.Leave, SpinEditA0018.Leave, SpinEditA0017.Leave, SpinEditA0016.Leave, SpinEditA0015.Leave, SpinEditA0014.Leave, SpinEditA0013.Leave, SpinEditA0012.Leave, SpinEditA0011.Leave, SpinEditA0010.Leave, SpinEditA0009.Leave, SpinEditA0008.Leave, SpinEditA0007.Leave, SpinEditA0006.Leave, SpinEditA0005.Leave, SpinEditA0004.Leave, SpinEditA0003.Leave, SpinEditA0002.Leave, SpinEditA0001.Leave, SpinEditA0141.Leave, SpinEditA0140.Leave, SpinEditA0139.Leave, SpinEditA0138.Leave, SpinEditA0137.Leave, SpinEditA0136.Leave, SpinEditA0033.Leave, SpinEditA0032.Leave, SpinEditA0031.Leave, SpinEditA0030.Leave, SpinEditA0029.Leave, SpinEditA0028.Leave, SpinEditA0036.Leave, SpinEditA0035.Leave, SpinEditA0034.Leave, SpinEditA0039.Leave, SpinEditA0038.Leave, SpinEditA0037.Leave, SpinEditA0042.Leave, SpinEditA0041.Leave, SpinEditA0040.Leave, SpinEditA0045.Leave, SpinEditA0044.Leave, SpinEditA0043.Leave, SpinEditA0048.Leave, SpinEditA0047.Leave, SpinEditA0046.Leave, SpinEditA0027.Leave, SpinEditA0049.Leave, SpinEditA0026.Leave, SpinEditA0025.Leave, SpinEditA0024.Leave, SpinEditA0023.Leave, SpinEditA0022.Leave, SpinEditA0134.Leave, SpinEditA0135.Leave, SpinEditA0050.Leave, SpinEditA0055.Leave, SpinEditA0065.Leave, SpinEditA0080.Leave, SpinEditA0060.Leave, SpinEditA0070.Leave, SpinEditA0075.Leave, SpinEditA0095.Leave, SpinEditA0090.Leave, SpinEditA0085.Leave, SpinEditA0056.Leave, SpinEditA0066.Leave, SpinEditA0081.Leave, SpinEditA0061.Leave, SpinEditA0071.Leave, SpinEditA0076.Leave, SpinEditA0051.Leave, SpinEditA0096.Leave, SpinEditA0091.Leave, SpinEditA0086.Leave, SpinEditA0057.Leave, SpinEditA0067.Leave, SpinEditA0082.Leave, SpinEditA0062.Leave, SpinEditA0072.Leave, SpinEditA0077.Leave, SpinEditA0052.Leave, SpinEditA0097.Leave, SpinEditA0092.Leave, SpinEditA0087.Leave, SpinEditA0058.Leave, SpinEditA0068.Leave, SpinEditA0083.Leave, SpinEditA0063.Leave, SpinEditA0073.Leave, SpinEditA0078.Leave, SpinEditA0053.Leave, SpinEditA0098.Leave, SpinEditA0093.Leave, SpinEditA0088.Leave, SpinEditA0059.Leave, SpinEditA0069.Leave, SpinEditA0084.Leave, SpinEditA0064.Leave, SpinEditA0074.Leave, SpinEditA0079.Leave, SpinEditA0054.Leave, SpinEditA0099.Leave, SpinEditA0094.Leave, SpinEditA0089.Leave, SpinEditA0120.Leave, SpinEditA0125.Leave, SpinEditA0105.Leave, SpinEditA0100.Leave, SpinEditA0115.Leave, SpinEditA0110.Leave, SpinEditA0121.Leave, SpinEditA0126.Leave, SpinEditA0106.Leave, SpinEditA0101.Leave, SpinEditA0116.Leave, SpinEditA0111.Leave, SpinEditA0122.Leave, SpinEditA0127.Leave, SpinEditA0107.Leave, SpinEditA0102.Leave, SpinEditA0117.Leave, SpinEditA0112.Leave, SpinEditA0123.Leave, SpinEditA0128.Leave, SpinEditA0108.Leave, SpinEditA0103.Leave, SpinEditA0118.Leave, SpinEditA0113.Leave, SpinEditA0124.Leave, SpinEditA0129.Leave, SpinEditA0109.Leave, SpinEditA0104.Leave, SpinEditA0119.Leave, SpinEditA0114.Leave, SpinEditA0133.Leave, SpinEditA0131.Leave, SpinEditA0132.Leave, SpinEditA0130.Leave
 
         Dim SpinRow As Decimal
-
-        Dim bla As String
-        bla = "0"
 
         Try
 
@@ -145,7 +136,7 @@ Partial Public Class FRMsetp
             SpinEditUpdate(SpinRow, CtlNameSpinLeave)
 
         Catch ex As Exception
-            DevExpress.XtraEditors.XtraMessageBox.Show("SpinEditA_Leave" & Chr(13) & Chr(10) & ex.Message)
+            DevExpress.XtraEditors.XtraMessageBox.Show("SpinEditA_Leave" & vbCrLf & ex.Message)
         End Try
     End Sub
 
@@ -267,7 +258,7 @@ Partial Public Class FRMsetp
 
             sent_to_tempscan = t1 & "," & ChanGroup & "," & t2 & "," & t3 & "," & NewValue & "," & t5 & ",sret"
 
-            SPA.Write(CType(SerialPortTxA, Char()), 0, SerialPortTxA.Length)
+            SPA.Write(SerialPortTxA, 0, SerialPortTxA.Length)
 
             ' Only reached when connected. These rows affect bank counts, so the counts are redone
             ' after the send.
@@ -282,7 +273,7 @@ Partial Public Class FRMsetp
         Catch ex As Exception
             ' The exception is shown and swallowed. Steps already done stay done, so the database
             ' can hold a value the device never received.
-            DevExpress.XtraEditors.XtraMessageBox.Show("SpinEditUpdate" & Chr(13) & Chr(10) & ex.Message)
+            DevExpress.XtraEditors.XtraMessageBox.Show("SpinEditUpdate" & vbCrLf & ex.Message)
         End Try
     End Sub
 
@@ -291,7 +282,7 @@ Partial Public Class FRMsetp
         Try
             sender.focus()
         Catch ex As Exception
-            DevExpress.XtraEditors.XtraMessageBox.Show("TimeEditA_MouseEnter" & Chr(13) & Chr(10) & ex.Message)
+            DevExpress.XtraEditors.XtraMessageBox.Show("TimeEditA_MouseEnter" & vbCrLf & ex.Message)
         End Try
     End Sub
 
@@ -306,7 +297,7 @@ Partial Public Class FRMsetp
             TimeChanged = False
 
         Catch ex As Exception
-            DevExpress.XtraEditors.XtraMessageBox.Show("TimeEditA_Enter" & Chr(13) & Chr(10) & ex.Message)
+            DevExpress.XtraEditors.XtraMessageBox.Show("TimeEditA_Enter" & vbCrLf & ex.Message)
         End Try
     End Sub
 
@@ -334,7 +325,7 @@ Partial Public Class FRMsetp
             End If
 
         Catch ex As Exception
-            DevExpress.XtraEditors.XtraMessageBox.Show("TimeEditA_Leave" & Chr(13) & Chr(10) & ex.Message)
+            DevExpress.XtraEditors.XtraMessageBox.Show("TimeEditA_Leave" & vbCrLf & ex.Message)
         End Try
     End Sub
 
@@ -346,7 +337,7 @@ Partial Public Class FRMsetp
 
             If Not TempScanConA Then Exit Sub
 
-            If e.KeyChar = Chr(13) Then
+            If e.KeyChar = ControlChars.Cr Then
 
                 CtlNameTimeLeave = sender
 
@@ -358,7 +349,7 @@ Partial Public Class FRMsetp
                 End If
             End If
         Catch ex As Exception
-            DevExpress.XtraEditors.XtraMessageBox.Show("TimeEditA_KeyPress" & Chr(13) & Chr(10) & ex.Message)
+            DevExpress.XtraEditors.XtraMessageBox.Show("TimeEditA_KeyPress" & vbCrLf & ex.Message)
         End Try
 
     End Sub
@@ -494,7 +485,7 @@ Partial Public Class FRMsetp
             End Select
             SetUpDailyTimes()
         Catch ex As Exception
-            DevExpress.XtraEditors.XtraMessageBox.Show("TimeEditA0001_EditValueChanged" & Chr(13) & Chr(10) & ex.Message)
+            DevExpress.XtraEditors.XtraMessageBox.Show("TimeEditA0001_EditValueChanged" & vbCrLf & ex.Message)
         End Try
     End Sub
 

@@ -96,18 +96,18 @@ Partial Public Class FrmMultiRoomA
             Dim c As String
             Dim p As Integer
             Dim n As Integer
-            Dim q As Integer = 100
-            Dim Bank1 As Integer = 0
+            Dim Bank1 As Integer = 100
             Dim Bank2 As Integer = 0
             Dim Bank3 As Integer = 0
             Dim Bank4 As Integer = 0
+            Dim Bank5 As Integer = 0
 
             ' first set all banks = false then show only the Banks entered in Settings 2
-            q = Convert.ToInt16(DsSetp2A.Tables("setp").Rows(0).Item(4))
-            Bank1 = Convert.ToInt16(DsSetp2A.Tables("setp").Rows(0).Item(5))
-            Bank2 = Convert.ToInt16(DsSetp2A.Tables("setp").Rows(0).Item(6))
-            Bank3 = Convert.ToInt16(DsSetp2A.Tables("setp").Rows(0).Item(7))
-            Bank4 = Convert.ToInt16(DsSetp2A.Tables("setp").Rows(0).Item(8))
+            Bank1 = Convert.ToInt16(DsSetp2A.Tables("setp").Rows(0).Item(4))
+            Bank2 = Convert.ToInt16(DsSetp2A.Tables("setp").Rows(0).Item(5))
+            Bank3 = Convert.ToInt16(DsSetp2A.Tables("setp").Rows(0).Item(6))
+            Bank4 = Convert.ToInt16(DsSetp2A.Tables("setp").Rows(0).Item(7))
+            Bank5 = Convert.ToInt16(DsSetp2A.Tables("setp").Rows(0).Item(8))
 
             ' hide all rooms
             For i = 0 To 19
@@ -138,17 +138,17 @@ Partial Public Class FrmMultiRoomA
                     c = Convert.ToString(DsSetp1A.Tables("setp").Rows(i).Item(p)) & "         "
 
                     ' n counts displayed rooms from 1; it is not the room number. Bank sizes are
-                    ' cumulative: with q = 20 and Bank1 = 10, rooms 1 to 20 are Bank 1 and 21 to
-                    ' 30 are Bank 2. Rooms past the sum of all five sizes show No Bank.
-                    If n <= q Then
+                    ' cumulative: with Bank1 = 20 and Bank2 = 10, rooms 1 to 20 are Bank 1 and 21
+                    ' to 30 are Bank 2. Rooms past the sum of all five sizes show No Bank.
+                    If n <= Bank1 Then
                         c = c & "Bank 1"
-                    ElseIf n <= q + Bank1 Then
+                    ElseIf n <= Bank1 + Bank2 Then
                         c = c & "Bank 2"
-                    ElseIf n <= q + Bank1 + Bank2 Then
+                    ElseIf n <= Bank1 + Bank2 + Bank3 Then
                         c = c & "Bank 3"
-                    ElseIf n <= q + Bank1 + Bank2 + Bank3 Then
+                    ElseIf n <= Bank1 + Bank2 + Bank3 + Bank4 Then
                         c = c & "Bank 4"
-                    ElseIf n <= q + Bank1 + Bank2 + Bank3 + Bank4 Then
+                    ElseIf n <= Bank1 + Bank2 + Bank3 + Bank4 + Bank5 Then
                         c = c & "Bank 5"
                     Else
                         c = c & "No Bank"
@@ -225,18 +225,18 @@ Partial Public Class FrmMultiRoomA
             Next
 
             ' Show buttons 
-            fRMmdi.BarButtonItemA131.Visibility = BarItemVisibility.Always
-            fRMmdi.BarEditItem14.Visibility = BarItemVisibility.Always
-            fRMmdi.BarEditItem15.Visibility = BarItemVisibility.Always
-            fRMmdi.BarButtonItemA132.Visibility = BarItemVisibility.Always
-            fRMmdi.BarButtonItemA133.Visibility = BarItemVisibility.Always
+            FRMmdi.BarButtonItemA131.Visibility = BarItemVisibility.Always
+            FRMmdi.BarEditItem14.Visibility = BarItemVisibility.Always
+            FRMmdi.BarEditItem15.Visibility = BarItemVisibility.Always
+            FRMmdi.BarButtonItemA132.Visibility = BarItemVisibility.Always
+            FRMmdi.BarButtonItemA133.Visibility = BarItemVisibility.Always
 
-            fRMmdi.BarButtonItemA132.Enabled = False
+            FRMmdi.BarButtonItemA132.Enabled = False
 
-            fRMmdi.RepositoryItemTextEdit2.NullText = ""
-            fRMmdi.RepositoryItemTextEdit3.NullText = ""
+            FRMmdi.RepositoryItemTextEdit2.NullText = ""
+            FRMmdi.RepositoryItemTextEdit3.NullText = ""
 
-            fRMmdi.BarButtonItemA130.Enabled = False
+            FRMmdi.BarButtonItemA130.Enabled = False
 
             XtraMessageBox.Show("Select a Room/Channel number from the grid to the left." & vbCrLf _
                         & "This will be the Group Box or Room number box that will contain" & vbCrLf _
@@ -267,7 +267,7 @@ Partial Public Class FrmMultiRoomA
                     ' Step 1 picks the room. e is its zero-based row, so row 0 shows as Channel
                     ' No. 1.
                     SettingMultiRoomNumber = e
-                    fRMmdi.RepositoryItemTextEdit2.NullText = "Channel No.  " & Convert.ToString(SettingMultiRoomNumber + 1)
+                    FRMmdi.RepositoryItemTextEdit2.NullText = "Channel No.  " & Convert.ToString(SettingMultiRoomNumber + 1)
 
                     XtraMessageBox.Show("The Group Box or Room/Channel number selected is displayed above." & vbCrLf _
                                         & "Now select (by left mouse clicking the correct channel number) in the left grid" & vbCrLf _
@@ -292,15 +292,15 @@ Partial Public Class FrmMultiRoomA
                         MultiChannels(MultiChannelsCount) = e + 1
                         ' The list text is rebuilt from the array each time so it always matches.
                         ' Every number is followed by ", ".
-                        fRMmdi.RepositoryItemTextEdit3.NullText = ""
+                        FRMmdi.RepositoryItemTextEdit3.NullText = ""
                         For i = 0 To 9
-                            If MultiChannels(i) <> 0 Then fRMmdi.RepositoryItemTextEdit3.NullText &= MultiChannels(i) & ", "
+                            If MultiChannels(i) <> 0 Then FRMmdi.RepositoryItemTextEdit3.NullText &= MultiChannels(i) & ", "
                         Next
 
                         MultiChannelsCount = MultiChannelsCount + 1
                         ' A132 is enabled only while at least one channel is selected, and
                         ' DeleteLastSelection disables it again at zero.
-                        fRMmdi.BarButtonItemA132.Enabled = True
+                        FRMmdi.BarButtonItemA132.Enabled = True
 
                     End If
             End Select
@@ -320,12 +320,12 @@ Partial Public Class FrmMultiRoomA
                 ' empty.
                 MultiChannelsCount = MultiChannelsCount - 1
                 MultiChannels(MultiChannelsCount) = 0
-                If MultiChannelsCount = 0 Then fRMmdi.BarButtonItemA132.Enabled = False Else fRMmdi.BarButtonItemA132.Enabled = True
+                If MultiChannelsCount = 0 Then FRMmdi.BarButtonItemA132.Enabled = False Else FRMmdi.BarButtonItemA132.Enabled = True
 
 
-                fRMmdi.RepositoryItemTextEdit3.NullText = ""
+                FRMmdi.RepositoryItemTextEdit3.NullText = ""
                 For i = 0 To 9
-                    If MultiChannels(i) <> 0 Then fRMmdi.RepositoryItemTextEdit3.NullText &= MultiChannels(i) & ", "
+                    If MultiChannels(i) <> 0 Then FRMmdi.RepositoryItemTextEdit3.NullText &= MultiChannels(i) & ", "
                 Next
 
             End If
@@ -342,15 +342,15 @@ Partial Public Class FrmMultiRoomA
             GridView1.ActiveFilterString = "[ID] < 101"
 
             'Hide butttons
-            fRMmdi.BarEditItem14.Visibility = BarItemVisibility.Never
-            fRMmdi.BarEditItem15.Visibility = BarItemVisibility.Never
+            FRMmdi.BarEditItem14.Visibility = BarItemVisibility.Never
+            FRMmdi.BarEditItem15.Visibility = BarItemVisibility.Never
 
-            fRMmdi.BarButtonItemA131.Visibility = BarItemVisibility.Never
-            fRMmdi.BarButtonItemA132.Visibility = BarItemVisibility.Never
-            fRMmdi.BarButtonItemA133.Visibility = BarItemVisibility.Never
+            FRMmdi.BarButtonItemA131.Visibility = BarItemVisibility.Never
+            FRMmdi.BarButtonItemA132.Visibility = BarItemVisibility.Never
+            FRMmdi.BarButtonItemA133.Visibility = BarItemVisibility.Never
 
 
-            fRMmdi.BarButtonItemA130.Enabled = True
+            FRMmdi.BarButtonItemA130.Enabled = True
 
             GridSelectRA.DataSource = DBNull.Value
             GridSelectRA.DataSource = DsInfoA.Tables(0)
@@ -418,14 +418,14 @@ Partial Public Class FrmMultiRoomA
             GridView1.ActiveFilterString = "[ID] < 101"
 
             'Hide butttons
-            fRMmdi.BarEditItem14.Visibility = BarItemVisibility.Never
-            fRMmdi.BarEditItem15.Visibility = BarItemVisibility.Never
+            FRMmdi.BarEditItem14.Visibility = BarItemVisibility.Never
+            FRMmdi.BarEditItem15.Visibility = BarItemVisibility.Never
 
-            fRMmdi.BarButtonItemA131.Visibility = BarItemVisibility.Never
-            fRMmdi.BarButtonItemA132.Visibility = BarItemVisibility.Never
-            fRMmdi.BarButtonItemA133.Visibility = BarItemVisibility.Never
+            FRMmdi.BarButtonItemA131.Visibility = BarItemVisibility.Never
+            FRMmdi.BarButtonItemA132.Visibility = BarItemVisibility.Never
+            FRMmdi.BarButtonItemA133.Visibility = BarItemVisibility.Never
 
-            fRMmdi.BarButtonItemA130.Enabled = True
+            FRMmdi.BarButtonItemA130.Enabled = True
 
             GridSelectRA.DataSource = DBNull.Value
             GridSelectRA.DataSource = DsInfoA.Tables(0)
@@ -515,9 +515,9 @@ Partial Public Class FrmMultiRoomA
         Try
 
 
-            fRMmdi.BarEditItem12Edit.Appearance.BackColor = ColourDaily2
-            fRMmdi.BarEditItem12Edit.Appearance.ForeColor = BlackColor
-            fRMmdi.BarEditItem12.EditValue = "Recieving"
+            FRMmdi.BarEditItem12Edit.Appearance.BackColor = ColourDaily2
+            FRMmdi.BarEditItem12Edit.Appearance.ForeColor = BlackColor
+            FRMmdi.BarEditItem12.EditValue = "Recieving"
 
 
             Status_Stopped.Enabled = False
@@ -526,8 +526,8 @@ Partial Public Class FrmMultiRoomA
             ' gives 20000 ms. A value of 0 makes Interval throw, and the timer is left disabled.
             Status_Stopped.Interval = Convert.ToInt16(FRMConnect.StatusUpdateA.EditValue) * 4000
             Status_Stopped.Enabled = True
-            datain.Text = fRMmdi.TextInA.Text
-            fRMmdi.BarButtonItemA117.EditValue = Mid(datain.Text, 1, 19)
+            datain.Text = FRMmdi.TextInA.Text
+            FRMmdi.BarButtonItemA117.EditValue = Mid(datain.Text, 1, 19)
 
             Dim ii As Integer '' Room Channel array index 300 to 319
             Dim j As Integer
@@ -553,7 +553,6 @@ Partial Public Class FrmMultiRoomA
                             ' remaining channel for this update. Parsing follows the current
                             ' culture.
                             tempa = Convert.ToDouble(Mid(datain.Text, ReadIndex, 6)) ' 6 length
-                            tempa = tempa / 1 ' calibration factor
                             ' The codes are matched on the raw value before scaling. Any other
                             ' value is in tenths of a degree, so 235 shows as 23.5.
                             Select Case tempa
@@ -587,9 +586,9 @@ Partial Public Class FrmMultiRoomA
         ' Status_Do restarts it.
         Status_Stopped.Enabled = False
 
-        fRMmdi.BarEditItem12Edit.Appearance.BackColor = ColourDaily1
-        fRMmdi.BarEditItem12Edit.Appearance.ForeColor = BlackColor
-        fRMmdi.BarEditItem12.EditValue = "Stopped"
+        FRMmdi.BarEditItem12Edit.Appearance.BackColor = ColourDaily1
+        FRMmdi.BarEditItem12Edit.Appearance.ForeColor = BlackColor
+        FRMmdi.BarEditItem12.EditValue = "Stopped"
 
     End Sub
 End Class

@@ -67,13 +67,13 @@ Partial Public Class FRMsetp
             SpinEditA0038.Text = Convert.ToString(DsSetp1A.Tables("setp").Rows(0)(67))
             SpinEditA0039.Text = Convert.ToString(DsSetp1A.Tables("setp").Rows(0)(72))
             SpinEditA0040.Text = Convert.ToString(DsSetp1A.Tables("setp").Rows(0)(63))
-            SpinEditA0041.Text = Convert.ToString(DsSetp1A.Tables("setp").Rows(0)(67))
+            SpinEditA0041.Text = Convert.ToString(DsSetp1A.Tables("setp").Rows(0)(68))
             SpinEditA0042.Text = Convert.ToString(DsSetp1A.Tables("setp").Rows(0)(73))
             SpinEditA0043.Text = Convert.ToString(DsSetp1A.Tables("setp").Rows(0)(64))
-            SpinEditA0044.Text = Convert.ToString(DsSetp1A.Tables("setp").Rows(0)(68))
+            SpinEditA0044.Text = Convert.ToString(DsSetp1A.Tables("setp").Rows(0)(69))
             SpinEditA0045.Text = Convert.ToString(DsSetp1A.Tables("setp").Rows(0)(74))
             SpinEditA0046.Text = Convert.ToString(DsSetp1A.Tables("setp").Rows(0)(65))
-            SpinEditA0047.Text = Convert.ToString(DsSetp1A.Tables("setp").Rows(0)(69))
+            SpinEditA0047.Text = Convert.ToString(DsSetp1A.Tables("setp").Rows(0)(70))
             SpinEditA0048.Text = Convert.ToString(DsSetp2A.Tables("setp").Rows(0)(1))
             SpinEditA0049.Text = Convert.ToString(DsSetp2A.Tables("setp").Rows(0)(10))
             SpinEditA0050.Text = Convert.ToString(DsSetp2A.Tables("setp").Rows(0)(26))
@@ -167,13 +167,13 @@ Partial Public Class FRMsetp
                     SpinEditA0135.Text = Convert.ToString(DsSetp3A.Tables("setp").Rows(SetpChanSelA)(19))
                     ' Convert.ToInt16 throws on DBNull and on values outside the Int16 range.
                     ' Either failure skips the rest of the loading and goes to the message box.
-                    ComboBoxEditA0010.SelectedIndex = CInt(Convert.ToInt16(DsSetp3A.Tables("setp").Rows(SetpChanSelA)(17)))
+                    ComboBoxEditA0010.SelectedIndex = Convert.ToInt16(DsSetp3A.Tables("setp").Rows(SetpChanSelA)(17))
                 Case 3
                     SpinEditA0130.Text = Convert.ToString(DsSetp3A.Tables("setp").Rows(SetpChanSelA)(54))
                     SpinEditA0131.Text = Convert.ToString(DsSetp3A.Tables("setp").Rows(SetpChanSelA)(55))
                     SpinEditA0132.Text = Convert.ToString(DsSetp3A.Tables("setp").Rows(SetpChanSelA)(56))
                     SpinEditA0133.Text = Convert.ToString(DsSetp3A.Tables("setp").Rows(SetpChanSelA)(57))
-                    ComboBoxEditA0036.SelectedIndex = CInt(Convert.ToInt16(DsSetp3A.Tables("setp").Rows(SetpChanSelA)(21)))
+                    ComboBoxEditA0036.SelectedIndex = Convert.ToInt16(DsSetp3A.Tables("setp").Rows(SetpChanSelA)(21))
             End Select
 
             SpinEditA0136.Text = Convert.ToString(DsSetp2A.Tables("setp").Rows(0)(2))
@@ -186,42 +186,42 @@ Partial Public Class FRMsetp
 
             ' Each stored number is used directly as a position in the combo box's item list.
             ' Reordering or inserting items changes which choice a stored value selects.
-            ComboBoxEditA0001.SelectedIndex = CInt(Convert.ToInt16(DsSetp3A.Tables("setp").Rows(SetpChanSelA)(61)))
-            ComboBoxEditA0002.SelectedIndex = CInt(Convert.ToInt16(DsSetp1A.Tables("setp").Rows(SetpChanSelA)(11)))
-            ComboBoxEditA0003.SelectedIndex = CInt(Convert.ToInt16(DsSetp1A.Tables("setp").Rows(SetpChanSelA)(26)))
-            ComboBoxEditA0004.SelectedIndex = CInt(Convert.ToInt16(DsSetp1A.Tables("setp").Rows(SetpChanSelA)(27)))
-            ComboBoxEditA0005.SelectedIndex = CInt(Convert.ToInt16(DsSetp1A.Tables("setp").Rows(SetpChanSelA)(28)))
-            ComboBoxEditA0006.SelectedIndex = CInt(Convert.ToInt16(DsSetp1A.Tables("setp").Rows(SetpChanSelA)(13)))
-            ComboBoxEditA0007.SelectedIndex = CInt(Convert.ToInt16(DsSetp1A.Tables("setp").Rows(SetpChanSelA)(51)))
+            ComboBoxEditA0001.SelectedIndex = Convert.ToInt16(DsSetp3A.Tables("setp").Rows(SetpChanSelA)(61))
+            ComboBoxEditA0002.SelectedIndex = Convert.ToInt16(DsSetp1A.Tables("setp").Rows(SetpChanSelA)(11))
+            ComboBoxEditA0003.SelectedIndex = Convert.ToInt16(DsSetp1A.Tables("setp").Rows(SetpChanSelA)(26))
+            ComboBoxEditA0004.SelectedIndex = Convert.ToInt16(DsSetp1A.Tables("setp").Rows(SetpChanSelA)(27))
+            ComboBoxEditA0005.SelectedIndex = Convert.ToInt16(DsSetp1A.Tables("setp").Rows(SetpChanSelA)(28))
+            ComboBoxEditA0006.SelectedIndex = Convert.ToInt16(DsSetp1A.Tables("setp").Rows(SetpChanSelA)(13))
+            ComboBoxEditA0007.SelectedIndex = Convert.ToInt16(DsSetp1A.Tables("setp").Rows(SetpChanSelA)(51))
             ' These two combo boxes read DsSetp2A by the selected channel's row, unlike the row-0
             ' reads of DsSetp2A above.
-            ComboBoxEditA0008.SelectedIndex = CInt(Convert.ToInt16(DsSetp2A.Tables("setp").Rows(SetpChanSelA)(11)))
-            ComboBoxEditA0009.SelectedIndex = CInt(Convert.ToInt16(DsSetp2A.Tables("setp").Rows(SetpChanSelA)(16)))
-            ComboBoxEditA0011.SelectedIndex = CInt(Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(70)))
-            ComboBoxEditA0012.SelectedIndex = CInt(Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(71)))
-            ComboBoxEditA0013.SelectedIndex = CInt(Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(72)))
-            ComboBoxEditA0014.SelectedIndex = CInt(Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(73)))
-            ComboBoxEditA0015.SelectedIndex = CInt(Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(74)))
-            ComboBoxEditA0016.SelectedIndex = CInt(Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(65)))
-            ComboBoxEditA0017.SelectedIndex = CInt(Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(66)))
-            ComboBoxEditA0018.SelectedIndex = CInt(Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(67)))
-            ComboBoxEditA0019.SelectedIndex = CInt(Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(68)))
-            ComboBoxEditA0020.SelectedIndex = CInt(Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(69)))
-            ComboBoxEditA0021.SelectedIndex = CInt(Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(23)))
-            ComboBoxEditA0022.SelectedIndex = CInt(Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(28)))
-            ComboBoxEditA0023.SelectedIndex = CInt(Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(24)))
-            ComboBoxEditA0024.SelectedIndex = CInt(Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(29)))
-            ComboBoxEditA0025.SelectedIndex = CInt(Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(25)))
-            ComboBoxEditA0026.SelectedIndex = CInt(Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(30)))
-            ComboBoxEditA0027.SelectedIndex = CInt(Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(26)))
-            ComboBoxEditA0028.SelectedIndex = CInt(Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(31)))
-            ComboBoxEditA0029.SelectedIndex = CInt(Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(27)))
-            ComboBoxEditA0030.SelectedIndex = CInt(Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(32)))
-            ComboBoxEditA0031.SelectedIndex = CInt(Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(48)))
-            ComboBoxEditA0032.SelectedIndex = CInt(Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(49)))
-            ComboBoxEditA0033.SelectedIndex = CInt(Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(50)))
-            ComboBoxEditA0034.SelectedIndex = CInt(Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(51)))
-            ComboBoxEditA0035.SelectedIndex = CInt(Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(52)))
+            ComboBoxEditA0008.SelectedIndex = Convert.ToInt16(DsSetp2A.Tables("setp").Rows(SetpChanSelA)(11))
+            ComboBoxEditA0009.SelectedIndex = Convert.ToInt16(DsSetp2A.Tables("setp").Rows(SetpChanSelA)(16))
+            ComboBoxEditA0011.SelectedIndex = Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(70))
+            ComboBoxEditA0012.SelectedIndex = Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(71))
+            ComboBoxEditA0013.SelectedIndex = Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(72))
+            ComboBoxEditA0014.SelectedIndex = Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(73))
+            ComboBoxEditA0015.SelectedIndex = Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(74))
+            ComboBoxEditA0016.SelectedIndex = Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(65))
+            ComboBoxEditA0017.SelectedIndex = Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(66))
+            ComboBoxEditA0018.SelectedIndex = Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(67))
+            ComboBoxEditA0019.SelectedIndex = Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(68))
+            ComboBoxEditA0020.SelectedIndex = Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(69))
+            ComboBoxEditA0021.SelectedIndex = Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(23))
+            ComboBoxEditA0022.SelectedIndex = Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(28))
+            ComboBoxEditA0023.SelectedIndex = Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(24))
+            ComboBoxEditA0024.SelectedIndex = Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(29))
+            ComboBoxEditA0025.SelectedIndex = Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(25))
+            ComboBoxEditA0026.SelectedIndex = Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(30))
+            ComboBoxEditA0027.SelectedIndex = Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(26))
+            ComboBoxEditA0028.SelectedIndex = Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(31))
+            ComboBoxEditA0029.SelectedIndex = Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(27))
+            ComboBoxEditA0030.SelectedIndex = Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(32))
+            ComboBoxEditA0031.SelectedIndex = Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(48))
+            ComboBoxEditA0032.SelectedIndex = Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(49))
+            ComboBoxEditA0033.SelectedIndex = Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(50))
+            ComboBoxEditA0034.SelectedIndex = Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(51))
+            ComboBoxEditA0035.SelectedIndex = Convert.ToInt16(DsSetp3A.Tables("setp").Rows(0)(52))
 
             ' Convert.ToDateTime throws on DBNull, so every time column must hold a value or the
             ' loading stops at this point.
@@ -383,6 +383,7 @@ Partial Public Class FRMsetp
             GridView1.OptionsView.ShowFilterPanelMode = DevExpress.XtraGrid.Views.Base.ShowFilterPanelMode.Never
 
         Catch ex As Exception
+            DoingChangeChannels = False
             ' The method name is put in front of the message so the source of the error can be
             ' told apart from other setup screens. A failure here leaves the controls partly
             ' loaded.

@@ -30,7 +30,7 @@ Partial Public Class FrmStatusRA
                 ' current text.
                 If j < 27 Then
                     ' DoThisRm fills the RetString field, so it must run before Content is read.
-                    ' If it fails part way, the shape still gets the partly built text.
+                    ' If it fails part way, the shape gets empty text.
                     DoThisRm(j)
                     shape.Content = RetString
                 End If
@@ -114,7 +114,7 @@ Partial Public Class FrmStatusRA
 
             RetString = RetString & "CTL "
             'Return value as temperture.
-            temp = Convert.ToDouble(Mid(datain.Text, RmNum * 7 + 20, 6)) / 1
+            temp = Convert.ToDouble(Mid(datain.Text, RmNum * 7 + 20, 6))
 
             ' Only -1000, -1001, -1002 and -1004 have labels. Any other value, including other
             ' negatives, is printed as tenths.
@@ -141,7 +141,7 @@ Partial Public Class FrmStatusRA
                     RetString = RetString & "Press" & vbCrLf
                 Else
                     'Return value as temperture.
-                    temp = Convert.ToDouble(Mid(datain.Text, RAChoiceMax * 7 + 20, 6)) / 1
+                    temp = Convert.ToDouble(Mid(datain.Text, RAChoiceMax * 7 + 20, 6))
 
                     Select Case temp
                         Case -1000
@@ -165,7 +165,7 @@ Partial Public Class FrmStatusRA
                     RetString = RetString & "Press" & vbCrLf
                 Else
                     'Return value as temperture.
-                    temp = Convert.ToDouble(Mid(datain.Text, RAChoiceMin * 7 + 20, 6)) / 1
+                    temp = Convert.ToDouble(Mid(datain.Text, RAChoiceMin * 7 + 20, 6))
 
                     Select Case temp
                         Case -1000
@@ -189,7 +189,7 @@ Partial Public Class FrmStatusRA
                     RetString = RetString & "Press" & vbCrLf
                 Else
                     'Return value as temperture.
-                    temp = Convert.ToDouble(Mid(datain.Text, RAChoiceMin2 * 7 + 20, 6)) / 1
+                    temp = Convert.ToDouble(Mid(datain.Text, RAChoiceMin2 * 7 + 20, 6))
 
                     Select Case temp
                         Case -1000
@@ -264,8 +264,8 @@ Partial Public Class FrmStatusRA
             End If
 
         Catch ex As Exception
-            ' RetString keeps whatever was built before the failure, and the caller still shows
-            ' it.
+            ' RetString is cleared, so the caller shows empty text rather than a partial status.
+            RetString = String.Empty
             StatusDelayCount = 0
         End Try
 

@@ -76,9 +76,7 @@ Partial Public Class FrmStatusRA
             ' rebuild the screen.
             If SettingCompOrder = True Then Exit Sub
             If SettingCondOrder = True Then Exit Sub
-            ' The row handle is used as the DataTable index, so this relies on the grid rows
-            ' staying in table order.
-            Grid1Row = e.RowHandle
+            Grid1Row = GridView1.GetDataSourceRowIndex(e.RowHandle)
             Grid1Col = e.Column.ColumnHandle
             GridVal1 = Convert.ToBoolean(e.Value)
 
@@ -87,6 +85,7 @@ Partial Public Class FrmStatusRA
                     ' 20 is the number of room slots in the control lists. Going past it would
                     ' overflow the slot indexes in Display_Rooms and BankNameNumber.
                     If ChannelsDisplayed >= 20 Then
+                        GridView1.HideEditor()
                         XtraMessageBox.Show("There is already 20 channels displayed." & vbCrLf & "Delete at least 1 channel and then select another channel.", "Channels Displayed Full", MessageBoxButtons.OK)
                         DsInfoA.Tables("info").Rows(Grid1Row)(Grid1Col) = False
                         DaInfoA.Update(DsInfoA, "info")
@@ -136,7 +135,7 @@ Partial Public Class FrmStatusRA
 
 295:        For i = 0 To 19
 300:            TbRnoRA(i).Visible = False
-301:            ChanNum(Slot).Text = "0"
+301:            ChanNum(i).Text = "0"
             Next
 80:         Slot = 0
 100:        CountA = Convert.ToInt16(DsSetp2A.Tables("setp").Rows(0)(4))
@@ -225,13 +224,15 @@ Partial Public Class FrmStatusRA
 2900:   CountA = Convert.ToInt16(DsSetp2A.Tables("setp").Rows(0)(9))
 125:    Select Case CountA
             ' Unit count n gives last suction index 3n-1, so the loop shows 3n boxes, three per
-            ' unit. For 2 units that is indexes 0 to 5. Any other count leaves CountB at the
-            ' bank-2 count read above.
+            ' unit. For 2 units that is indexes 0 to 5. A count above 5 shows all 15 boxes and
+            ' any other count shows none.
             Case 1 : CountB = 2
             Case 2 : CountB = 5
             Case 3 : CountB = 8
             Case 4 : CountB = 11
             Case 5 : CountB = 14
+            Case Is > 5 : CountB = 14
+            Case Else : CountB = -1
         End Select
 150:    For i = 0 To CountB
 155:        suc(i).Visible = True
@@ -332,9 +333,9 @@ Partial Public Class FrmStatusRA
         Dim PID As Int16         'Variable used to read from setpoint table
         Dim PV As Double 'Variable used to read from datain
         Dim temp As Double
-        Dim liquid As Double
+        Dim StateFlag As Double
         Dim Digital As Double
-        Dim Select15 As Double
+        Dim ProbeReading As Double
         Dim ZS As Integer
         Dim SZ As Integer
         Dim DSZ As Integer
@@ -368,13 +369,13 @@ Partial Public Class FrmStatusRA
                         TbFanRA(iroom).Text = "Fan"
                         ' Each channel has a 6-character field here. For channel 3 it starts at
                         ' 2*6+1916 = 1928.
-                        PV = Convert.ToDouble(Mid(datain.Text, (ChanNumber - 1) * 6 + 1916, 6)) / 1
+                        PV = Convert.ToDouble(Mid(datain.Text, (ChanNumber - 1) * 6 + 1916, 6))
                         TbPidRA(iroom).Text = "PID " & PV & " %"
                     ElseIf PID = 5 OrElse PID = 6 Then
                         'VALVE 1
-                        PV = Convert.ToDouble(Mid(datain.Text, (ChanNumber - 1) * 6 + 2312, 6)) / 1
+                        PV = Convert.ToDouble(Mid(datain.Text, (ChanNumber - 1) * 6 + 2312, 6))
                         TbPidRA(iroom).Text = "PID " & PV & " %"
-                        PV = Convert.ToDouble(Mid(datain.Text, (ChanNumber - 1) * 6 + 2504, 6)) / 1
+                        PV = Convert.ToDouble(Mid(datain.Text, (ChanNumber - 1) * 6 + 2504, 6))
                         TbFanRA(iroom).Text = "Fan " & PV & " %"
                     End If
                 Else
@@ -385,7 +386,7 @@ Partial Public Class FrmStatusRA
                 ' Each channel has a 7-character block from position 20: a 6-character value in
                 ' tenths and then an alarm digit. For channel 3 the value is at 34 and the alarm
                 ' at 40. "000215" shows as 21.5.
-                PV = (Convert.ToDouble(Mid(datain.Text, (ChanNumber - 1) * 7 + 20, 6))) / 1
+                PV = Convert.ToDouble(Mid(datain.Text, (ChanNumber - 1) * 7 + 20, 6))
 
                 ' These codes replace the reading with a fault text. Only real readings reach
                 ' PidSplit.
@@ -421,7 +422,7 @@ Partial Public Class FrmStatusRA
                         TbAs1RA(iroom).Text = "Press"
                         TbAs1RA(iroom).Visible = True
                     Else
-                        PV = (Convert.ToDouble(Mid(datain.Text, ZS * 7 + 20, 6))) / 1
+                        PV = Convert.ToDouble(Mid(datain.Text, ZS * 7 + 20, 6))
                         Select Case PV
                             Case -1000 : TbAs1RA(iroom).Text = "Not Con"
                             Case -1001 : TbAs1RA(iroom).Text = "Ovr Rge"
@@ -440,7 +441,7 @@ Partial Public Class FrmStatusRA
                         TbAs2RA(iroom).Text = "Press"
                         TbAs2RA(iroom).Visible = True
                     Else
-                        PV = (Convert.ToDouble(Mid(datain.Text, SZ * 7 + 20, 6))) / 1
+                        PV = Convert.ToDouble(Mid(datain.Text, SZ * 7 + 20, 6))
                         Select Case PV
                             Case -1000 : TbAs2RA(iroom).Text = "Not Con"
                             Case -1001 : TbAs2RA(iroom).Text = "Ovr Rge"
@@ -459,7 +460,7 @@ Partial Public Class FrmStatusRA
                         TbAs3RA(iroom).Text = "Press"
                         TbAs3RA(iroom).Visible = True
                     Else
-                        PV = (Convert.ToDouble(Mid(datain.Text, DSZ * 7 + 20, 6))) / 1
+                        PV = Convert.ToDouble(Mid(datain.Text, DSZ * 7 + 20, 6))
                         Select Case PV
                             Case -1000 : TbAs3RA(iroom).Text = "Not Con"
                             Case -1001 : TbAs3RA(iroom).Text = "Ovr Rge"
@@ -473,7 +474,7 @@ Partial Public Class FrmStatusRA
                     End If
 
                     'LIQ----------------------------------------------------------------------------------
-                    liquid = Convert.ToDouble(Mid(datain.Text, (ChanNumber - 1) * 4 + 1420, 1))
+                    StateFlag = Convert.ToDouble(Mid(datain.Text, (ChanNumber - 1) * 4 + 1420, 1))
 
                     ' Modes 0 and 7 leave the PID label white. Other modes tint it with the liquid
                     ' state. The flags are four 1-character fields per channel from 1420: liquid,
@@ -481,14 +482,14 @@ Partial Public Class FrmStatusRA
                     temp = Convert.ToInt16(DsSetp3A.Tables("setp").Rows(ChanNumber - 1)(61))
 
                     If temp = 0 Or temp = 7 Then
-                        If liquid = 1 Then
+                        If StateFlag = 1 Then
                             TbLiqRA(iroom).BackColor = ColourDaily1
                         Else
                             TbLiqRA(iroom).BackColor = Cwhite
                         End If
                         TbPidRA(iroom).BackColor = Cwhite
                     Else
-                        If liquid = 1 Then
+                        If StateFlag = 1 Then
                             TbPidRA(iroom).BackColor = ColourDaily1
                             TbLiqRA(iroom).BackColor = ColourDaily1
                         Else
@@ -498,27 +499,27 @@ Partial Public Class FrmStatusRA
                     End If
 
                     'FAN----------------------------------------------------------------------------------
-                    liquid = Convert.ToDouble(Mid(datain.Text, (ChanNumber - 1) * 4 + 1421, 1))
+                    StateFlag = Convert.ToDouble(Mid(datain.Text, (ChanNumber - 1) * 4 + 1421, 1))
                     ' Fan flag, the second of the channel's four characters.
-                    If liquid = 1 Then
+                    If StateFlag = 1 Then
                         TbFanRA(iroom).BackColor = ColourDaily2
                     Else
                         TbFanRA(iroom).BackColor = Cwhite
                     End If
 
                     'DEF----------------------------------------------------------------------------------
-                    liquid = Convert.ToDouble(Mid(datain.Text, (ChanNumber - 1) * 4 + 1422, 1))
+                    StateFlag = Convert.ToDouble(Mid(datain.Text, (ChanNumber - 1) * 4 + 1422, 1))
                     ' Defrost flag, the third character.
-                    If liquid = 1 Then
+                    If StateFlag = 1 Then
                         TbDefRA(iroom).BackColor = DarkYellow
                     Else
                         TbDefRA(iroom).BackColor = Cwhite
                     End If
 
                     'SUC----------------------------------------------------------------------------------
-                    liquid = Convert.ToDouble(Mid(datain.Text, (ChanNumber - 1) * 4 + 1423, 1))
+                    StateFlag = Convert.ToDouble(Mid(datain.Text, (ChanNumber - 1) * 4 + 1423, 1))
                     ' Suction flag, the fourth character.
-                    If liquid = 1 Then
+                    If StateFlag = 1 Then
                         TbSucRA(iroom).BackColor = ColourDaily1
                     Else
                         TbSucRA(iroom).BackColor = Cwhite
@@ -535,7 +536,7 @@ Partial Public Class FrmStatusRA
             ' Sixteen 6-character fields from 1820 to 1915, shown as whole numbers with no
             ' scaling.
             For iroom = 0 To 15
-                PV = (Convert.ToDouble(Mid(datain.Text, (iroom * 6 + 1820), 6))) / 1
+                PV = Convert.ToDouble(Mid(datain.Text, (iroom * 6 + 1820), 6))
                 Select Case PV
                     Case -1000 : suc(iroom).Text = "N-C"
                     Case -1001 : suc(iroom).Text = "O-R"
@@ -554,11 +555,11 @@ Partial Public Class FrmStatusRA
             ' Five 7-character fields in tenths, from 1385 to 1419. These are the same positions
             ' as channel blocks 196 to 200.
             For i = 0 To 4
-                Select15 = (Convert.ToDouble(Mid(datain.Text, 1385 + (i * 7), 6))) / 1
-                Select Case Select15
+                ProbeReading = Convert.ToDouble(Mid(datain.Text, 1385 + (i * 7), 6))
+                Select Case ProbeReading
                     Case -1000 : tmp(i).Text = "N-C"
                     Case -1001 : tmp(i).Text = "O-R"
-                    Case Else : tmp(i).Text = Format((Select15 / 10), "#0.0")
+                    Case Else : tmp(i).Text = Format((ProbeReading / 10), "#0.0")
                 End Select
             Next
         Else

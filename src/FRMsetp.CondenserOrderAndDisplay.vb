@@ -15,7 +15,6 @@ Partial Public Class FRMsetp
     Private Sub CondenserOrder_Click(sender As Object, e As EventArgs) Handles SimpleButton8.Click, SimpleButton9.Click, SimpleButton10.Click, SimpleButton11.Click, SimpleButton12.Click
         'allow user to change the order that the condenser relays are energised.
         'first check there are condensers in the bank selected
-        Dim ChanWhere As String
         Dim i As Integer
         Dim ChanWhere1 As String = ""
         Try
@@ -45,8 +44,7 @@ Partial Public Class FRMsetp
                         End If
                         ChanStartSetp = ChanStartSetp + 1
                     Next
-                    ChanWhere = ChanWhere1
-                    GridView1.ActiveFilterString = ChanWhere
+                    GridView1.ActiveFilterString = ChanWhere1
                     GridView1.RefreshData()
                     Me.GridView1.FocusedRowHandle = 0
                 Case 1
@@ -65,8 +63,7 @@ Partial Public Class FRMsetp
                         End If
                         ChanStartSetp = ChanStartSetp + 1
                     Next
-                    ChanWhere = ChanWhere1
-                    GridView1.ActiveFilterString = ChanWhere
+                    GridView1.ActiveFilterString = ChanWhere1
                     GridView1.RefreshData()
                     Me.GridView1.FocusedRowHandle = 0
                 Case 2
@@ -85,8 +82,7 @@ Partial Public Class FRMsetp
                         End If
                         ChanStartSetp = ChanStartSetp + 1
                     Next
-                    ChanWhere = ChanWhere1
-                    GridView1.ActiveFilterString = ChanWhere
+                    GridView1.ActiveFilterString = ChanWhere1
                     GridView1.RefreshData()
                     Me.GridView1.FocusedRowHandle = 0
                 Case 3
@@ -105,8 +101,7 @@ Partial Public Class FRMsetp
                         End If
                         ChanStartSetp = ChanStartSetp + 1
                     Next
-                    ChanWhere = ChanWhere1
-                    GridView1.ActiveFilterString = ChanWhere
+                    GridView1.ActiveFilterString = ChanWhere1
                     GridView1.RefreshData()
                     Me.GridView1.FocusedRowHandle = 0
                 Case 4
@@ -125,8 +120,7 @@ Partial Public Class FRMsetp
                         End If
                         ChanStartSetp = ChanStartSetp + 1
                     Next
-                    ChanWhere = ChanWhere1
-                    GridView1.ActiveFilterString = ChanWhere
+                    GridView1.ActiveFilterString = ChanWhere1
                     GridView1.RefreshData()
                     Me.GridView1.FocusedRowHandle = 0
             End Select
@@ -167,7 +161,7 @@ Partial Public Class FRMsetp
 
     Private Sub CondenserOrderUpdate_Click(sender As Object, e As EventArgs) Handles SimpleButton7.Click
         'allow user to change the order that the condenser relays are energised.
-        Dim StrLine1A, StrLine2 As String
+        Dim StrLine1A As String
         Dim i As Integer
         Try
             ' The saved order is only written and sent when CondSelected is 0. Otherwise the
@@ -311,7 +305,6 @@ Partial Public Class FRMsetp
     Private Sub CheckAllowA_CheckedChanged(sender As Object, e As EventArgs) Handles CheckAllowA.CheckedChanged
 
         'allow editing and save to geninfo
-        Dim Allow2A As Integer
         Try
             ' Stores CheckState rather than a Boolean. AllowEditA reads it back through
             ' Convert.ToBoolean.
@@ -349,7 +342,6 @@ Partial Public Class FRMsetp
 
     Private Sub CheckSetpSearchA_CheckedChanged(sender As Object, e As EventArgs) Handles CheckSetpSearchA.CheckedChanged
         'allow edit and save to geninfo
-        Dim Search2A As Integer
         Try
             DsGenInfoA.Tables("Geninfo").Rows(0)(30) = CheckSetpSearchA.CheckState
             DaGenInfoA.Update(DsGenInfoA, "Geninfo")
