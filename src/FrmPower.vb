@@ -291,13 +291,14 @@ Partial Public Class FrmPower
             rangeValue = wattsMin
 
             listBottom = rangeValue
+            listTop = rangeValue
             FRMmdi.BarButtonItemA072Edit.Items.Clear()
             FRMmdi.BarButtonItemA073Edit.Items.Clear()
 
             ' Fills both limit lists from the min up in whole-number steps. The value after the
             ' loop is the first one at or past the max. With min 100, max 112 and step 1, the list
             ' is 100..112. The upper limit defaults to that last value and the lower limit to the
-            ' min.
+            ' min. If the min is not below the max, the loop never runs and both limits are the min.
             While rangeValue < wattsMax
                 rangeValue = Convert.ToDouble(Format(rangeValue, "#######0"))
                 FRMmdi.BarButtonItemA072Edit.Items.Add(rangeValue)

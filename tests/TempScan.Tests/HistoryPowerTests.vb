@@ -122,6 +122,13 @@ Public Class HistoryPowerTests
                 Dim shown = Enumerable.Range(0, 2).Select(Function(r) cells.Rows(r).Cells(4).FormattedValue).ToList()
                 Dim high = Drawing.Color.FromArgb(CInt(TempScan.Module1.DsGenInfoA.Tables("GenInfo").Rows(1)(20)))
                 Assert.Equal({True, False}, colours.Select(Function(c) c = high))
+
+                ' One row left: both limits are its reading, and it is not marked above.
+                power.GridChange(4, 69)
+                Assert.Equal({1200.0, 1200.0}, {CDbl(window.Mdi.BarButtonItemA072.EditValue), CDbl(window.Mdi.BarButtonItemA073.EditValue)})
+                colours.Clear()
+                shown = {cells.Rows(0).Cells(4).FormattedValue}.ToList()
+                Assert.DoesNotContain(high, colours)
             End Sub)
         Assert.Empty(window.Boxes)
     End Sub
