@@ -5,20 +5,21 @@ Partial Public Class FRMsetp
 
     Private Delegate Sub mydel(ByVal i As Integer)
     ''' <summary>
-    ''' Checks a numeric entry against the channel's low limit (column 3) and high limit (column 4)
-    ''' in the info table. Out of range, fieldValue takes column 1 and invalid is set to 1.
+    ''' Checks a numeric entry against its set point's low limit (column 3) and high limit (column 4)
+    ''' in the info table, whose row fieldNo - 1 is that set point. Out of range, fieldValue takes
+    ''' column 1 and invalid is set to 1.
     ''' </summary>
-    Private Sub check_upload(fieldValue As String, fieldNo As Integer, invalid As Long)
+    Private Sub check_upload(ByRef fieldValue As String, fieldNo As Integer, ByRef invalid As Long)
         ' Any failing conversion or missing row skips that statement and runs on, so no error
         ' reaches the caller.
         On Error Resume Next
-        Dim low_limit As Long = Convert.ToInt16(DsInfoA.Tables("info").Rows(chan).Item(3))
-        Dim high_limit As Long = Convert.ToInt16(DsInfoA.Tables("info").Rows(chan).Item(4))
+        Dim low_limit As Long = Convert.ToInt16(DsInfoA.Tables("info").Rows(fieldNo - 1).Item(3))
+        Dim high_limit As Long = Convert.ToInt16(DsInfoA.Tables("info").Rows(fieldNo - 1).Item(4))
         invalid = 0
         If IsNumeric(fieldValue) Then
             Dim entered As Integer = Convert.ToInt32(fieldValue)
             If entered < low_limit Or entered > high_limit Then
-                fieldValue = Convert.ToString(DsInfoA.Tables("info").Rows(chan).Item(1))
+                fieldValue = Convert.ToString(DsInfoA.Tables("info").Rows(fieldNo - 1).Item(1))
                 invalid = 1
             Else
                 fieldValue = Convert.ToString(entered)

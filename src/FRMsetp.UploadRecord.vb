@@ -1023,12 +1023,12 @@ nchan:
             StrA = ""
             FRMmdi.TextInA.Text = ""
             Exit Sub
-' The DsInfoA row at index chan supplies the name and default shown in the message. The tables are
-' saved with the fields read so far, and no further channel is requested, so a full upload stops
-' at the first invalid value.
+' The DsInfoA row of set point f (index f - 1) supplies the name and default shown in the message.
+' The tables are saved with the fields read so far, and no further channel is requested, so a full
+' upload stops at the first invalid value.
 ncom:
-            setp_name = Convert.ToString(DsInfoA.Tables("info").Rows(chan)(0))
-            def_value = Convert.ToString(DsInfoA.Tables("info").Rows(chan)(1))
+            setp_name = Convert.ToString(DsInfoA.Tables("info").Rows(f - 1)(0))
+            def_value = Convert.ToString(DsInfoA.Tables("info").Rows(f - 1)(1))
             XtraMessageBox.Show("The value was not valid from the Tempscan," & vbCrLf & "The channel number was " & CStr(chan + 1) & vbCrLf & "The set point was " & setp_name & "," & vbCrLf & "The Default value of " & def_value & " was placed in this setpoint on the computer" & vbCrLf & "Check the set point of this channel for its value, type or function " & vbCrLf & "YOU MUST CHANGE THIS SET POINT ON THE TEMPSCAN OR THE COMPUTER SO THAT THE TEMPSCAN HAS A VALID VALUE FOR THAT SET POINT." & vbCrLf & "If changing on the computer the set point may have to be done twice if the default value is the required value" & vbCrLf & "ie. place any value into the tempscan then place the required value into the tempscan", "Comunications Failed", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Timer5.Enabled = False
             Timer6.Enabled = False
@@ -1037,6 +1037,7 @@ ncom:
             DaSetp3A.Update(DsSetp3A, "setp")
             GridView1.FocusedRowHandle = 0
             SetupA()
+            FRMload.Hide()
         Catch ex As Exception
             ' Timer5 stays off from the start of the method and nothing further is sent, so an
             ' exception also ends a full upload.

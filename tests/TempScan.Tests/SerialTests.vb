@@ -141,6 +141,19 @@ Public Class SerialTests
         Soon(Function() CDbl(TempScan.Module1.DsSetp1A.Tables("setp").Rows(3).Item(19)) = -2.5, 10)
         Settled()
         Assert.Empty(window.Texts)
+
+        ' With set point 19's high limit (info row 18, column 4) at -1000, the -2.5 is out of
+        ' range: the upload stops at it with the invalid value box naming that set point, the
+        ' progress dialog goes, and the value is not stored.
+        Ui(Sub()
+               TempScan.Module1.DsInfoA.Tables("info").Rows(18).Item(4) = -1000
+               TempScan.Module1.DsSetp1A.Tables("setp").Rows(3).Item(19) = 0
+           End Sub)
+        window.Mdi.BeginInvoke(Sub() window.Mdi.Bar_item_setA(6))
+        Soon(Function() window.Texts.Any(Function(t) t.Contains("The set point was Set point 19,")), 10)
+        Settled()
+        Ui(Sub() TempScan.Module1.DsInfoA.Tables("info").Rows(18).Item(4) = 1000)
+        Assert.Equal(0.0, CDbl(TempScan.Module1.DsSetp1A.Tables("setp").Rows(3).Item(19)))
     End Sub
 
     ' Time 2 of view A01, raised and left for the next box, reaches the unit: an upload brings it back.
